@@ -1,0 +1,77 @@
+Namespace Demo
+Partial Class MianForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LNT2B As System.Windows.Forms.CheckBox
+    Friend WithEvents LNT1C As System.Windows.Forms.CheckBox
+    Friend WithEvents LNT1B As System.Windows.Forms.CheckBox
+    Friend WithEvents RunSpeedC As System.Windows.Forms.Label
+    Friend WithEvents RunSpeedB As System.Windows.Forms.Label
+    Friend WithEvents ActPosC As System.Windows.Forms.Label
+    Friend WithEvents ActPosB As System.Windows.Forms.Label
+    Friend WithEvents PulseC As System.Windows.Forms.TextBox
+    Friend WithEvents PulseB As System.Windows.Forms.TextBox
+    Friend WithEvents Label_AxiC1 As System.Windows.Forms.Label
+    Friend WithEvents Acc_C As System.Windows.Forms.TextBox
+    Friend WithEvents Acc_B As System.Windows.Forms.TextBox
+    Friend WithEvents Speed_C As System.Windows.Forms.TextBox
+    Friend WithEvents Speed_B As System.Windows.Forms.TextBox
+    Friend WithEvents StartV_C As System.Windows.Forms.TextBox
+    Friend WithEvents StartV_B As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox40 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox39 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox44 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox46 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox45 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox43 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox42 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox41 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox47 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox50 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox49 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox48 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents TAccC As System.Windows.Forms.TextBox
+    Friend WithEvents TAccB As System.Windows.Forms.TextBox
+    Friend WithEvents Speed_C1 As System.Windows.Forms.TextBox
+    Friend WithEvents Speed_B1 As System.Windows.Forms.TextBox
+    Friend WithEvents StartV_C1 As System.Windows.Forms.TextBox
+    Friend WithEvents StartV_B1 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox52 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox51 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox53 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox54 As System.Windows.Forms.PictureBox
+    Friend WithEvents IN23 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN19 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN22 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN18 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN21 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN17 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN20 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN16 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN43 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN42 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN41 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN40 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox55 As System.Windows.Forms.PictureBox
+    Friend WithEvents O05 As System.Windows.Forms.CheckBox
+    Friend WithEvents O04 As System.Windows.Forms.CheckBox
+    Friend WithEvents O03 As System.Windows.Forms.CheckBox
+    Friend WithEvents O02 As System.Windows.Forms.CheckBox
+    Friend WithEvents O01 As System.Windows.Forms.CheckBox
+    Friend WithEvents O10 As System.Windows.Forms.CheckBox
+    Friend WithEvents O14 As System.Windows.Forms.CheckBox
+    Friend WithEvents O13 As System.Windows.Forms.CheckBox
+    Friend WithEvents O09 As System.Windows.Forms.CheckBox
+    Friend WithEvents O08 As System.Windows.Forms.CheckBox
+    Friend WithEvents O12 As System.Windows.Forms.CheckBox
+    Friend WithEvents O07 As System.Windows.Forms.CheckBox
+    Friend WithEvents O11 As System.Windows.Forms.CheckBox
+    Friend WithEvents O06 As System.Windows.Forms.CheckBox
+End Class
+End Namespace

@@ -1,0 +1,420 @@
+Namespace Demo
+    <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+    Partial Public Class MianForm
+        Inherits System.Windows.Forms.Form
+
+#Region " Windows Form Designer generated code "
+
+        ''' <summary>
+        ''' The designer rewrites this region from the form layout, so hand edits between the region
+        ''' markers can be lost the next time the form is saved in the designer.
+        ''' </summary>
+        Private components As System.ComponentModel.IContainer
+        ''' <summary>
+        ''' WithEvents lets handlers attach through Handles clauses; assigning a different control
+        ''' to one of these fields moves those handlers to the new instance and detaches them from
+        ''' the old one.
+        ''' </summary>
+        Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+        Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+        Friend WithEvents Title As System.Windows.Forms.Label
+        Friend WithEvents CardIndex As System.Windows.Forms.ComboBox
+        Friend WithEvents Label1 As System.Windows.Forms.Label
+        Friend WithEvents Status As System.Windows.Forms.GroupBox
+        Friend WithEvents Axi As System.Windows.Forms.Label
+        Friend WithEvents LMT1 As System.Windows.Forms.Label
+        Friend WithEvents LogPos As System.Windows.Forms.Label
+        Friend WithEvents Pulse As System.Windows.Forms.Label
+        Friend WithEvents LMT2 As System.Windows.Forms.Label
+        Friend WithEvents ActPos As System.Windows.Forms.Label
+        Friend WithEvents Stop0 As System.Windows.Forms.Label
+        Friend WithEvents RunSpeed As System.Windows.Forms.Label
+        Friend WithEvents Stop1 As System.Windows.Forms.Label
+        ''' <summary>
+        ''' TextBox.Text is always a String; converting an empty or non-numeric entry with CInt or
+        ''' Integer.Parse throws, so each numeric read of these boxes needs its own check.
+        ''' </summary>
+        Friend WithEvents PulseA As System.Windows.Forms.TextBox
+        Friend WithEvents PulseX As System.Windows.Forms.TextBox
+        Friend WithEvents PulseY As System.Windows.Forms.TextBox
+        Friend WithEvents PulseZ As System.Windows.Forms.TextBox
+        Friend WithEvents Stop1A As System.Windows.Forms.CheckBox
+        Friend WithEvents Stop1Z As System.Windows.Forms.CheckBox
+        Friend WithEvents Stop0A As System.Windows.Forms.CheckBox
+        Friend WithEvents Stop0Z As System.Windows.Forms.CheckBox
+        Friend WithEvents LNT2A As System.Windows.Forms.CheckBox
+        Friend WithEvents Stop1Y As System.Windows.Forms.CheckBox
+        Friend WithEvents LNT2Z As System.Windows.Forms.CheckBox
+        Friend WithEvents Stop0Y As System.Windows.Forms.CheckBox
+        Friend WithEvents LNT1A As System.Windows.Forms.CheckBox
+        Friend WithEvents Stop1X As System.Windows.Forms.CheckBox
+        Friend WithEvents LNT2Y As System.Windows.Forms.CheckBox
+        Friend WithEvents Stop0X As System.Windows.Forms.CheckBox
+        Friend WithEvents LNT1Z As System.Windows.Forms.CheckBox
+        Friend WithEvents LNT2X As System.Windows.Forms.CheckBox
+        Friend WithEvents LNT1Y As System.Windows.Forms.CheckBox
+        Friend WithEvents LNT1X As System.Windows.Forms.CheckBox
+        Friend WithEvents RunSpeedA As System.Windows.Forms.Label
+        Friend WithEvents RunSpeedZ As System.Windows.Forms.Label
+        Friend WithEvents ActPosA As System.Windows.Forms.Label
+        Friend WithEvents ActPosZ As System.Windows.Forms.Label
+        Friend WithEvents RunSpeedY As System.Windows.Forms.Label
+        Friend WithEvents Label28 As System.Windows.Forms.Label
+        Friend WithEvents ActPosY As System.Windows.Forms.Label
+        Friend WithEvents Label27 As System.Windows.Forms.Label
+        Friend WithEvents RunSpeedX As System.Windows.Forms.Label
+        Friend WithEvents Label26 As System.Windows.Forms.Label
+        Friend WithEvents Label25 As System.Windows.Forms.Label
+        Friend WithEvents BtnStop As System.Windows.Forms.Button
+        Friend WithEvents BtnDecStop As System.Windows.Forms.Button
+        Friend WithEvents BtnClear As System.Windows.Forms.Button
+        Friend WithEvents PictureBox14 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox13 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox12 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox15 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox18 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox17 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox16 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox22 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox21 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox20 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox19 As System.Windows.Forms.PictureBox
+        Friend WithEvents CheckAxiA As System.Windows.Forms.CheckBox
+        Friend WithEvents CheckAxiZ As System.Windows.Forms.CheckBox
+        Friend WithEvents CheckAxiY As System.Windows.Forms.CheckBox
+        Friend WithEvents CheckAxiX As System.Windows.Forms.CheckBox
+        Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+        Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+        Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
+        Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+        Friend WithEvents CheckAll As System.Windows.Forms.CheckBox
+        Friend WithEvents ActPosX As System.Windows.Forms.Label
+        ''' <summary>
+        ''' A Windows Forms timer raises Tick on the UI thread, so its handler can touch the
+        ''' controls directly, but a slow call inside the handler stops painting and input until it
+        ''' returns.
+        ''' </summary>
+        Friend WithEvents Timer1 As System.Windows.Forms.Timer
+        Friend WithEvents LogPosA As System.Windows.Forms.Label
+        Friend WithEvents LogPosZ As System.Windows.Forms.Label
+        Friend WithEvents LogPosY As System.Windows.Forms.Label
+        Friend WithEvents LogPosX As System.Windows.Forms.Label
+        Friend WithEvents Timer2 As System.Windows.Forms.Timer
+        Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+        Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+        Friend WithEvents BtnAllClose As System.Windows.Forms.Button
+        Friend WithEvents BtnAllOpen As System.Windows.Forms.Button
+        Friend WithEvents OUT11 As System.Windows.Forms.CheckBox
+        Friend WithEvents OUT10 As System.Windows.Forms.CheckBox
+        Friend WithEvents OUT15 As System.Windows.Forms.CheckBox
+        Friend WithEvents OUT5 As System.Windows.Forms.CheckBox
+        Friend WithEvents OUT9 As System.Windows.Forms.CheckBox
+        Friend WithEvents OUT14 As System.Windows.Forms.CheckBox
+        Friend WithEvents OUT4 As System.Windows.Forms.CheckBox
+        Friend WithEvents OUT8 As System.Windows.Forms.CheckBox
+        Friend WithEvents OUT13 As System.Windows.Forms.CheckBox
+        Friend WithEvents OUT3 As System.Windows.Forms.CheckBox
+        Friend WithEvents OUT7 As System.Windows.Forms.CheckBox
+        Friend WithEvents OUT12 As System.Windows.Forms.CheckBox
+        Friend WithEvents OUT2 As System.Windows.Forms.CheckBox
+        Friend WithEvents OUT6 As System.Windows.Forms.CheckBox
+        Friend WithEvents OUT1 As System.Windows.Forms.CheckBox
+        Friend WithEvents OUT0 As System.Windows.Forms.CheckBox
+        Friend WithEvents Label9 As System.Windows.Forms.Label
+        Friend WithEvents Label8 As System.Windows.Forms.Label
+        Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+        Friend WithEvents IN31 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN34 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN27 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN30 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN26 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN33 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN29 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN25 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN15 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN11 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN14 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN10 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN13 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN7 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN9 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN12 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN6 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN8 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN32 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN5 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN28 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN4 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN24 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN3 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN2 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN1 As System.Windows.Forms.CheckBox
+        Friend WithEvents INO As System.Windows.Forms.CheckBox
+        Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+        Friend WithEvents BtnLockPos As System.Windows.Forms.Button
+        Friend WithEvents BtnLockMode As System.Windows.Forms.Button
+        Friend WithEvents GroupBox33 As System.Windows.Forms.GroupBox
+        ''' <summary>
+        ''' Radio buttons only clear each other when they share a parent container, so each choice
+        ''' group must keep its own GroupBox or Panel, or two groups will act as one.
+        ''' </summary>
+        Friend WithEvents RLHigh As System.Windows.Forms.RadioButton
+        Friend WithEvents RLLow As System.Windows.Forms.RadioButton
+        Friend WithEvents GroupBox32 As System.Windows.Forms.GroupBox
+        Friend WithEvents RLAct As System.Windows.Forms.RadioButton
+        Friend WithEvents RLLog As System.Windows.Forms.RadioButton
+        Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+        Friend WithEvents BtnSure As System.Windows.Forms.Button
+        Friend WithEvents GroupBox19 As System.Windows.Forms.GroupBox
+        Friend WithEvents Stop1Signal2 As System.Windows.Forms.RadioButton
+        Friend WithEvents Stop1Signal1 As System.Windows.Forms.RadioButton
+        Friend WithEvents GroupBox18 As System.Windows.Forms.GroupBox
+        Friend WithEvents Stop0Signal2 As System.Windows.Forms.RadioButton
+        Friend WithEvents Stop0Signal1 As System.Windows.Forms.RadioButton
+        Friend WithEvents GroupBox23 As System.Windows.Forms.GroupBox
+        Friend WithEvents effectiveHigh As System.Windows.Forms.RadioButton
+        Friend WithEvents effectiveLow As System.Windows.Forms.RadioButton
+        Friend WithEvents GroupBox22 As System.Windows.Forms.GroupBox
+        Friend WithEvents ENABLE_LMT2 As System.Windows.Forms.RadioButton
+        Friend WithEvents DISABLE_LMT2 As System.Windows.Forms.RadioButton
+        Friend WithEvents GroupBox21 As System.Windows.Forms.GroupBox
+        Friend WithEvents ENABLE_LMT1 As System.Windows.Forms.RadioButton
+        Friend WithEvents DISABLE_LMT1 As System.Windows.Forms.RadioButton
+        Friend WithEvents GroupBox20 As System.Windows.Forms.GroupBox
+        Friend WithEvents ENABLE_HAR As System.Windows.Forms.RadioButton
+        Friend WithEvents DISABLE_HAR As System.Windows.Forms.RadioButton
+        Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+        Friend WithEvents pulseMode2 As System.Windows.Forms.RadioButton
+        Friend WithEvents pulseMode1 As System.Windows.Forms.RadioButton
+        Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+        Friend WithEvents BtnStart2 As System.Windows.Forms.Button
+        Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+        Friend WithEvents Motion2 As System.Windows.Forms.RadioButton
+        Friend WithEvents Motion1 As System.Windows.Forms.RadioButton
+        Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+        Friend WithEvents absolute As System.Windows.Forms.RadioButton
+        Friend WithEvents relative As System.Windows.Forms.RadioButton
+        Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+        Friend WithEvents Label10 As System.Windows.Forms.Label
+        Friend WithEvents Label11 As System.Windows.Forms.Label
+        Friend WithEvents PictureBox34 As System.Windows.Forms.PictureBox
+        Friend WithEvents Label12 As System.Windows.Forms.Label
+        Friend WithEvents PictureBox25 As System.Windows.Forms.PictureBox
+        Friend WithEvents Label13 As System.Windows.Forms.Label
+        Friend WithEvents PictureBox26 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox27 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox28 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox29 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox30 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox31 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox32 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox33 As System.Windows.Forms.PictureBox
+        Friend WithEvents TAccA As System.Windows.Forms.TextBox
+        Friend WithEvents TAccZ As System.Windows.Forms.TextBox
+        Friend WithEvents Speed_A1 As System.Windows.Forms.TextBox
+        Friend WithEvents TAccY As System.Windows.Forms.TextBox
+        Friend WithEvents Speed_Z1 As System.Windows.Forms.TextBox
+        Friend WithEvents StartV_A1 As System.Windows.Forms.TextBox
+        Friend WithEvents Speed_Y1 As System.Windows.Forms.TextBox
+        Friend WithEvents StartV_Z1 As System.Windows.Forms.TextBox
+        Friend WithEvents TAccX As System.Windows.Forms.TextBox
+        Friend WithEvents StartV_Y1 As System.Windows.Forms.TextBox
+        Friend WithEvents Speed_X1 As System.Windows.Forms.TextBox
+        Friend WithEvents StartV_X1 As System.Windows.Forms.TextBox
+        Friend WithEvents Label3 As System.Windows.Forms.Label
+        Friend WithEvents Label4 As System.Windows.Forms.Label
+        Friend WithEvents Label5 As System.Windows.Forms.Label
+        Friend WithEvents Label6 As System.Windows.Forms.Label
+        Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+        Friend WithEvents Return0 As System.Windows.Forms.Button
+        Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+        Friend WithEvents CheckManual As System.Windows.Forms.CheckBox
+        Friend WithEvents m_bManualContinue As System.Windows.Forms.CheckBox
+        Friend WithEvents MotioType As System.Windows.Forms.GroupBox
+        Friend WithEvents Start As System.Windows.Forms.Button
+        Friend WithEvents LineInp As System.Windows.Forms.RadioButton
+        Friend WithEvents Cmove As System.Windows.Forms.RadioButton
+        Friend WithEvents Pmove As System.Windows.Forms.RadioButton
+        Friend WithEvents BasicMotionPara As System.Windows.Forms.GroupBox
+        Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+        Friend WithEvents Label_AxiZ1 As System.Windows.Forms.Label
+        Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+        Friend WithEvents Label_AxiY1 As System.Windows.Forms.Label
+        Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+        Friend WithEvents Label_AxiX1 As System.Windows.Forms.Label
+        Friend WithEvents line1 As System.Windows.Forms.PictureBox
+        Friend WithEvents Label_AxiA1 As System.Windows.Forms.Label
+        Friend WithEvents Acc_A As System.Windows.Forms.TextBox
+        Friend WithEvents Acc_Z As System.Windows.Forms.TextBox
+        Friend WithEvents Speed_A As System.Windows.Forms.TextBox
+        Friend WithEvents Acc_Y As System.Windows.Forms.TextBox
+        Friend WithEvents Speed_Z As System.Windows.Forms.TextBox
+        Friend WithEvents StartV_A As System.Windows.Forms.TextBox
+        Friend WithEvents Speed_Y As System.Windows.Forms.TextBox
+        Friend WithEvents StartV_Z As System.Windows.Forms.TextBox
+        Friend WithEvents Acc_X As System.Windows.Forms.TextBox
+        Friend WithEvents StartV_Y As System.Windows.Forms.TextBox
+        Friend WithEvents Speed_X As System.Windows.Forms.TextBox
+        Friend WithEvents StartV_X As System.Windows.Forms.TextBox
+        Friend WithEvents Label_Acc1 As System.Windows.Forms.Label
+        Friend WithEvents Label_Speed1 As System.Windows.Forms.Label
+        Friend WithEvents Lable_AxiNo1 As System.Windows.Forms.Label
+        Friend WithEvents Label_StartV1 As System.Windows.Forms.Label
+        Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+        Friend WithEvents IN39 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN38 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN37 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN36 As System.Windows.Forms.CheckBox
+        Friend WithEvents IN35 As System.Windows.Forms.CheckBox
+        Friend WithEvents HARHIGH As System.Windows.Forms.RadioButton
+        Friend WithEvents HARLOW As System.Windows.Forms.RadioButton
+        Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+        Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+        Friend WithEvents DelatStatus As System.Windows.Forms.CheckBox
+        Friend WithEvents BtnStartDelay As System.Windows.Forms.Button
+        Friend WithEvents DelayTime As System.Windows.Forms.TextBox
+        Friend WithEvents Label7 As System.Windows.Forms.Label
+        Friend WithEvents Label2 As System.Windows.Forms.Label
+        Friend WithEvents BtnClearLock As System.Windows.Forms.Button
+        Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+        Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+        Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox23 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox24 As System.Windows.Forms.PictureBox
+        Friend WithEvents PictureBox35 As System.Windows.Forms.PictureBox
+        Friend WithEvents Label14 As System.Windows.Forms.Label
+        Friend WithEvents PictureBox36 As System.Windows.Forms.PictureBox
+        Friend WithEvents Label15 As System.Windows.Forms.Label
+        Friend WithEvents PictureBox37 As System.Windows.Forms.PictureBox
+        Friend WithEvents Label16 As System.Windows.Forms.Label
+        Friend WithEvents PictureBox38 As System.Windows.Forms.PictureBox
+        Friend WithEvents Label17 As System.Windows.Forms.Label
+        Friend WithEvents Speed_A2 As System.Windows.Forms.TextBox
+        Friend WithEvents Speed_Z2 As System.Windows.Forms.TextBox
+        Friend WithEvents Pulse_A2 As System.Windows.Forms.TextBox
+        Friend WithEvents Speed_Y2 As System.Windows.Forms.TextBox
+        Friend WithEvents Pulse_Z2 As System.Windows.Forms.TextBox
+        Friend WithEvents Pulse_Y2 As System.Windows.Forms.TextBox
+        Friend WithEvents Speed_X2 As System.Windows.Forms.TextBox
+        Friend WithEvents Pulse_X2 As System.Windows.Forms.TextBox
+        Friend WithEvents Label18 As System.Windows.Forms.Label
+        Friend WithEvents Label19 As System.Windows.Forms.Label
+        Friend WithEvents Label_SPulse As System.Windows.Forms.Label
+        Friend WithEvents Label20 As System.Windows.Forms.Label
+        Friend WithEvents CmdNum As System.Windows.Forms.TextBox
+        Friend WithEvents BtnFifoInp As System.Windows.Forms.Button
+        Friend WithEvents CheckAxiC As System.Windows.Forms.CheckBox
+        Friend WithEvents CheckAxiB As System.Windows.Forms.CheckBox
+        Friend WithEvents LogPosC As System.Windows.Forms.Label
+        Friend WithEvents LogPosB As System.Windows.Forms.Label
+        Friend WithEvents Stop1C As System.Windows.Forms.CheckBox
+        Friend WithEvents Stop1B As System.Windows.Forms.CheckBox
+        Friend WithEvents Stop0C As System.Windows.Forms.CheckBox
+        Friend WithEvents Stop0B As System.Windows.Forms.CheckBox
+        Friend WithEvents LNT2C As System.Windows.Forms.CheckBox
+        Friend WithEvents HStop1High As System.Windows.Forms.RadioButton
+        Friend WithEvents HStop1Low As System.Windows.Forms.RadioButton
+        Friend WithEvents panel26 As System.Windows.Forms.Panel
+        Friend WithEvents HLimitHigh As System.Windows.Forms.RadioButton
+        Friend WithEvents HLimitLow As System.Windows.Forms.RadioButton
+        Friend WithEvents label35 As System.Windows.Forms.Label
+        Friend WithEvents panel27 As System.Windows.Forms.Panel
+        Friend WithEvents HStop0High As System.Windows.Forms.RadioButton
+        Friend WithEvents HStop0Low As System.Windows.Forms.RadioButton
+        Friend WithEvents label36 As System.Windows.Forms.Label
+        Friend WithEvents label37 As System.Windows.Forms.Label
+        Friend WithEvents panel28 As System.Windows.Forms.Panel
+        Friend WithEvents HDirP As System.Windows.Forms.RadioButton
+        Friend WithEvents HDirN As System.Windows.Forms.RadioButton
+        Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+        Friend WithEvents HomeCheckA As System.Windows.Forms.CheckBox
+        Friend WithEvents HomeCheckZ As System.Windows.Forms.CheckBox
+        Friend WithEvents HomeCheckY As System.Windows.Forms.CheckBox
+        Friend WithEvents HomeCheckX As System.Windows.Forms.CheckBox
+        Friend WithEvents Label47 As System.Windows.Forms.Label
+        Friend WithEvents GroupBox24 As System.Windows.Forms.GroupBox
+        Friend WithEvents Panel1 As System.Windows.Forms.Panel
+        Friend WithEvents ConMoveN As System.Windows.Forms.RadioButton
+        Friend WithEvents ConMoveP As System.Windows.Forms.RadioButton
+#End Region
+        ''' <summary>
+        ''' Fields without an initializer start at False or 0, so MaxAxi, MaxOUT, MaxIN and MaxIO
+        ''' read as 0 until they are set, and being Public they can be changed from outside the form
+        ''' with no range check.
+        ''' </summary>
+        Public g_CheckManual As Boolean
+        Public MaxAxi As Integer
+        Public m_StopFlag As Boolean
+        Public MaxOUT As Integer
+        Public MaxIN As Integer
+        Public MaxIO As Integer
+
+        ''' <summary>
+        ''' These arrays are declared without bounds, so each one stays Nothing until it is
+        ''' allocated, and indexing one before then throws a NullReferenceException instead of
+        ''' yielding zero.
+        ''' </summary>
+        Public StartV() As Integer
+        Public Speed() As Integer
+        Public Acc() As Integer
+        Public Dec() As Integer
+        Public m_addMode As Integer
+        Public StartV1() As Integer
+        Public Speed1() As Integer
+        ''' <summary>
+        ''' TAcc is the only Double array here; a value stored into one of the Integer arrays loses
+        ''' its fraction, and CInt rounds halves to even, so 2.5 becomes 2 and 3.5 becomes 4.
+        ''' </summary>
+        Public TAcc() As Double
+        Public VAcc() As Integer
+        ''' <summary>
+        ''' An Integer holds -2,147,483,648 to 2,147,483,647, so converting a larger pulse count or
+        ''' speed into TPulse, TPulse2 or the other Integer arrays throws an OverflowException
+        ''' instead of wrapping.
+        ''' </summary>
+        Public TPulse() As Integer
+        Public m_relative As Integer
+        Public m_counter As Integer
+        Public m_effective As Integer
+        Public Speed2() As Integer
+        Public TPulse2() As Integer
+        '2011.10.27
+        Public TInput As ArrayList
+        Public TOutput As ArrayList
+        Public TIn As ArrayList
+        Public TOut As ArrayList
+        Public m_IoFlag As Boolean
+        ''' <summary>
+        ''' hardVerStr is Nothing until assigned; joining it with &amp; treats it as empty text, but
+        ''' calling a String method on it throws a NullReferenceException.
+        ''' </summary>
+        Public hardVerStr As String
+        '2011.10.27
+        Public m_SelectInfo As SelectInfo
+
+        ''' <summary>
+        ''' Reading an index at or beyond Count throws an ArgumentOutOfRangeException, so any of
+        ''' these lists must hold an entry for every index that is read from it.
+        ''' </summary>
+        Public TLogPos As ArrayList
+        Public TActPos As ArrayList
+        Public TSpeed As ArrayList
+        Public TLmt1 As ArrayList
+        Public TLmt2 As ArrayList
+        Public TStop0 As ArrayList
+        Public TStop1 As ArrayList
+        Public TStop2 As ArrayList
+
+        '2013.11.21 增加多回零功能
+        Public TStopData As ArrayList
+        ''' <summary>
+        ''' Unlike every other field after the designer region, m_homeStop is Private and cannot be
+        ''' read or set from outside this class.
+        ''' </summary>
+        Private m_homeStop As Integer
+    End Class
+End Namespace
