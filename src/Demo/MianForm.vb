@@ -416,5 +416,115 @@ Namespace Demo
         ''' read or set from outside this class.
         ''' </summary>
         Private m_homeStop As Integer
+
+        Private Sub MianForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+            Dim i As Integer
+            Dim count As Integer
+
+            MaxAxi = 6
+            MaxIN = 44
+            MaxOUT = 16
+            MaxIO = 16
+            ReDim StartV(MaxAxi - 1), Speed(MaxAxi - 1), Acc(MaxAxi - 1), TPulse(MaxAxi - 1)
+            ReDim StartV1(MaxAxi - 1), Speed1(MaxAxi - 1), TAcc(MaxAxi - 1), VAcc(MaxAxi - 1)
+            ReDim Speed2(MaxAxi - 1), TPulse2(MaxAxi - 1)
+
+            TLogPos = New ArrayList(New Object() {LogPosX, LogPosY, LogPosZ, LogPosA, LogPosB, LogPosC})
+            TActPos = New ArrayList(New Object() {ActPosX, ActPosY, ActPosZ, ActPosA, ActPosB, ActPosC})
+            TSpeed = New ArrayList(New Object() {RunSpeedX, RunSpeedY, RunSpeedZ, RunSpeedA, RunSpeedB, RunSpeedC})
+            TLmt1 = New ArrayList(New Object() {LNT1X, LNT1Y, LNT1Z, LNT1A, LNT1B, LNT1C})
+            TLmt2 = New ArrayList(New Object() {LNT2X, LNT2Y, LNT2Z, LNT2A, LNT2B, LNT2C})
+            TStop0 = New ArrayList(New Object() {Stop0X, Stop0Y, Stop0Z, Stop0A, Stop0B, Stop0C})
+            TStop1 = New ArrayList(New Object() {Stop1X, Stop1Y, Stop1Z, Stop1A, Stop1B, Stop1C})
+            TStopData = New ArrayList(New Object() {HomeStatusX, HomeStatusY, HomeStatusZ, HomeStatusA})
+            TInput = New ArrayList(New Object() {INO})
+            For i = 1 To MaxIN - 1
+                TInput.Add(Me.Controls.Find("IN" & i, True)(0))
+            Next
+            TOutput = New ArrayList()
+            TIn = New ArrayList()
+            TOut = New ArrayList()
+            For i = 0 To MaxOUT - 1
+                TOutput.Add(Me.Controls.Find("OUT" & i, True)(0))
+            Next
+            For i = 0 To MaxIO - 1
+                TIn.Add(Me.Controls.Find("I" & i.ToString("00"), True)(0))
+                TOut.Add(Me.Controls.Find("O" & i.ToString("00"), True)(0))
+            Next
+
+            count = Init_Card()
+            If count <= 0 Then
+                MessageBox.Show("控制卡初始化失败!")
+                If count = 0 Then MessageBox.Show("没有安装控制卡！")
+                If count = -1 Then MessageBox.Show("没有安装端口驱动程序！")
+                If count = -2 Then MessageBox.Show("PCI桥故障！")
+                Exit Sub
+            End If
+            For i = 0 To count - 1
+                CardIndex.Items.Add(i)
+            Next
+            CardIndex.SelectedIndex = 0
+            ToolStripStatusLabel2.Text &= count
+        End Sub
+
+        Private Sub CardIndex_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CardIndex.SelectedIndexChanged
+            gCardIndex = CardIndex.SelectedIndex
+            ToolStripStatusLabel3.Text = "库函数版本号：" & adt8960m.adt8960_get_lib_version(gCardIndex)
+            hardVerStr = CStr(Get_Version(0))
+            ToolStripStatusLabel1.Text = "硬件版本：" & hardVerStr
+        End Sub
+
+        Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+            Dim i As Integer
+            Dim logPos, actPos, runSpeed As Integer
+
+            For i = 0 To MaxAxi - 1
+                Get_CurrentInf(i + 1, logPos, actPos, runSpeed)
+                CType(TLogPos(i), Label).Text = CStr(logPos)
+                CType(TActPos(i), Label).Text = CStr(actPos)
+                CType(TSpeed(i), Label).Text = CStr(runSpeed)
+                CType(TLmt1(i), CheckBox).Checked = (Read_Input(4 * i) = 0)
+                CType(TLmt2(i), CheckBox).Checked = (Read_Input(4 * i + 1) = 0)
+                CType(TStop0(i), CheckBox).Checked = (Read_Input(4 * i + 2) = 0)
+                CType(TStop1(i), CheckBox).Checked = (Read_Input(4 * i + 3) = 0)
+            Next
+        End Sub
+
+        ''' <summary>
+        ''' The axis boxes of the status area, X..C, for axes 1..6.
+        ''' </summary>
+        Private Function AxisBoxes() As CheckBox()
+            Return New CheckBox() {CheckAxiX, CheckAxiY, CheckAxiZ, CheckAxiA, CheckAxiB, CheckAxiC}
+        End Function
+
+        Private Sub CheckAll_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckAll.CheckedChanged
+            For Each box As CheckBox In AxisBoxes()
+                box.Checked = CheckAll.Checked
+            Next
+        End Sub
+
+        Private Sub BtnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnStop.Click
+            Dim i As Integer
+            For i = 1 To MaxAxi
+                StopRun(i, 0)
+            Next
+            m_StopFlag = True
+        End Sub
+
+        Private Sub BtnDecStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDecStop.Click
+            Dim i As Integer
+            For i = 1 To MaxAxi
+                StopRun(i, 1)
+            Next
+            m_StopFlag = True
+        End Sub
+
+        Private Sub BtnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClear.Click
+            Dim i As Integer
+            For i = 1 To MaxAxi
+                Setup_Pos(i, 0, 0)
+                Setup_Pos(i, 0, 1)
+            Next
+        End Sub
     End Class
 End Namespace

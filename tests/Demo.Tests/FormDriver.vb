@@ -1,0 +1,79 @@
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs Demo's main form as the program does, against the card stand-in, and closes and keeps
+''' the text of every message box it shows.
+''' </summary>
+Public Module FormDriver
+    Public ReadOnly Messages As New List(Of String)
+    Private closer As System.Windows.Forms.Timer
+    Private tracePath As String
+
+    ''' <summary>A new MianForm, loaded and shown, with a fresh trace file and the given inputs active.</summary>
+    Public Function OpenForm(Optional cards As Integer = 1, Optional inputs As String = "") As Demo.MianForm
+        Dim inputsPath = Path.GetTempFileName()
+        File.WriteAllText(inputsPath, inputs)
+        tracePath = Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("ADT8960_CARDS", CStr(cards))
+        Environment.SetEnvironmentVariable("ADT8960_INPUTS", inputsPath)
+        Environment.SetEnvironmentVariable("ADT8960_TRACE", tracePath)
+        Messages.Clear()
+        If closer IsNot Nothing Then closer.Dispose()
+        closer = New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler closer.Tick, AddressOf CloseMessageBoxes
+        closer.Start()
+        Dim form As New Demo.MianForm()
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    Private Sub CloseMessageBoxes(sender As Object, e As EventArgs)
+        For Each box In Application.OpenForms.Cast(Of Form)().ToList()
+            Dim text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            If text IsNot Nothing Then
+                Messages.Add(CStr(text.GetValue(box)))
+                box.Close()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Sets the lines the stand-in reads as active.</summary>
+    Public Sub SetInputs(inputs As String)
+        File.WriteAllText(Environment.GetEnvironmentVariable("ADT8960_INPUTS"), inputs)
+    End Sub
+
+    ''' <summary>The card calls made since the form was opened, or since the last ClearTrace.</summary>
+    Public Function Trace() As String()
+        Return File.ReadAllLines(tracePath)
+    End Function
+
+    Public Sub ClearTrace()
+        File.WriteAllText(tracePath, "")
+    End Sub
+
+    ''' <summary>Runs the form's messages until the condition holds; False after the given seconds.</summary>
+    Public Function WaitFor(condition As Func(Of Boolean), Optional seconds As Double = 5) As Boolean
+        Dim until = DateTime.Now.AddSeconds(seconds)
+        While Not condition()
+            If DateTime.Now > until Then Return False
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+        Return True
+    End Function
+
+    ''' <summary>Lets the form run for the given seconds.</summary>
+    Public Sub Pause(seconds As Double)
+        WaitFor(Function() False, seconds)
+    End Sub
+
+    Public Function LogicalPos(axis As Integer) As Integer
+        Dim pos As Integer
+        Demo.adt8960m.adt8960_get_command_pos(0, axis, pos)
+        Return pos
+    End Function
+End Module
