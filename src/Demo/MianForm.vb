@@ -526,5 +526,154 @@ Namespace Demo
                 Setup_Pos(i, 0, 1)
             Next
         End Sub
+
+        Private Const AxisNames As String = "XYZABC"
+
+        ''' <summary>
+        ''' Reads a whole number from a box; when the box holds none, shows what is wrong and
+        ''' returns False.
+        ''' </summary>
+        Private Function ReadInt(ByVal box As TextBox, ByVal what As String, ByRef value As Integer) As Boolean
+            If Integer.TryParse(box.Text, value) Then Return True
+            MessageBox.Show(what & "必须是整数！")
+            box.Focus()
+            Return False
+        End Function
+
+        ''' <summary>
+        ''' Reads, for each ticked axis, one box of the given row into values(); False at the first
+        ''' bad box.
+        ''' </summary>
+        Private Function ReadTicked(ByVal boxes() As TextBox, ByVal what As String, ByVal values() As Integer) As Boolean
+            Dim i As Integer
+            For i = 0 To MaxAxi - 1
+                If AxisBoxes()(i).Checked AndAlso Not ReadInt(boxes(i), AxisNames(i) & "轴" & what, values(i)) Then Return False
+            Next
+            Return True
+        End Function
+
+        ''' <summary>
+        ''' True when an axis is ticked; otherwise asks for one and returns False.
+        ''' </summary>
+        Private Function AxisTicked() As Boolean
+            If AxisBoxes().Any(Function(box) box.Checked) Then Return True
+            MessageBox.Show("请选择驱动轴！")
+            Return False
+        End Function
+
+        ''' <summary>
+        ''' Reads the 基本运动 speeds of the ticked axes into StartV, Speed and Acc.
+        ''' </summary>
+        Private Function ReadBasicSpeeds() As Boolean
+            Return ReadTicked(New TextBox() {StartV_X, StartV_Y, StartV_Z, StartV_A, StartV_B, StartV_C}, "初始速度", StartV) _
+                AndAlso ReadTicked(New TextBox() {Speed_X, Speed_Y, Speed_Z, Speed_A, Speed_B, Speed_C}, "驱动速度", Speed) _
+                AndAlso ReadTicked(New TextBox() {Acc_X, Acc_Y, Acc_Z, Acc_A, Acc_B, Acc_C}, "加速度", Acc)
+        End Function
+
+        Private Function ReadTargets() As Boolean
+            Return ReadTicked(New TextBox() {PulseX, PulseY, PulseZ, PulseA, PulseB, PulseC}, "目标位置", TPulse)
+        End Function
+
+        ''' <summary>
+        ''' Sends the speeds read by ReadBasicSpeeds to each ticked axis, in the T or S profile chosen.
+        ''' </summary>
+        Private Sub SetupTickedSpeeds()
+            Dim i As Integer
+            m_addMode = If(Style2.Checked, 1, 0)
+            For i = 0 To MaxAxi - 1
+                If AxisBoxes()(i).Checked Then Setup_Speed(i + 1, StartV(i), Speed(i), Acc(i), m_addMode)
+            Next
+        End Sub
+
+        ''' <summary>
+        ''' Puts the ticked axes, in X..C order, with their counts from pulses() into m_SelectInfo.
+        ''' </summary>
+        Private Sub FillSelectInfo(ByVal pulses() As Integer)
+            Dim i As Integer
+            m_SelectInfo = New SelectInfo()
+            For i = 0 To MaxAxi - 1
+                If AxisBoxes()(i).Checked Then
+                    m_SelectInfo.Axis(m_SelectInfo.AxisNum) = i + 1
+                    m_SelectInfo.Pulse(m_SelectInfo.AxisNum) = pulses(i)
+                    m_SelectInfo.AxisNum += 1
+                End If
+            Next
+        End Sub
+
+        Private Sub Start_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Start.Click
+            Dim i As Integer
+            If Not AxisTicked() OrElse Not ReadBasicSpeeds() OrElse Not ReadTargets() Then Exit Sub
+            FillSelectInfo(TPulse)
+            If LineInp.Checked AndAlso m_SelectInfo.AxisNum < 2 Then
+                MessageBox.Show("请选择驱动轴！")
+                Exit Sub
+            End If
+            SetupTickedSpeeds()
+            For i = 0 To MaxAxi - 1
+                If AxisBoxes()(i).Checked Then
+                    If Pmove.Checked Then Axis_Pmove(i + 1, TPulse(i))
+                    If Cmove.Checked Then Axis_ConMove(i + 1, If(ConMoveP.Checked, 0, 1))
+                End If
+            Next
+            If LineInp.Checked Then
+                With m_SelectInfo
+                    Select Case .AxisNum
+                        Case 2
+                            Interp_Move2(.Axis(0), .Axis(1), .Pulse(0), .Pulse(1))
+                        Case 3
+                            Interp_Move3(.Axis(0), .Axis(1), .Axis(2), .Pulse(0), .Pulse(1), .Pulse(2))
+                        Case 4
+                            Interp_Move4(.Axis(0), .Axis(1), .Axis(2), .Axis(3), .Pulse(0), .Pulse(1), .Pulse(2), .Pulse(3))
+                        Case 5
+                            Interp_Move5(.Axis(0), .Axis(1), .Axis(2), .Axis(3), .Axis(4), .Pulse(0), .Pulse(1), .Pulse(2), .Pulse(3), .Pulse(4))
+                        Case 6
+                            Interp_Move6(.Pulse(0), .Pulse(1), .Pulse(2), .Pulse(3), .Pulse(4), .Pulse(5))
+                    End Select
+                End With
+            End If
+        End Sub
+
+        Private Sub BtnChangeV1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnChangeV1.Click
+            Dim i As Integer
+            If Not AxisTicked() OrElse Not ReadTicked(New TextBox() {Speed_X, Speed_Y, Speed_Z, Speed_A, Speed_B, Speed_C}, "驱动速度", Speed) Then Exit Sub
+            For i = 0 To MaxAxi - 1
+                If AxisBoxes()(i).Checked Then adt8960m.adt8960_set_speed(gCardIndex, i + 1, Speed(i))
+            Next
+        End Sub
+
+        Private Sub Return0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Return0.Click
+            Dim i As Integer
+            Dim logPos, actPos, runSpeed As Integer
+            If Not AxisTicked() OrElse Not ReadBasicSpeeds() Then Exit Sub
+            SetupTickedSpeeds()
+            For i = 0 To MaxAxi - 1
+                If AxisBoxes()(i).Checked Then
+                    Get_CurrentInf(i + 1, logPos, actPos, runSpeed)
+                    Axis_Pmove(i + 1, -logPos)
+                End If
+            Next
+        End Sub
+
+        Private Sub CheckManual_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckManual.CheckedChanged
+            Dim i As Integer
+            g_CheckManual = CheckManual.Checked
+            If Not g_CheckManual Then
+                For i = 1 To MaxAxi
+                    Disable_Manu(i)
+                Next
+                Exit Sub
+            End If
+            If Not AxisTicked() OrElse Not ReadBasicSpeeds() OrElse Not ReadTargets() Then Exit Sub
+            SetupTickedSpeeds()
+            For i = 0 To MaxAxi - 1
+                If AxisBoxes()(i).Checked Then
+                    If m_bManualContinue.Checked Then
+                        Manu_Continue(i + 1)
+                    Else
+                        Manu_Pmove(i + 1, TPulse(i))
+                    End If
+                End If
+            Next
+        End Sub
     End Class
 End Namespace

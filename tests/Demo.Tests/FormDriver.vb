@@ -51,6 +51,11 @@ Public Module FormDriver
         Return File.ReadAllLines(tracePath)
     End Function
 
+    ''' <summary>The commands sent to the card: the trace less the reads that the timers poll.</summary>
+    Public Function Commands() As String()
+        Return Trace().Where(Function(line) Not line.StartsWith("adt8960_get_") AndAlso Not line.StartsWith("adt8960_read_")).ToArray()
+    End Function
+
     Public Sub ClearTrace()
         File.WriteAllText(tracePath, "")
     End Sub
