@@ -675,5 +675,127 @@ Namespace Demo
                 End If
             Next
         End Sub
+
+        ''' <summary>
+        ''' Reads the 复合运动 values of the ticked axes into StartV1, Speed1, TAcc and VAcc, and
+        ''' their targets into TPulse.
+        ''' </summary>
+        Private Function ReadSymmetryValues() As Boolean
+            Dim i As Integer
+            Dim accBoxes() As TextBox = {TAccX, TAccY, TAccZ, TAccA, TAccB, TAccC}
+            If Not (ReadTicked(New TextBox() {StartV_X1, StartV_Y1, StartV_Z1, StartV_A1, StartV_B1, StartV_C1}, "初始速度", StartV1) _
+                AndAlso ReadTicked(New TextBox() {Speed_X1, Speed_Y1, Speed_Z1, Speed_A1, Speed_B1, Speed_C1}, "驱动速度", Speed1) _
+                AndAlso ReadTicked(New TextBox() {VAcc_X, VAcc_Y, VAcc_Z, VAcc_A, VAcc_B, VAcc_C}, "加速度变化率", VAcc) _
+                AndAlso ReadTargets()) Then Return False
+            For i = 0 To MaxAxi - 1
+                If AxisBoxes()(i).Checked AndAlso Not Double.TryParse(accBoxes(i).Text, TAcc(i)) Then
+                    MessageBox.Show(AxisNames(i) & "轴加速时间必须是数字！")
+                    accBoxes(i).Focus()
+                    Return False
+                End If
+            Next
+            Return True
+        End Function
+
+        Private Sub BtnStart2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnStart2.Click
+            Dim i, f As Integer
+            If Not AxisTicked() OrElse Not ReadSymmetryValues() Then Exit Sub
+            FillSelectInfo(TPulse)
+            If Motion2.Checked AndAlso m_SelectInfo.AxisNum < 2 Then
+                MessageBox.Show("请选择驱动轴！")
+                Exit Sub
+            End If
+            m_addMode = If(Style2.Checked, 1, 0)
+            m_relative = If(absolute.Checked, 0, 1)
+            If Not Motion2.Checked Then
+                For i = 0 To MaxAxi - 1
+                    If AxisBoxes()(i).Checked Then
+                        If m_relative = 1 Then
+                            Sym_RelativeMove(i + 1, TPulse(i), StartV1(i), Speed1(i), TAcc(i), VAcc(i), m_addMode)
+                        Else
+                            Sym_AbsoluteMove(i + 1, TPulse(i), StartV1(i), Speed1(i), TAcc(i), VAcc(i), m_addMode)
+                        End If
+                    End If
+                Next
+                Exit Sub
+            End If
+            With m_SelectInfo
+                f = .Axis(0) - 1
+                Select Case .AxisNum
+                    Case 2
+                        If m_relative = 1 Then
+                            Sym_RelativeLine2(.Axis(0), .Axis(1), .Pulse(0), .Pulse(1), StartV1(f), Speed1(f), TAcc(f), VAcc(f), m_addMode)
+                        Else
+                            Sym_AbsoluteLine2(.Axis(0), .Axis(1), .Pulse(0), .Pulse(1), StartV1(f), Speed1(f), TAcc(f), VAcc(f), m_addMode)
+                        End If
+                    Case 3
+                        If m_relative = 1 Then
+                            Sym_RelativeLine3(.Axis(0), .Axis(1), .Axis(2), .Pulse(0), .Pulse(1), .Pulse(2), StartV1(f), Speed1(f), TAcc(f), VAcc(f), m_addMode)
+                        Else
+                            Sym_AbsoluteLine3(.Axis(0), .Axis(1), .Axis(2), .Pulse(0), .Pulse(1), .Pulse(2), StartV1(f), Speed1(f), TAcc(f), VAcc(f), m_addMode)
+                        End If
+                    Case 4
+                        If m_relative = 1 Then
+                            Sym_RelativeLine4(.Axis(0), .Axis(1), .Axis(2), .Axis(3), .Pulse(0), .Pulse(1), .Pulse(2), .Pulse(3), StartV1(f), Speed1(f), TAcc(f), VAcc(f), m_addMode)
+                        Else
+                            Sym_AbsoluteLine4(.Axis(0), .Axis(1), .Axis(2), .Axis(3), .Pulse(0), .Pulse(1), .Pulse(2), .Pulse(3), StartV1(f), Speed1(f), TAcc(f), VAcc(f), m_addMode)
+                        End If
+                    Case 5
+                        If m_relative = 1 Then
+                            Sym_RelativeLine5(.Axis(0), .Axis(1), .Axis(2), .Axis(3), .Axis(4), .Pulse(0), .Pulse(1), .Pulse(2), .Pulse(3), .Pulse(4), StartV1(f), Speed1(f), TAcc(f), VAcc(f), m_addMode)
+                        Else
+                            Sym_AbsoluteLine5(.Axis(0), .Axis(1), .Axis(2), .Axis(3), .Axis(4), .Pulse(0), .Pulse(1), .Pulse(2), .Pulse(3), .Pulse(4), StartV1(f), Speed1(f), TAcc(f), VAcc(f), m_addMode)
+                        End If
+                    Case 6
+                        If m_relative = 1 Then
+                            Sym_RelativeLine6(.Pulse(0), .Pulse(1), .Pulse(2), .Pulse(3), .Pulse(4), .Pulse(5), StartV1(f), Speed1(f), TAcc(f), VAcc(f), m_addMode)
+                        Else
+                            Sym_AbsoluteLine6(.Pulse(0), .Pulse(1), .Pulse(2), .Pulse(3), .Pulse(4), .Pulse(5), StartV1(f), Speed1(f), TAcc(f), VAcc(f), m_addMode)
+                        End If
+                End Select
+            End With
+        End Sub
+
+        Private Sub BtnChangeV2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnChangeV2.Click
+            Dim i As Integer
+            If Not AxisTicked() OrElse Not ReadTicked(New TextBox() {Speed_X1, Speed_Y1, Speed_Z1, Speed_A1, Speed_B1, Speed_C1}, "驱动速度", Speed1) Then Exit Sub
+            For i = 0 To MaxAxi - 1
+                If AxisBoxes()(i).Checked Then adt8960m.adt8960_set_speed(gCardIndex, i + 1, Speed1(i))
+            Next
+        End Sub
+
+        Private Sub BtnFifoInp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnFifoInp.Click
+            Dim n, count, speed As Integer
+            If Not AxisTicked() _
+                OrElse Not ReadTicked(New TextBox() {Pulse_X2, Pulse_Y2, Pulse_Z2, Pulse_A2, Pulse_B2, Pulse_C2}, "单条脉冲", TPulse2) _
+                OrElse Not ReadTicked(New TextBox() {Speed_X2, Speed_Y2, Speed_Z2, Speed_A2, Speed_B2, Speed_C2}, "驱动速度", Speed2) _
+                OrElse Not ReadInt(CmdNum, "指令条数", count) Then Exit Sub
+            FillSelectInfo(TPulse2)
+            speed = Speed2(m_SelectInfo.Axis(0) - 1)
+            m_StopFlag = False
+            adt8960m.adt8960_reset_fifo(gCardIndex)
+            For n = 1 To count
+                While adt8960m.adt8960_read_fifo_full(gCardIndex) = 1
+                    DoEvents()
+                    If m_StopFlag Then Exit Sub
+                End While
+                With m_SelectInfo
+                    Select Case .AxisNum
+                        Case 1
+                            adt8960m.adt8960_fifo_inp_move1(gCardIndex, .Axis(0), .Pulse(0), speed)
+                        Case 2
+                            adt8960m.adt8960_fifo_inp_move2(gCardIndex, .Axis(0), .Axis(1), .Pulse(0), .Pulse(1), speed)
+                        Case 3
+                            adt8960m.adt8960_fifo_inp_move3(gCardIndex, .Axis(0), .Axis(1), .Axis(2), .Pulse(0), .Pulse(1), .Pulse(2), speed)
+                        Case 4
+                            adt8960m.adt8960_fifo_inp_move4(gCardIndex, .Axis(0), .Axis(1), .Axis(2), .Axis(3), .Pulse(0), .Pulse(1), .Pulse(2), .Pulse(3), speed)
+                        Case 5
+                            adt8960m.adt8960_fifo_inp_move5(gCardIndex, .Axis(0), .Axis(1), .Axis(2), .Axis(3), .Axis(4), .Pulse(0), .Pulse(1), .Pulse(2), .Pulse(3), .Pulse(4), speed)
+                        Case 6
+                            adt8960m.adt8960_fifo_inp_move6(gCardIndex, .Pulse(0), .Pulse(1), .Pulse(2), .Pulse(3), .Pulse(4), .Pulse(5), speed)
+                    End Select
+                End With
+            Next
+        End Sub
     End Class
 End Namespace

@@ -41,6 +41,16 @@ Public Module FormDriver
         Next
     End Sub
 
+    ''' <summary>Brings the button's tab page to the front, as a user must, and clicks it.</summary>
+    Public Sub Click(button As Button)
+        Dim parent = button.Parent
+        While parent IsNot Nothing AndAlso TypeOf parent IsNot TabPage
+            parent = parent.Parent
+        End While
+        If parent IsNot Nothing Then CType(parent.Parent, TabControl).SelectedTab = CType(parent, TabPage)
+        button.PerformClick()
+    End Sub
+
     ''' <summary>Sets the lines the stand-in reads as active.</summary>
     Public Sub SetInputs(inputs As String)
         File.WriteAllText(Environment.GetEnvironmentVariable("ADT8960_INPUTS"), inputs)
@@ -75,6 +85,11 @@ Public Module FormDriver
     Public Sub Pause(seconds As Double)
         WaitFor(Function() False, seconds)
     End Sub
+
+    Public Function Idle() As Boolean
+        Dim moving As Integer
+        Return Enumerable.Range(1, 6).All(Function(axis) Demo.adt8960m.adt8960_get_status(0, axis, moving) = 0 AndAlso moving = 0)
+    End Function
 
     Public Function LogicalPos(axis As Integer) As Integer
         Dim pos As Integer
