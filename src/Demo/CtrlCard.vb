@@ -316,7 +316,7 @@ Lab_End:
         Disable_Manu = Result
     End Function
 
-    Public Function Get_LockStatus(ByVal axis As Integer, ByVal status As Integer) As Integer
+    Public Function Get_LockStatus(ByVal axis As Integer, ByRef status As Integer) As Integer
         Result = adt8960m.adt8960_get_lock_status(gCardIndex, axis, status)
         Get_LockStatus = Result
     End Function
@@ -326,7 +326,7 @@ Lab_End:
         Setup_LockPosition = Result
     End Function
 
-    Public Function Get_LockPosition(ByVal axis As Integer, ByVal pos As Integer) As Integer
+    Public Function Get_LockPosition(ByVal axis As Integer, ByRef pos As Integer) As Integer
         Result = adt8960m.adt8960_get_lock_position(gCardIndex, axis, pos)
         Get_LockPosition = Result
     End Function

@@ -797,5 +797,122 @@ Namespace Demo
                 End With
             Next
         End Sub
+
+        Private Sub BtnLockMode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLockMode.Click
+            Dim i As Integer
+            If Not AxisTicked() Then Exit Sub
+            m_counter = If(RLAct.Checked, 1, 0)
+            m_effective = If(RLHigh.Checked, 1, 0)
+            For i = 0 To MaxAxi - 1
+                If AxisBoxes()(i).Checked Then Setup_LockPosition(i + 1, 1, m_counter, m_effective)
+            Next
+        End Sub
+
+        Private Sub BtnLockPos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLockPos.Click
+            Dim i, status, pos As Integer
+            Dim text As String = ""
+            If Not AxisTicked() Then Exit Sub
+            For i = 0 To MaxAxi - 1
+                If AxisBoxes()(i).Checked Then
+                    status = 0
+                    Get_LockStatus(i + 1, status)
+                    If status = 1 Then
+                        Get_LockPosition(i + 1, pos)
+                        text &= AxisNames(i) & "轴锁存位置：" & pos & vbCrLf
+                    Else
+                        text &= AxisNames(i) & "轴未锁存" & vbCrLf
+                    End If
+                End If
+            Next
+            MessageBox.Show(text)
+        End Sub
+
+        Private Sub BtnClearLock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClearLock.Click
+            Dim i As Integer
+            For i = 1 To MaxAxi
+                Clr_LockStatus(i)
+            Next
+        End Sub
+
+        Private Sub BtnStartDelay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnStartDelay.Click
+            Dim time As Integer
+            If Not ReadInt(DelayTime, "延时时间", time) Then Exit Sub
+            Setup_Delay(time)
+            DelatStatus.Checked = (Get_DelayStatus() = 1)
+        End Sub
+
+        Private Sub BtnSure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSure.Click
+            Dim axis As Integer
+            Dim logic As Integer = If(effectiveLow.Checked, 0, 1)
+            For axis = 1 To MaxAxi
+                Setup_PulseMode(axis, If(pulseMode2.Checked, 1, 0))
+                Setup_LimitMode(axis, If(ENABLE_LMT1.Checked, 0, 1), If(ENABLE_LMT2.Checked, 0, 1), logic)
+                Setup_Stop0Mode(axis, If(Stop0Signal2.Checked, 1, 0), logic)
+                Setup_Stop1Mode(axis, If(Stop1Signal2.Checked, 1, 0), logic)
+            Next
+            Setup_HardStop(If(ENABLE_HAR.Checked, 1, 0), If(HARLOW.Checked, 0, 1))
+        End Sub
+
+        Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+            Dim i As Integer
+            For i = 0 To MaxIN - 1
+                CType(TInput(i), CheckBox).Checked = (Read_Input(i) = 0)
+            Next
+            If Not m_IoFlag Then
+                For i = 0 To MaxIO - 1
+                    CType(TIn(i), CheckBox).Checked = (Read_Input(MaxIN + i) = 0)
+                Next
+            End If
+            DelatStatus.Checked = (Get_DelayStatus() = 1)
+        End Sub
+
+        ''' <summary>
+        ''' OUT0..OUT15 write outputs 0..15, O00..O15 outputs 16..31.
+        ''' </summary>
+        Private Sub OUT_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+            OUT0.CheckedChanged, OUT1.CheckedChanged, OUT2.CheckedChanged, OUT3.CheckedChanged, OUT4.CheckedChanged, OUT5.CheckedChanged,
+            OUT6.CheckedChanged, OUT7.CheckedChanged, OUT8.CheckedChanged, OUT9.CheckedChanged, OUT10.CheckedChanged, OUT11.CheckedChanged,
+            OUT12.CheckedChanged, OUT13.CheckedChanged, OUT14.CheckedChanged, OUT15.CheckedChanged,
+            O00.CheckedChanged, O01.CheckedChanged, O02.CheckedChanged, O03.CheckedChanged, O04.CheckedChanged, O05.CheckedChanged,
+            O06.CheckedChanged, O07.CheckedChanged, O08.CheckedChanged, O09.CheckedChanged, O10.CheckedChanged, O11.CheckedChanged,
+            O12.CheckedChanged, O13.CheckedChanged, O14.CheckedChanged, O15.CheckedChanged
+            Dim n As Integer = TOutput.IndexOf(sender)
+            If n < 0 Then n = MaxOUT + TOut.IndexOf(sender)
+            Write_Output(n, If(CType(sender, CheckBox).Checked, 1, 0))
+        End Sub
+
+        Private Sub BtnAllOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAllOpen.Click
+            For Each box As CheckBox In TOutput
+                box.Checked = True
+            Next
+        End Sub
+
+        Private Sub BtnAllClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAllClose.Click
+            For Each box As CheckBox In TOutput
+                box.Checked = False
+            Next
+        End Sub
+
+        Private Sub Btn_GO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_GO.Click
+            Set_IoMode(1, 1)
+            ShowIo(False)
+        End Sub
+
+        Private Sub Btn_GI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_GI.Click
+            Set_IoMode(0, 0)
+            ShowIo(True)
+        End Sub
+
+        ''' <summary>
+        ''' Shows I00..I15 and hides O00..O15 when the configurable lines are inputs, else the reverse.
+        ''' </summary>
+        Private Sub ShowIo(ByVal inputs As Boolean)
+            Dim i As Integer
+            For i = 0 To MaxIO - 1
+                CType(TIn(i), CheckBox).Visible = inputs
+                CType(TOut(i), CheckBox).Visible = Not inputs
+            Next
+            m_IoFlag = Not inputs
+        End Sub
     End Class
 End Namespace
