@@ -914,5 +914,52 @@ Namespace Demo
             Next
             m_IoFlag = Not inputs
         End Sub
+
+        Private Sub StartHome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartHome.Click
+            Dim i, status As Integer
+            Dim bRange, zRange, offset, acc, searchV, speed, startV, zSpeed As Integer
+            Dim homeBoxes() As CheckBox = {HomeCheckX, HomeCheckY, HomeCheckZ, HomeCheckA}
+            Dim finished(3) As Boolean
+            Dim limit As Integer = If(HLimitHigh.Checked, 1, 0)
+            Dim dir As Integer = If(HDirP.Checked, 1, 0)
+            Dim stop0 As Integer = If(HStop0High.Checked, 1, 0)
+            Dim stop1 As Integer = If(HStop1Low.Checked, 0, If(HStop1High.Checked, 1, -1))
+
+            If Not (ReadInt(HomeBRange, "原点范围", bRange) AndAlso ReadInt(HomeZRange, "Z相范围", zRange) _
+                AndAlso ReadInt(HomeOffset, "原点偏移", offset) AndAlso ReadInt(HomeAcc, "加速度", acc) _
+                AndAlso ReadInt(HomeSearchv, "搜索速度", searchV) AndAlso ReadInt(HomeSpeed, "反向慢速", speed) _
+                AndAlso ReadInt(HomeStartv, "初速度", startV) AndAlso ReadInt(HomeZSpeed, "Z相速度", zSpeed)) Then Exit Sub
+            m_homeStop = 0
+            For i = 0 To 3
+                finished(i) = Not homeBoxes(i).Checked
+                If homeBoxes(i).Checked Then
+                    adt8960m.adt8960_SetHomeMode_Ex(gCardIndex, i + 1, limit, dir, stop0, stop1, bRange, zRange, offset)
+                    adt8960m.adt8960_SetHomeSpeed_Ex(gCardIndex, i + 1, acc, searchV, speed, startV, zSpeed)
+                    adt8960m.adt8960_HomeProcess_Ex(gCardIndex, i + 1)
+                End If
+            Next
+
+            Do Until finished.All(Function(done) done)
+                DoEvents()
+                System.Threading.Thread.Sleep(100)
+                If m_homeStop = 1 Then Exit Sub
+                For i = 0 To 3
+                    If Not finished(i) Then
+                        status = adt8960m.adt8960_GetHomeStatus_Ex(gCardIndex, i + 1)
+                        CType(TStopData(i), TextBox).Text = CStr(status)
+                        If status = 0 Then CType(TStopData(i), TextBox).Text = "回零成功"
+                        finished(i) = status <= 0 OrElse status > 20
+                    End If
+                Next
+            Loop
+        End Sub
+
+        Private Sub StopHome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopHome.Click
+            Dim i As Integer
+            For i = 1 To MaxAxi
+                StopRun(i, 0)
+            Next
+            m_homeStop = 1
+        End Sub
     End Class
 End Namespace
