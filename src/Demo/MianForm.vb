@@ -503,18 +503,10 @@ Namespace Demo
             Next
         End Sub
 
-        Private Sub BtnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnStop.Click
+        Private Sub BtnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnStop.Click, BtnDecStop.Click
             Dim i As Integer
             For i = 1 To MaxAxi
-                StopRun(i, 0)
-            Next
-            m_StopFlag = True
-        End Sub
-
-        Private Sub BtnDecStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDecStop.Click
-            Dim i As Integer
-            For i = 1 To MaxAxi
-                StopRun(i, 1)
+                StopRun(i, If(sender Is BtnStop, 0, 1))
             Next
             m_StopFlag = True
         End Sub

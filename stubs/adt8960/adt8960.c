@@ -225,7 +225,7 @@ static void trace(const char *fmt, ...)
 #define CARD(n) ((n) >= 0 && (n) < ncards ? &cards[n] : NULL)
 #define AXIS(c, a) ((c) && (a) >= 1 && (a) <= NAXIS ? &(c)->ax[a] : NULL)
 
-/* Finds card n's axis a, or returns the failure through the trace. */
+/* Locks the library (see begin) and finds card n and its axis a; NULL where out of range. */
 #define GET_AXIS(name, n, a) \
     card_t *c = (begin(), CARD(n)); \
     axis_t *name = AXIS(c, a);

@@ -2,12 +2,6 @@
 Public Class BasicMotionTests
     Private ReadOnly form As Demo.MianForm = OpenForm()
 
-    Private Sub Tick(axes As String)
-        For Each box In {form.CheckAxiX, form.CheckAxiY, form.CheckAxiZ, form.CheckAxiA, form.CheckAxiB, form.CheckAxiC}
-            box.Checked = axes.Contains(box.Name.Last())
-        Next
-    End Sub
-
     Private Sub FastSpeeds()
         For Each box In {form.Speed_X, form.Speed_Y, form.Speed_Z, form.Speed_A, form.Speed_B, form.Speed_C}
             box.Text = "50000"
@@ -16,7 +10,7 @@ Public Class BasicMotionTests
 
     <Fact>
     Public Sub LinkedMoveTakesEachTickedAxisToItsTarget()
-        Tick("XZ")
+        Tick(form, "XZ")
         FastSpeeds()
         form.PulseX.Text = "5000"
         form.PulseZ.Text = "-2000"
@@ -32,7 +26,7 @@ Public Class BasicMotionTests
     <InlineData("XYA", "adt8960_inp_move3(0,1,2,4,5000,1000,-3000)")>
     <InlineData("XYZABC", "adt8960_inp_move6(0,5000,1000,10000,-3000,10000,10000)")>
     Public Sub LineInterpolationMovesTheTickedAxesTogether(axes As String, expected As String)
-        Tick(axes)
+        Tick(form, axes)
         FastSpeeds()
         form.PulseX.Text = "5000"
         form.PulseY.Text = "1000"
@@ -50,9 +44,9 @@ Public Class BasicMotionTests
         form.LineInp.Checked = True
         ClearTrace()
         form.Start.PerformClick()
-        Tick("X")
+        Tick(form, "X")
         form.Start.PerformClick()
-        Tick("XY")
+        Tick(form, "XY")
         form.Speed_Y.Text = "3o00"
         form.Start.PerformClick()
         Assert.True(WaitFor(Function() Messages.Count = 3))
@@ -62,7 +56,7 @@ Public Class BasicMotionTests
 
     <Fact>
     Public Sub ContinuousMoveRunsUntilStoppedAndChangesSpeed()
-        Tick("X")
+        Tick(form, "X")
         form.Cmove.Checked = True
         form.ConMoveN.Checked = True
         form.Start.PerformClick()
@@ -79,7 +73,7 @@ Public Class BasicMotionTests
 
     <Fact>
     Public Sub ReturnToOriginBringsTheTickedAxesBackToZero()
-        Tick("XB")
+        Tick(form, "XB")
         FastSpeeds()
         form.PulseB.Text = "-700"
         form.Pmove.Checked = True
@@ -91,7 +85,7 @@ Public Class BasicMotionTests
 
     <Fact>
     Public Sub HandwheelPutsTheTickedAxesUnderItAndReleasesAll()
-        Tick("Y")
+        Tick(form, "Y")
         form.CheckManual.Checked = True
         Assert.Contains("adt8960_manual_pmove(0,2,10000) = 0", Commands())
         form.CheckManual.Checked = False

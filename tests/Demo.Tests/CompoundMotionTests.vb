@@ -2,15 +2,9 @@
 Public Class CompoundMotionTests
     Private ReadOnly form As Demo.MianForm = OpenForm()
 
-    Private Sub Tick(axes As String)
-        For Each box In {form.CheckAxiX, form.CheckAxiY, form.CheckAxiZ, form.CheckAxiA, form.CheckAxiB, form.CheckAxiC}
-            box.Checked = axes.Contains(box.Name.Last())
-        Next
-    End Sub
-
     <Fact>
     Public Sub SingleAxisMovesAreRelativeOrAbsolute()
-        Tick("X")
+        Tick(form, "X")
         form.Speed_X1.Text = "50000"
         form.PulseX.Text = "1000"
         form.Motion1.Checked = True
@@ -31,7 +25,7 @@ Public Class CompoundMotionTests
     <InlineData("absolute", "adt8960_symmetry_absolute_line2(0,1,2,4000,-1000,1000,50000,0.1,500,1)", 4000)>
     Public Sub LineMovesTheTickedAxesTogether(mode As String, expected As String, xEnd As Integer)
         Demo.CtrlCard.Setup_Pos(1, 1000, 0)
-        Tick("XY")
+        Tick(form, "XY")
         form.Speed_X1.Text = "50000"
         form.PulseX.Text = "4000"
         form.PulseY.Text = "-1000"
@@ -46,7 +40,7 @@ Public Class CompoundMotionTests
 
     <Fact>
     Public Sub ChangeSpeedChangesTheRunningSpeed()
-        Tick("Z")
+        Tick(form, "Z")
         form.Motion1.Checked = True
         form.relative.Checked = True
         Click(form.BtnStart2)
@@ -58,7 +52,7 @@ Public Class CompoundMotionTests
 
     <Fact>
     Public Sub FifoRunsEveryEntryEvenWhenItFillsUp()
-        Tick("XY")
+        Tick(form, "XY")
         form.Speed_X2.Text = "100000"
         form.Pulse_Y2.Text = "-50"
         form.CmdNum.Text = "300"
@@ -70,14 +64,9 @@ Public Class CompoundMotionTests
 
     <Fact>
     Public Sub StopEndsTheFifoRun()
-        Tick("X")
+        Tick(form, "X")
         form.CmdNum.Text = "1000"
-        Dim stopper As New System.Windows.Forms.Timer With {.Interval = 300}
-        AddHandler stopper.Tick, Sub()
-                                     stopper.Stop()
-                                     form.BtnStop.PerformClick()
-                                 End Sub
-        stopper.Start()
+        After(0.3, Sub() form.BtnStop.PerformClick())
         Click(form.BtnFifoInp)
         Dim stoppedAt = LogicalPos(1)
         Pause(0.2)

@@ -86,6 +86,22 @@ Public Module FormDriver
         WaitFor(Function() False, seconds)
     End Sub
 
+    Public Sub Tick(form As Demo.MianForm, axes As String)
+        For Each box In {form.CheckAxiX, form.CheckAxiY, form.CheckAxiZ, form.CheckAxiA, form.CheckAxiB, form.CheckAxiC}
+            box.Checked = axes.Contains(box.Name.Last())
+        Next
+    End Sub
+
+    ''' <summary>Runs the action once, the given seconds from now, from the form's message loop.</summary>
+    Public Sub After(seconds As Double, action As Action)
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = CInt(seconds * 1000)}
+        AddHandler timer.Tick, Sub()
+                                   timer.Stop()
+                                   action()
+                               End Sub
+        timer.Start()
+    End Sub
+
     Public Function Idle() As Boolean
         Dim moving As Integer
         Return Enumerable.Range(1, 6).All(Function(axis) Demo.adt8960m.adt8960_get_status(0, axis, moving) = 0 AndAlso moving = 0)

@@ -6,16 +6,6 @@ Public Class HomingTests
         Return form.Controls.Find("HomeStatus" & box, True)(0).Text
     End Function
 
-    ''' <summary>Runs the action once, the given seconds after the next click starts its wait.</summary>
-    Private Sub After(seconds As Double, action As Action)
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = CInt(seconds * 1000)}
-        AddHandler timer.Tick, Sub()
-                                   timer.Stop()
-                                   action()
-                               End Sub
-        timer.Start()
-    End Sub
-
     <Fact>
     Public Sub HomingBringsTheTickedAxesToZero()
         For Each axis In {1, 2}
