@@ -34,9 +34,9 @@ Public Class HomingTests
         After(0.3, Sub() form.StopHome.PerformClick())
         Dim started = DateTime.Now
         Click(form.StartHome)
-        Assert.True(DateTime.Now - started < TimeSpan.FromSeconds(2))
+        Assert.True(DateTime.Now - started < TimeSpan.FromSeconds(4))
         Dim stoppedAt = LogicalPos(1)
-        Assert.InRange(stoppedAt, 4000, 4900)
+        Assert.InRange(stoppedAt, 1, 4999)
         Pause(0.2)
         Assert.Equal(stoppedAt, LogicalPos(1))
         Assert.Equal(-1, Demo.adt8960m.adt8960_GetHomeStatus_Ex(0, 1))

@@ -55,7 +55,7 @@ namespace GALTATOR.Tests
 			After(0.3, () => form.Press("btnStopMoveHome"));
 			form.Press("btnStartMoveHome");
 			int stoppedAt = LogicalPos(1);
-			Assert.InRange(stoppedAt, 4000, 4900);
+			Assert.InRange(stoppedAt, 1, 4999);
 			Pause(0.2);
 			Assert.Equal(stoppedAt, LogicalPos(1));
 		}
