@@ -626,10 +626,18 @@ Namespace Demo
         End Sub
 
         Private Sub BtnChangeV1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnChangeV1.Click
+            ChangeTickedSpeeds(New TextBox() {Speed_X, Speed_Y, Speed_Z, Speed_A, Speed_B, Speed_C}, Speed)
+        End Sub
+
+        ''' <summary>
+        ''' Reads the drive speeds of the ticked axes from boxes() into speeds() and sends them to
+        ''' the card, changing the speed of a running move.
+        ''' </summary>
+        Private Sub ChangeTickedSpeeds(ByVal boxes() As TextBox, ByVal speeds() As Integer)
             Dim i As Integer
-            If Not AxisTicked() OrElse Not ReadTicked(New TextBox() {Speed_X, Speed_Y, Speed_Z, Speed_A, Speed_B, Speed_C}, "驱动速度", Speed) Then Exit Sub
+            If Not AxisTicked() OrElse Not ReadTicked(boxes, "驱动速度", speeds) Then Exit Sub
             For i = 0 To MaxAxi - 1
-                If AxisBoxes()(i).Checked Then adt8960m.adt8960_set_speed(gCardIndex, i + 1, Speed(i))
+                If AxisBoxes()(i).Checked Then adt8960m.adt8960_set_speed(gCardIndex, i + 1, speeds(i))
             Next
         End Sub
 
@@ -749,11 +757,7 @@ Namespace Demo
         End Sub
 
         Private Sub BtnChangeV2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnChangeV2.Click
-            Dim i As Integer
-            If Not AxisTicked() OrElse Not ReadTicked(New TextBox() {Speed_X1, Speed_Y1, Speed_Z1, Speed_A1, Speed_B1, Speed_C1}, "驱动速度", Speed1) Then Exit Sub
-            For i = 0 To MaxAxi - 1
-                If AxisBoxes()(i).Checked Then adt8960m.adt8960_set_speed(gCardIndex, i + 1, Speed1(i))
-            Next
+            ChangeTickedSpeeds(New TextBox() {Speed_X1, Speed_Y1, Speed_Z1, Speed_A1, Speed_B1, Speed_C1}, Speed1)
         End Sub
 
         Private Sub BtnFifoInp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnFifoInp.Click
