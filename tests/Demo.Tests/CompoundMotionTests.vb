@@ -66,7 +66,7 @@ Public Class CompoundMotionTests
     Public Sub StopEndsTheFifoRun()
         Tick(form, "X")
         form.CmdNum.Text = "1000"
-        After(0.3, Sub() form.BtnStop.PerformClick())
+        AsSoonAs(Function() LogicalPos(1) > 0, Sub() form.BtnStop.PerformClick())
         Click(form.BtnFifoInp)
         Dim stoppedAt = LogicalPos(1)
         Pause(0.2)

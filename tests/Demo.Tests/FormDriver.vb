@@ -11,8 +11,12 @@ Public Module FormDriver
     Public ReadOnly Messages As New List(Of String)
     Private closer As System.Windows.Forms.Timer
     Private tracePath As String
+    Private lastForm As Demo.MianForm
 
-    ''' <summary>A new MianForm, loaded and shown, with a fresh trace file and the given inputs active.</summary>
+    ''' <summary>
+    ''' A new MianForm, loaded and shown, with a fresh trace file and the given inputs active; the
+    ''' one opened before it is closed, and its timers stopped, so that they no longer poll the card.
+    ''' </summary>
     Public Function OpenForm(Optional cards As Integer = 1, Optional inputs As String = "") As Demo.MianForm
         Dim inputsPath = Path.GetTempFileName()
         File.WriteAllText(inputsPath, inputs)
@@ -25,10 +29,15 @@ Public Module FormDriver
         closer = New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler closer.Tick, AddressOf CloseMessageBoxes
         closer.Start()
-        Dim form As New Demo.MianForm()
-        form.Show()
+        If lastForm IsNot Nothing Then
+            lastForm.Timer1.Dispose()
+            lastForm.Timer2.Dispose()
+            lastForm.Dispose()
+        End If
+        lastForm = New Demo.MianForm()
+        lastForm.Show()
         Application.DoEvents()
-        Return form
+        Return lastForm
     End Function
 
     Private Sub CloseMessageBoxes(sender As Object, e As EventArgs)
@@ -92,10 +101,15 @@ Public Module FormDriver
         Next
     End Sub
 
-    ''' <summary>Runs the action once, the given seconds from now, from the form's message loop.</summary>
-    Public Sub After(seconds As Double, action As Action)
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = CInt(seconds * 1000)}
+    ''' <summary>
+    ''' Runs the action once, from the form's message loop, as soon as the condition holds, or
+    ''' after the given seconds if it never does.
+    ''' </summary>
+    Public Sub AsSoonAs(condition As Func(Of Boolean), action As Action, Optional seconds As Double = 5)
+        Dim until = DateTime.Now.AddSeconds(seconds)
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 10}
         AddHandler timer.Tick, Sub()
+                                   If Not condition() AndAlso DateTime.Now < until Then Return
                                    timer.Stop()
                                    action()
                                End Sub

@@ -2,10 +2,6 @@
 Public Class HomingTests
     Private ReadOnly form As Demo.MianForm = OpenForm()
 
-    Private Function Status(box As String) As String
-        Return form.Controls.Find("HomeStatus" & box, True)(0).Text
-    End Function
-
     <Fact>
     Public Sub HomingBringsTheTickedAxesToZero()
         For Each axis In {1, 2}
@@ -14,11 +10,14 @@ Public Class HomingTests
             Demo.CtrlCard.Setup_Pos(axis, pos, 1)
         Next
         form.HomeCheckY.Checked = True
-        Dim during As String = Nothing
-        After(0.15, Sub() during = Status("X") & "," & Status("Y"))
+        Dim shown As New List(Of List(Of String))
+        For Each box In {"X", "Y"}.Select(Function(axis) form.Controls.Find("HomeStatus" & axis, True)(0))
+            Dim texts As New List(Of String)
+            AddHandler box.TextChanged, Sub() texts.Add(box.Text)
+            shown.Add(texts)
+        Next
         Click(form.StartHome)
-        Assert.Equal("1,1", during)
-        Assert.Equal({"回零成功", "回零成功"}, {Status("X"), Status("Y")})
+        Assert.All(shown, Sub(texts) Assert.Equal({"1", "回零成功"}, {texts.First(), texts.Last()}))
         Assert.Equal({0, 0}, {LogicalPos(1), LogicalPos(2)})
         Dim actual As Integer
         Demo.adt8960m.adt8960_get_actual_pos(0, 1, actual)
@@ -31,7 +30,7 @@ Public Class HomingTests
     <Fact>
     Public Sub StopEndsHomingWhereTheAxisStands()
         Demo.CtrlCard.Setup_Pos(1, 5000, 0)
-        After(0.3, Sub() form.StopHome.PerformClick())
+        AsSoonAs(Function() LogicalPos(1) < 5000, Sub() form.StopHome.PerformClick())
         Dim started = DateTime.Now
         Click(form.StartHome)
         Assert.True(DateTime.Now - started < TimeSpan.FromSeconds(4))

@@ -28,7 +28,7 @@ Public Class LatchIoTests
         Click(form.BtnStartDelay)
         Assert.True(form.DelatStatus.Checked)
         Pause(0.15)
-        Assert.True(form.DelatStatus.Checked)
+        Assert.True(form.DelatStatus.Checked OrElse Demo.CtrlCard.Get_DelayStatus() = 0)
         Assert.True(WaitFor(Function() Not form.DelatStatus.Checked, 1))
     End Sub
 

@@ -20,13 +20,17 @@ namespace GALTATOR.Tests
 		public static readonly List<string> Messages = new List<string>();
 		private static System.Windows.Forms.Timer closer;
 		private static string tracePath;
+		private static MainForm lastForm;
 
 		[DllImport("adt8960.dll")]
 		private static extern int adt8960_get_out(int cardno, int number);
 		[DllImport("adt8960.dll")]
 		private static extern int adt8960_get_status(int cardno, int axis, out int value);
 
-		/// <summary>A new MainForm, loaded and shown, with a fresh trace file and the given inputs active.</summary>
+		/// <summary>
+		/// A new MainForm, loaded and shown, with a fresh trace file and the given inputs active; the
+		/// one opened before it is closed, so that its timers no longer poll the card.
+		/// </summary>
 		public static MainForm OpenForm(int cards = 1, string inputs = "")
 		{
 			string inputsPath = Path.GetTempFileName();
@@ -41,10 +45,12 @@ namespace GALTATOR.Tests
 			closer = new System.Windows.Forms.Timer { Interval = 50 };
 			closer.Tick += CloseMessageBoxes;
 			closer.Start();
-			MainForm form = new MainForm();
-			form.Show();
+			if(lastForm != null)
+				lastForm.Dispose();
+			lastForm = new MainForm();
+			lastForm.Show();
 			Application.DoEvents();
-			return form;
+			return lastForm;
 		}
 
 		private static void CloseMessageBoxes(object sender, EventArgs e)
@@ -135,11 +141,21 @@ namespace GALTATOR.Tests
 			WaitFor(() => false, seconds);
 		}
 
-		/// <summary>Runs the action once, the given seconds from now, from the form's message loop.</summary>
-		public static void After(double seconds, Action action)
+		/// <summary>
+		/// Runs the action once, from the form's message loop, as soon as the condition holds, or
+		/// after the given seconds if it never does.
+		/// </summary>
+		public static void AsSoonAs(Func<bool> condition, Action action, double seconds = 5)
 		{
-			System.Windows.Forms.Timer timer = new System.Windows.Forms.Timer { Interval = (int)(seconds * 1000) };
-			timer.Tick += (s, e) => { timer.Stop(); action(); };
+			DateTime until = DateTime.Now.AddSeconds(seconds);
+			System.Windows.Forms.Timer timer = new System.Windows.Forms.Timer { Interval = 10 };
+			timer.Tick += (s, e) =>
+			{
+				if(!condition() && DateTime.Now < until)
+					return;
+				timer.Stop();
+				action();
+			};
 			timer.Start();
 		}
 

@@ -52,7 +52,7 @@ namespace GALTATOR.Tests
 		{
 			adt8960m.adt8960_set_command_pos(0, 1, 5000);
 			form.Find<ListView>("listViewMoveHome").Items[0].Checked = true;
-			After(0.3, () => form.Press("btnStopMoveHome"));
+			AsSoonAs(() => LogicalPos(1) < 5000, () => form.Press("btnStopMoveHome"));
 			form.Press("btnStartMoveHome");
 			int stoppedAt = LogicalPos(1);
 			Assert.InRange(stoppedAt, 1, 4999);
@@ -90,7 +90,7 @@ namespace GALTATOR.Tests
 			form.Set("cacheSpeed", "20000");
 			form.Set("cacheCount", "20");
 			string doneBeforeStop = null;
-			After(1, () => { doneBeforeStop = form.Read("cacheDone"); form.Press("btnSuddenStop"); });
+			AsSoonAs(() => form.Read("cacheDone") == "20", () => { doneBeforeStop = form.Read("cacheDone"); form.Press("btnSuddenStop"); });
 			form.Press("btnCache");
 			Assert.Equal("20", doneBeforeStop);
 			Assert.Equal(new[] { 2000, 2000 }, new[] { LogicalPos(1), LogicalPos(2) });
