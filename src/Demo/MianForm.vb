@@ -663,7 +663,10 @@ Namespace Demo
                 Next
                 Exit Sub
             End If
-            If Not AxisTicked() OrElse Not ReadBasicSpeeds() OrElse Not ReadTargets() Then Exit Sub
+            If Not AxisTicked() OrElse Not ReadBasicSpeeds() OrElse Not ReadTargets() Then
+                CheckManual.Checked = False
+                Exit Sub
+            End If
             SetupTickedSpeeds()
             For i = 0 To MaxAxi - 1
                 If AxisBoxes()(i).Checked Then
@@ -880,12 +883,14 @@ Namespace Demo
         Private Sub BtnAllOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAllOpen.Click
             For Each box As CheckBox In TOutput
                 box.Checked = True
+                Write_Output(TOutput.IndexOf(box), 1)
             Next
         End Sub
 
         Private Sub BtnAllClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAllClose.Click
             For Each box As CheckBox In TOutput
                 box.Checked = False
+                Write_Output(TOutput.IndexOf(box), 0)
             Next
         End Sub
 

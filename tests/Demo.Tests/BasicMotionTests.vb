@@ -85,6 +85,10 @@ Public Class BasicMotionTests
 
     <Fact>
     Public Sub HandwheelPutsTheTickedAxesUnderItAndReleasesAll()
+        form.CheckManual.Checked = True
+        Assert.True(WaitFor(Function() Messages.Count = 1))
+        Assert.False(form.CheckManual.Checked OrElse form.g_CheckManual)
+        ClearTrace()
         Tick(form, "Y")
         form.CheckManual.Checked = True
         Assert.Contains("adt8960_manual_pmove(0,2,10000) = 0", Commands())

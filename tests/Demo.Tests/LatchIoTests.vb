@@ -1,9 +1,9 @@
 ''' <summary>The 锁存/延时, 参数设置 and IO检测 tabs.</summary>
 Public Class LatchIoTests
-    Private ReadOnly form As Demo.MianForm = OpenForm()
+    Private ReadOnly form As Demo.MianForm = OpenForm(cards:=2)
 
-    Private Function Output(n As Integer) As Integer
-        Return Demo.adt8960m.adt8960_get_out(0, n)
+    Private Function Output(n As Integer, Optional card As Integer = 0) As Integer
+        Return Demo.adt8960m.adt8960_get_out(card, n)
     End Function
 
     <Fact>
@@ -58,8 +58,11 @@ Public Class LatchIoTests
         form.OUT3.Checked = True
         Assert.Equal(1, Output(3))
         Assert.Equal(0, Output(4))
+        form.CardIndex.SelectedIndex = 1
         Click(form.BtnAllOpen)
-        Assert.True(Enumerable.Range(0, 16).All(Function(n) Output(n) = 1))
+        Assert.True(Enumerable.Range(0, 16).All(Function(n) Output(n, card:=1) = 1))
+        form.OUT3.Checked = False
+        form.CardIndex.SelectedIndex = 0
         Click(form.BtnAllClose)
         Assert.True(Enumerable.Range(0, 16).All(Function(n) Output(n) = 0))
     End Sub
