@@ -17,14 +17,29 @@ namespace GALTATOR.Tests
 			typeof(Control).GetMethod(method, BindingFlags.NonPublic | BindingFlags.Instance).Invoke(control, new[] { args });
 		}
 
-		/// <summary>Edits a cell of the homing table as a user does: double-click, type, Enter.</summary>
+		/// <summary>
+		/// Edits a cell of the homing table as a user does: double-click, type, Enter. The box shows
+		/// in front of the cell, and the row keeps its tick.
+		/// </summary>
 		private void EditCell(int row, int column, string text)
 		{
 			ListView table = form.Find<ListView>("listViewMoveHome");
+			bool ticked = table.Items[row].Checked;
 			Rectangle cell = table.Items[row].SubItems[column].Bounds;
-			Raise(table, "OnMouseDoubleClick", new MouseEventArgs(MouseButtons.Left, 2, cell.X + 4, cell.Y + 4, 0));
-			TextBox box = table.Controls.OfType<TextBox>().Single();
-			Assert.True(box.Visible);
+			Point point = table.PointToScreen(new Point(cell.X + 4, cell.Y + 4));
+			// Mono's ListView takes the presses in its item area, a child of its own, and reads
+			// where they fell from the mouse pointer.
+			Control items = (Control)typeof(ListView).GetField("item_control", BindingFlags.NonPublic | BindingFlags.Instance).GetValue(table);
+			Point p = items.PointToClient(point);
+			Cursor.Position = point;
+			foreach(int clicks in new[] { 1, 2 })
+			{
+				Raise(items, "OnMouseDown", new MouseEventArgs(MouseButtons.Left, clicks, p.X, p.Y, 0));
+				Raise(items, "OnMouseUp", new MouseEventArgs(MouseButtons.Left, clicks, p.X, p.Y, 0));
+			}
+			TextBox box = table.Parent.Controls.OfType<TextBox>().Single();
+			Assert.Same(box, table.Parent.GetChildAtPoint(table.Parent.PointToClient(point), GetChildAtPointSkip.Invisible));
+			Assert.Equal(ticked, table.Items[row].Checked);
 			box.Text = text;
 			Raise(box, "OnKeyDown", new KeyEventArgs(Keys.Enter));
 			Assert.Equal(text, table.Items[row].SubItems[column].Text);
