@@ -880,17 +880,15 @@ Namespace Demo
             Write_Output(n, If(CType(sender, CheckBox).Checked, 1, 0))
         End Sub
 
-        Private Sub BtnAllOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAllOpen.Click
-            For Each box As CheckBox In TOutput
-                box.Checked = True
-                Write_Output(TOutput.IndexOf(box), 1)
-            Next
-        End Sub
-
-        Private Sub BtnAllClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAllClose.Click
-            For Each box As CheckBox In TOutput
-                box.Checked = False
-                Write_Output(TOutput.IndexOf(box), 0)
+        ''' <summary>
+        ''' 全部打开 ticks and 全部关闭 clears OUT0..OUT15, and each writes all sixteen outputs.
+        ''' </summary>
+        Private Sub BtnAllOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAllOpen.Click, BtnAllClose.Click
+            Dim i As Integer
+            Dim open As Boolean = sender Is BtnAllOpen
+            For i = 0 To MaxOUT - 1
+                CType(TOutput(i), CheckBox).Checked = open
+                Write_Output(i, If(open, 1, 0))
             Next
         End Sub
 
