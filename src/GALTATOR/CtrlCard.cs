@@ -158,7 +158,7 @@ namespace GALTATOR
 					// Both divisions here are integer divisions done before the float conversion,
 					// so the quotient is truncated. An acc of 0 or 1 makes acc / 2 zero and throws
 					// DivideByZeroException.
-					dacc = Convert.ToSingle((startV - driveV) / (acc / 2));
+					dacc = Convert.ToSingle((driveV - startV) / (acc / 2));
 					// If the truncated quotient is 0, as when driveV - startV is under acc / 2,
 					// this float division yields infinity and tacc below comes out 0 instead of
 					// throwing.
@@ -166,7 +166,7 @@ namespace GALTATOR
 					tacc = Convert.ToInt32(1000000 / dacc);
 
 					adt8960m.adt8960_set_ad_mode(MainForm.cardNo, axis, 1);									//初始化加减速曲线
-					adt8960m.adt8960_set_startv(MainForm.cardNo, axis, startV);								//初始化起始速度
+					returnValue = adt8960m.adt8960_set_startv(MainForm.cardNo, axis, startV);				//初始化起始速度
 					adt8960m.adt8960_set_speed(MainForm.cardNo, axis, driveV);								//初始化运行速度
 					adt8960m.adt8960_set_acc(MainForm.cardNo, axis, acc / 125);							//初始化加速度斜率ADT8960_set_ac(uint16 aix, uint32 acceleration)(low byte means BIT0-15 
 					adt8960m.adt8960_set_acac(MainForm.cardNo, axis, tacc);								//初始化二次加减速时间，单位为微秒

@@ -324,7 +324,7 @@ namespace GALTATOR
 				pCkInBox[index-16].Visible = true;
 				pCkOutBox[index-16].Visible = false;
 			}
-			ctrlCardObj.SetIoMode(0, 0);
+			ctrlCardObj.SetIoMode(0, OUT24.Visible ? 1 : 0);
 		}
 
 		//设置IO8~IO15为输入口
@@ -340,7 +340,7 @@ namespace GALTATOR
 				pCkInBox[index-16].Visible = true;
 				pCkOutBox[index-16].Visible = false;
 			}
-			ctrlCardObj.SetIoMode(0, 0);
+			ctrlCardObj.SetIoMode(OUT16.Visible ? 1 : 0, 0);
 		}
 
 		//设置IO0~IO7为输出口
@@ -356,9 +356,9 @@ namespace GALTATOR
 				pCkInBox[index].Visible = false;
 				pCkOutBox[index].Visible = true;
 			}
-			// Each SetIoMode call passes a value for both groups, so whichever group is not being
-			// set here is sent 0 as well.
-			ctrlCardObj.SetIoMode(1, 0);
+			// Each SetIoMode call passes a value for both groups, so the group not being set here
+			// is sent the mode its boxes show: 1 while its outputs are shown.
+			ctrlCardObj.SetIoMode(1, OUT24.Visible ? 1 : 0);
 		}
 
 		//设置IO8~IO15为输出口
@@ -372,9 +372,8 @@ namespace GALTATOR
 				pCkInBox[index].Visible = false;
 				pCkOutBox[index].Visible = true;
 			}
-			// This sends 0 for the first group, just as the other calls do for the group they do
-			// not target.
-			ctrlCardObj.SetIoMode(0, 1);
+			// The first group keeps the mode its boxes show, as in the other calls.
+			ctrlCardObj.SetIoMode(OUT16.Visible ? 1 : 0, 1);
 		}
 
 		#endregion Check IO

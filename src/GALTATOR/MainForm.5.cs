@@ -458,9 +458,8 @@ namespace GALTATOR
 			// negative number queues nothing.
 			int count = Convert.ToInt32(cacheCount.Text);
 
-			// i only advances when the card accepts an entry. A full FIFO ends the whole fill with
-			// a message instead of waiting, so the remaining entries are never queued.
-			// CheckFifoStatus still measures against the full requested count.
+			// i only advances when the card accepts an entry. A full FIFO shows a message, and the
+			// entry is tried again once it is closed, until every entry is queued.
 			for (int i = 0; i < count;)
 			{
 				//根据速度，脉冲数，加速度，添加到缓存
@@ -478,7 +477,6 @@ namespace GALTATOR
 				else
 				{
 					MessageBox.Show("缓存满，稍后存放！");
-					return;
 				}
 				// DoEvents lets the form handle clicks during the loop, which is the only way
 				// stopFlag can become true here. It also lets this button be clicked again, and
@@ -520,7 +518,6 @@ namespace GALTATOR
 				else
 				{
 					MessageBox.Show("缓存满，稍后存放！");
-					return;
 				}
 				Application.DoEvents();
 
@@ -559,7 +556,6 @@ namespace GALTATOR
 				else
 				{
 					MessageBox.Show("缓存满，稍后存放！");
-					return;
 				}
 				Application.DoEvents();
 
@@ -600,7 +596,6 @@ namespace GALTATOR
 				else
 				{
 					MessageBox.Show("缓存满，稍后存放！");
-					return;
 				}
 				Application.DoEvents();
 
@@ -643,7 +638,6 @@ namespace GALTATOR
 				else
 				{
 					MessageBox.Show("缓存满，稍后存放！");
-					return;
 				}
 				Application.DoEvents();
 
@@ -684,7 +678,6 @@ namespace GALTATOR
 				else
 				{
 					MessageBox.Show("缓存满，稍后存放！");
-					return;
 				}
 				Application.DoEvents();
 

@@ -439,8 +439,8 @@ namespace GALTATOR
             int[] targetPos = { Convert.ToInt32(TarPosX.Text), Convert.ToInt32(TarPosY.Text), Convert.ToInt32(TarPosZ.Text), Convert.ToInt32(TarPosA.Text), Convert.ToInt32(TarPosB.Text), Convert.ToInt32(TarPosC.Text) };
             //初始化6轴加减速模式信息数组
             int[] AccMode = { CmbAccModeX.SelectedIndex, CmbAccModeY.SelectedIndex, CmbAccModeZ.SelectedIndex, CmbAccModeA.SelectedIndex, CmbAccModeB.SelectedIndex,CmbAccModeC.SelectedIndex };
-            //若未选中任何轴则提示
-            if (!CheckAxisX.Checked && !CheckAxisY.Checked && !CheckAxisZ.Checked && !CheckAxisA.Checked && !CheckAxisB.Checked && !CheckAxisC.Checked)
+            //启用时若未选中任何轴则提示
+            if (btnOpenHandle.Text == "启用手动脉冲" && !CheckAxisX.Checked && !CheckAxisY.Checked && !CheckAxisZ.Checked && !CheckAxisA.Checked && !CheckAxisB.Checked && !CheckAxisC.Checked)
             {
                 MessageBox.Show("请选择驱动轴！");
                 return;

@@ -46,7 +46,9 @@ namespace GALTATOR.Tests
 			form.Tick("CheckAxis", "X");
 			FastSpeeds();
 			form.Set("TarPosX", "5000");
+			form.Find<ComboBox>("CmbAccModeX").SelectedIndex = 1;
 			form.Press("btnPmove");
+			Assert.Contains("adt8960_set_acac(0,1,21667) = 0", Commands());
 			Assert.True(WaitFor(() => form.Read("LogPosX") == "5000" && form.Read("ActPosX") == "5000"));
 			Assert.Equal(0, LogicalPos(2));
 			form.Press("btnClearPos");

@@ -110,5 +110,19 @@ namespace GALTATOR.Tests
 			Assert.Equal("20", doneBeforeStop);
 			Assert.Equal(new[] { 2000, 2000 }, new[] { LogicalPos(1), LogicalPos(2) });
 		}
+
+		[Fact]
+		public void FifoWaitsWhileFullAndQueuesEveryEntry()
+		{
+			form.Tick("cacheAxis", "XY");
+			form.Set("cachePulserX", "10");
+			form.Set("cachePulserY", "10");
+			form.Set("cacheSpeed", "2000");
+			form.Set("cacheCount", "300");
+			AsSoonAs(() => form.Read("cacheDone") == "300", () => form.Press("btnSuddenStop"), 30);
+			form.Press("btnCache");
+			Assert.Contains("缓存满，稍后存放！", Messages);
+			Assert.Equal(new[] { 3000, 3000 }, new[] { LogicalPos(1), LogicalPos(2) });
+		}
 	}
 }

@@ -74,5 +74,14 @@ namespace GALTATOR.Tests
 			Assert.Equal(0, Output(first + 4));
 			Assert.Equal(inputMode, Commands().Last());
 		}
+
+		[Fact]
+		public void EachIoGroupKeepsItsModeWhileTheOtherSwaps()
+		{
+			foreach(string button in new[] { "btnFirstGroupOfOut", "btnSecGroupOfOut", "btnFirstGroupOfIn", "btnFirstGroupOfOut", "btnSecGroupOfIn" })
+				form.Press(button);
+			Assert.Equal(new[] { "(0,1,0)", "(0,1,1)", "(0,0,1)", "(0,1,1)", "(0,1,0)" },
+				Commands().Where(line => line.StartsWith("adt8960_set_io_mode")).Select(line => line.Substring(19, 7)));
+		}
 	}
 }
