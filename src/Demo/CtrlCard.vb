@@ -86,12 +86,13 @@ Module CtrlCard
             dv = 1000000 / vc
 
             Call adt8960m.adt8960_set_ad_mode(gCardIndex, axis, 1)
-            Call adt8960m.adt8960_set_startv(gCardIndex, axis, startv)   '设置起始速度
+            Result = adt8960m.adt8960_set_startv(gCardIndex, axis, startv)   '设置起始速度
             Call adt8960m.adt8960_set_speed(gCardIndex, axis, speed) '设置高速速度
             Call adt8960m.adt8960_set_acc(gCardIndex, axis, add / 125) '设置加速度 4ms 8ms 16ms 32ms s
             Call adt8960m.adt8960_set_acac(gCardIndex, axis, dv)
         End If
 Lab_End:
+        Setup_Speed = Result
     End Function
 
     Public Function Axis_Pmove(ByVal axis As Integer, ByVal pulse As Integer) As Integer
@@ -153,6 +154,7 @@ Lab_End:
         Else
             Result = adt8960m.adt8960_set_actual_pos(gCardIndex, axis, pos)   '输入脉冲控制卡实际的位置
         End If
+        Setup_Pos = Result
     End Function
 
     Public Function Get_CurrentInf(ByVal axis As Integer, ByRef LogPos As Integer, ByRef actpos As Integer, ByRef speed As Integer) As Integer
@@ -164,7 +166,7 @@ Lab_End:
         Get_CurrentInf = Result
     End Function
 
-    Public Function Get_MoveStatus(ByVal axis As Integer, ByVal value As Integer, ByVal mode As Integer) As Integer
+    Public Function Get_MoveStatus(ByVal axis As Integer, ByRef value As Integer, ByVal mode As Integer) As Integer
         ' Only mode 0 reads the status of the given axis. Any other value reads the interpolation
         ' status, and axis is ignored.
         If mode = 0 Then

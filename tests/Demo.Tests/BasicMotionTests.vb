@@ -19,6 +19,9 @@ Public Class BasicMotionTests
         Assert.True(WaitFor(Function() form.LogPosX.Text = "5000" AndAlso form.LogPosZ.Text = "-2000"))
         Assert.Equal("0", form.LogPosY.Text)
         Assert.Contains("adt8960_pmove(0,1,5000) = 0", Trace())
+        Dim moving = -1
+        Demo.CtrlCard.Get_MoveStatus(1, moving, 0)
+        Assert.Equal(0, moving)
     End Sub
 
     <Theory>
