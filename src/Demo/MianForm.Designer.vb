@@ -1146,10 +1146,4666 @@ Partial Class MianForm
         Me.PictureBox43.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PictureBox43.Location = New System.Drawing.Point(140, 14)
         Me.PictureBox43.Name = "PictureBox43"
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
+        '
+        'PictureBox43
+        '
+        Me.PictureBox43.Size = New System.Drawing.Size(1, 275)
+        Me.PictureBox43.TabIndex = 1
+        Me.PictureBox43.TabStop = False
+        '
+        'PictureBox15
+        '
+        Me.PictureBox15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox15.Location = New System.Drawing.Point(42, 11)
+        Me.PictureBox15.Name = "PictureBox15"
+        Me.PictureBox15.Size = New System.Drawing.Size(1, 275)
+        Me.PictureBox15.TabIndex = 1
+        Me.PictureBox15.TabStop = False
+        '
+        'LNT2A
+        '
+        Me.LNT2A.AutoSize = True
+        Me.LNT2A.Location = New System.Drawing.Point(439, 174)
+        Me.LNT2A.Name = "LNT2A"
+        Me.LNT2A.Size = New System.Drawing.Size(15, 14)
+        Me.LNT2A.TabIndex = 3
+        Me.LNT2A.UseVisualStyleBackColor = True
+        '
+        'Stop1Y
+        '
+        Me.Stop1Y.AutoSize = True
+        Me.Stop1Y.Location = New System.Drawing.Point(538, 96)
+        Me.Stop1Y.Name = "Stop1Y"
+        Me.Stop1Y.Size = New System.Drawing.Size(15, 14)
+        Me.Stop1Y.TabIndex = 3
+        Me.Stop1Y.UseVisualStyleBackColor = True
+        '
+        'LNT2Z
+        '
+        Me.LNT2Z.AutoSize = True
+        Me.LNT2Z.Location = New System.Drawing.Point(439, 134)
+        Me.LNT2Z.Name = "LNT2Z"
+        Me.LNT2Z.Size = New System.Drawing.Size(15, 14)
+        Me.LNT2Z.TabIndex = 3
+        Me.LNT2Z.UseVisualStyleBackColor = True
+        '
+        'Stop0Y
+        '
+        Me.Stop0Y.AutoSize = True
+        Me.Stop0Y.Location = New System.Drawing.Point(492, 96)
+        Me.Stop0Y.Name = "Stop0Y"
+        Me.Stop0Y.Size = New System.Drawing.Size(15, 14)
+        Me.Stop0Y.TabIndex = 3
+        Me.Stop0Y.UseVisualStyleBackColor = True
+        '
+        'PictureBox14
+        '
+        Me.PictureBox14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox14.Location = New System.Drawing.Point(4, 51)
+        Me.PictureBox14.Name = "PictureBox14"
+        Me.PictureBox14.Size = New System.Drawing.Size(700, 1)
+        Me.PictureBox14.TabIndex = 1
+        Me.PictureBox14.TabStop = False
+        '
+        'PictureBox42
+        '
+        Me.PictureBox42.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox42.Location = New System.Drawing.Point(-2, 237)
+        Me.PictureBox42.Name = "PictureBox42"
+        Me.PictureBox42.Size = New System.Drawing.Size(700, 1)
+        Me.PictureBox42.TabIndex = 1
+        Me.PictureBox42.TabStop = False
+        '
+        'PictureBox41
+        '
+        Me.PictureBox41.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox41.Location = New System.Drawing.Point(-2, 196)
+        Me.PictureBox41.Name = "PictureBox41"
+        Me.PictureBox41.Size = New System.Drawing.Size(700, 1)
+        Me.PictureBox41.TabIndex = 1
+        Me.PictureBox41.TabStop = False
+        '
+        'PictureBox13
+        '
+        Me.PictureBox13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox13.Location = New System.Drawing.Point(-2, 156)
+        Me.PictureBox13.Name = "PictureBox13"
+        Me.PictureBox13.Size = New System.Drawing.Size(700, 1)
+        Me.PictureBox13.TabIndex = 1
+        Me.PictureBox13.TabStop = False
+        '
+        'PictureBox12
+        '
+        Me.PictureBox12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox12.Location = New System.Drawing.Point(-2, 120)
+        Me.PictureBox12.Name = "PictureBox12"
+        Me.PictureBox12.Size = New System.Drawing.Size(700, 1)
+        Me.PictureBox12.TabIndex = 1
+        Me.PictureBox12.TabStop = False
+        '
+        'PictureBox11
+        '
+        Me.PictureBox11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox11.Location = New System.Drawing.Point(-2, 87)
+        Me.PictureBox11.Name = "PictureBox11"
+        Me.PictureBox11.Size = New System.Drawing.Size(700, 1)
+        Me.PictureBox11.TabIndex = 1
+        Me.PictureBox11.TabStop = False
+        '
+        'LNT1A
+        '
+        Me.LNT1A.AutoSize = True
+        Me.LNT1A.Location = New System.Drawing.Point(389, 174)
+        Me.LNT1A.Name = "LNT1A"
+        Me.LNT1A.Size = New System.Drawing.Size(15, 14)
+        Me.LNT1A.TabIndex = 3
+        Me.LNT1A.UseVisualStyleBackColor = True
+        '
+        'Stop1X
+        '
+        Me.Stop1X.AutoSize = True
+        Me.Stop1X.Location = New System.Drawing.Point(538, 64)
+        Me.Stop1X.Name = "Stop1X"
+        Me.Stop1X.Size = New System.Drawing.Size(15, 14)
+        Me.Stop1X.TabIndex = 3
+        Me.Stop1X.UseVisualStyleBackColor = True
+        '
+        'LNT2Y
+        '
+        Me.LNT2Y.AutoSize = True
+        Me.LNT2Y.Location = New System.Drawing.Point(439, 96)
+        Me.LNT2Y.Name = "LNT2Y"
+        Me.LNT2Y.Size = New System.Drawing.Size(15, 14)
+        Me.LNT2Y.TabIndex = 3
+        Me.LNT2Y.UseVisualStyleBackColor = True
+        '
+        'Stop0X
+        '
+        Me.Stop0X.AutoSize = True
+        Me.Stop0X.Location = New System.Drawing.Point(492, 64)
+        Me.Stop0X.Name = "Stop0X"
+        Me.Stop0X.Size = New System.Drawing.Size(15, 14)
+        Me.Stop0X.TabIndex = 3
+        Me.Stop0X.UseVisualStyleBackColor = True
+        '
+        'LNT1Z
+        '
+        Me.LNT1Z.AutoSize = True
+        Me.LNT1Z.Location = New System.Drawing.Point(389, 134)
+        Me.LNT1Z.Name = "LNT1Z"
+        Me.LNT1Z.Size = New System.Drawing.Size(15, 14)
+        Me.LNT1Z.TabIndex = 3
+        Me.LNT1Z.UseVisualStyleBackColor = True
+        '
+        'LNT2X
+        '
+        Me.LNT2X.AutoSize = True
+        Me.LNT2X.Location = New System.Drawing.Point(439, 64)
+        Me.LNT2X.Name = "LNT2X"
+        Me.LNT2X.Size = New System.Drawing.Size(15, 14)
+        Me.LNT2X.TabIndex = 3
+        Me.LNT2X.UseVisualStyleBackColor = True
+        '
+        'LNT1Y
+        '
+        Me.LNT1Y.AutoSize = True
+        Me.LNT1Y.Location = New System.Drawing.Point(389, 96)
+        Me.LNT1Y.Name = "LNT1Y"
+        Me.LNT1Y.Size = New System.Drawing.Size(15, 14)
+        Me.LNT1Y.TabIndex = 3
+        Me.LNT1Y.UseVisualStyleBackColor = True
+        '
+        'LNT1X
+        '
+        Me.LNT1X.AutoSize = True
+        Me.LNT1X.Location = New System.Drawing.Point(389, 64)
+        Me.LNT1X.Name = "LNT1X"
+        Me.LNT1X.Size = New System.Drawing.Size(15, 14)
+        Me.LNT1X.TabIndex = 3
+        Me.LNT1X.UseVisualStyleBackColor = True
+        '
+        'RunSpeedA
+        '
+        Me.RunSpeedA.AutoSize = True
+        Me.RunSpeedA.Location = New System.Drawing.Point(315, 174)
+        Me.RunSpeedA.Name = "RunSpeedA"
+        Me.RunSpeedA.Size = New System.Drawing.Size(11, 12)
+        Me.RunSpeedA.TabIndex = 2
+        Me.RunSpeedA.Text = "0"
+        '
+        'RunSpeedZ
+        '
+        Me.RunSpeedZ.AutoSize = True
+        Me.RunSpeedZ.Location = New System.Drawing.Point(315, 134)
+        Me.RunSpeedZ.Name = "RunSpeedZ"
+        Me.RunSpeedZ.Size = New System.Drawing.Size(11, 12)
+        Me.RunSpeedZ.TabIndex = 2
+        Me.RunSpeedZ.Text = "0"
+        '
+        'ActPosA
+        '
+        Me.ActPosA.AutoSize = True
+        Me.ActPosA.Location = New System.Drawing.Point(225, 174)
+        Me.ActPosA.Name = "ActPosA"
+        Me.ActPosA.Size = New System.Drawing.Size(11, 12)
+        Me.ActPosA.TabIndex = 2
+        Me.ActPosA.Text = "0"
+        '
+        'ActPosZ
+        '
+        Me.ActPosZ.AutoSize = True
+        Me.ActPosZ.Location = New System.Drawing.Point(225, 134)
+        Me.ActPosZ.Name = "ActPosZ"
+        Me.ActPosZ.Size = New System.Drawing.Size(11, 12)
+        Me.ActPosZ.TabIndex = 2
+        Me.ActPosZ.Text = "0"
+        '
+        'RunSpeedY
+        '
+        Me.RunSpeedY.AutoSize = True
+        Me.RunSpeedY.Location = New System.Drawing.Point(315, 96)
+        Me.RunSpeedY.Name = "RunSpeedY"
+        Me.RunSpeedY.Size = New System.Drawing.Size(11, 12)
+        Me.RunSpeedY.TabIndex = 2
+        Me.RunSpeedY.Text = "0"
+        '
+        'Label28
+        '
+        Me.Label28.AutoSize = True
+        Me.Label28.Location = New System.Drawing.Point(636, 167)
+        Me.Label28.Name = "Label28"
+        Me.Label28.Size = New System.Drawing.Size(0, 12)
+        Me.Label28.TabIndex = 2
+        '
+        'ActPosY
+        '
+        Me.ActPosY.AutoSize = True
+        Me.ActPosY.Location = New System.Drawing.Point(225, 96)
+        Me.ActPosY.Name = "ActPosY"
+        Me.ActPosY.Size = New System.Drawing.Size(11, 12)
+        Me.ActPosY.TabIndex = 2
+        Me.ActPosY.Text = "0"
+        '
+        'Label27
+        '
+        Me.Label27.AutoSize = True
+        Me.Label27.Location = New System.Drawing.Point(636, 130)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Size = New System.Drawing.Size(0, 12)
+        Me.Label27.TabIndex = 2
+        '
+        'RunSpeedX
+        '
+        Me.RunSpeedX.AutoSize = True
+        Me.RunSpeedX.Location = New System.Drawing.Point(315, 64)
+        Me.RunSpeedX.Name = "RunSpeedX"
+        Me.RunSpeedX.Size = New System.Drawing.Size(11, 12)
+        Me.RunSpeedX.TabIndex = 2
+        Me.RunSpeedX.Text = "0"
+        '
+        'Label26
+        '
+        Me.Label26.AutoSize = True
+        Me.Label26.Location = New System.Drawing.Point(636, 94)
+        Me.Label26.Name = "Label26"
+        Me.Label26.Size = New System.Drawing.Size(0, 12)
+        Me.Label26.TabIndex = 2
+        '
+        'ActPosX
+        '
+        Me.ActPosX.AutoSize = True
+        Me.ActPosX.Location = New System.Drawing.Point(225, 64)
+        Me.ActPosX.Name = "ActPosX"
+        Me.ActPosX.Size = New System.Drawing.Size(11, 12)
+        Me.ActPosX.TabIndex = 2
+        Me.ActPosX.Text = "0"
+        '
+        'Label25
+        '
+        Me.Label25.AutoSize = True
+        Me.Label25.Location = New System.Drawing.Point(636, 58)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(0, 12)
+        Me.Label25.TabIndex = 2
+        '
+        'Axi
+        '
+        Me.Axi.AutoSize = True
+        Me.Axi.Location = New System.Drawing.Point(6, 28)
+        Me.Axi.Name = "Axi"
+        Me.Axi.Size = New System.Drawing.Size(29, 12)
+        Me.Axi.TabIndex = 0
+        Me.Axi.Text = "轴号"
+        '
+        'LMT1
+        '
+        Me.LMT1.AutoSize = True
+        Me.LMT1.Location = New System.Drawing.Point(382, 31)
+        Me.LMT1.Name = "LMT1"
+        Me.LMT1.Size = New System.Drawing.Size(29, 12)
+        Me.LMT1.TabIndex = 0
+        Me.LMT1.Text = "LMT1"
+        '
+        'LogPos
+        '
+        Me.LogPos.AutoSize = True
+        Me.LogPos.Location = New System.Drawing.Point(147, 31)
+        Me.LogPos.Name = "LogPos"
+        Me.LogPos.Size = New System.Drawing.Size(53, 12)
+        Me.LogPos.TabIndex = 0
+        Me.LogPos.Text = "逻辑位置"
+        '
+        'Pulse
+        '
+        Me.Pulse.AutoSize = True
+        Me.Pulse.Location = New System.Drawing.Point(64, 31)
+        Me.Pulse.Name = "Pulse"
+        Me.Pulse.Size = New System.Drawing.Size(53, 12)
+        Me.Pulse.TabIndex = 0
+        Me.Pulse.Text = "目标位置"
+        '
+        'LMT2
+        '
+        Me.LMT2.AutoSize = True
+        Me.LMT2.Location = New System.Drawing.Point(432, 31)
+        Me.LMT2.Name = "LMT2"
+        Me.LMT2.Size = New System.Drawing.Size(29, 12)
+        Me.LMT2.TabIndex = 0
+        Me.LMT2.Text = "LMT2"
+        '
+        'ActPos
+        '
+        Me.ActPos.AutoSize = True
+        Me.ActPos.Location = New System.Drawing.Point(236, 31)
+        Me.ActPos.Name = "ActPos"
+        Me.ActPos.Size = New System.Drawing.Size(53, 12)
+        Me.ActPos.TabIndex = 0
+        Me.ActPos.Text = "实际位置"
+        '
+        'Stop1
+        '
+        Me.Stop1.AutoSize = True
+        Me.Stop1.Location = New System.Drawing.Point(528, 31)
+        Me.Stop1.Name = "Stop1"
+        Me.Stop1.Size = New System.Drawing.Size(35, 12)
+        Me.Stop1.TabIndex = 0
+        Me.Stop1.Text = "stop1"
+        '
+        'Stop0
+        '
+        Me.Stop0.AutoSize = True
+        Me.Stop0.Location = New System.Drawing.Point(483, 31)
+        Me.Stop0.Name = "Stop0"
+        Me.Stop0.Size = New System.Drawing.Size(35, 12)
+        Me.Stop0.TabIndex = 0
+        Me.Stop0.Text = "stop0"
+        '
+        'RunSpeed
+        '
+        Me.RunSpeed.AutoSize = True
+        Me.RunSpeed.Location = New System.Drawing.Point(315, 31)
+        Me.RunSpeed.Name = "RunSpeed"
+        Me.RunSpeed.Size = New System.Drawing.Size(53, 12)
+        Me.RunSpeed.TabIndex = 0
+        Me.RunSpeed.Text = "运行速度"
+        '
+        'PulseA
+        '
+        Me.PulseA.Location = New System.Drawing.Point(53, 169)
+        Me.PulseA.Name = "PulseA"
+        Me.PulseA.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.PulseA.Size = New System.Drawing.Size(75, 21)
+        Me.PulseA.TabIndex = 1
+        Me.PulseA.Text = "10000"
+        '
+        'PulseX
+        '
+        Me.PulseX.Location = New System.Drawing.Point(53, 58)
+        Me.PulseX.Name = "PulseX"
+        Me.PulseX.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.PulseX.Size = New System.Drawing.Size(75, 21)
+        Me.PulseX.TabIndex = 1
+        Me.PulseX.Text = "10000"
+        '
+        'PulseY
+        '
+        Me.PulseY.Location = New System.Drawing.Point(53, 96)
+        Me.PulseY.Name = "PulseY"
+        Me.PulseY.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.PulseY.Size = New System.Drawing.Size(75, 21)
+        Me.PulseY.TabIndex = 1
+        Me.PulseY.Text = "10000"
+        '
+        'PulseZ
+        '
+        Me.PulseZ.Location = New System.Drawing.Point(53, 129)
+        Me.PulseZ.Name = "PulseZ"
+        Me.PulseZ.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.PulseZ.Size = New System.Drawing.Size(75, 21)
+        Me.PulseZ.TabIndex = 1
+        Me.PulseZ.Text = "10000"
+        '
+        'BtnStop
+        '
+        Me.BtnStop.Location = New System.Drawing.Point(661, 548)
+        Me.BtnStop.Name = "BtnStop"
+        Me.BtnStop.Size = New System.Drawing.Size(87, 26)
+        Me.BtnStop.TabIndex = 11
+        Me.BtnStop.Text = "立即停止"
+        Me.BtnStop.UseVisualStyleBackColor = True
+        '
+        'BtnDecStop
+        '
+        Me.BtnDecStop.Location = New System.Drawing.Point(662, 584)
+        Me.BtnDecStop.Name = "BtnDecStop"
+        Me.BtnDecStop.Size = New System.Drawing.Size(87, 26)
+        Me.BtnDecStop.TabIndex = 11
+        Me.BtnDecStop.Text = "减速停止"
+        Me.BtnDecStop.UseVisualStyleBackColor = True
+        '
+        'BtnClear
+        '
+        Me.BtnClear.Location = New System.Drawing.Point(661, 621)
+        Me.BtnClear.Name = "BtnClear"
+        Me.BtnClear.Size = New System.Drawing.Size(87, 26)
+        Me.BtnClear.TabIndex = 11
+        Me.BtnClear.Text = "位置清零"
+        Me.BtnClear.UseVisualStyleBackColor = True
+        '
+        'CheckAll
+        '
+        Me.CheckAll.Appearance = System.Windows.Forms.Appearance.Button
+        Me.CheckAll.AutoSize = True
+        Me.CheckAll.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.CheckAll.Location = New System.Drawing.Point(34, 685)
+        Me.CheckAll.Name = "CheckAll"
+        Me.CheckAll.Size = New System.Drawing.Size(39, 22)
+        Me.CheckAll.TabIndex = 5
+        Me.CheckAll.Text = "全选"
+        Me.CheckAll.UseVisualStyleBackColor = True
+        '
+        'StatusStrip1
+        '
+        Me.StatusStrip1.AutoSize = False
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel2, Me.ToolStripStatusLabel3, Me.ToolStripStatusLabel1})
+        Me.StatusStrip1.Location = New System.Drawing.Point(0, 707)
+        Me.StatusStrip1.Name = "StatusStrip1"
+        Me.StatusStrip1.Size = New System.Drawing.Size(876, 22)
+        Me.StatusStrip1.TabIndex = 12
+        Me.StatusStrip1.Text = "StatusStrip1"
+        '
+        'ToolStripStatusLabel2
+        '
+        Me.ToolStripStatusLabel2.BackColor = System.Drawing.SystemColors.ButtonFace
+        Me.ToolStripStatusLabel2.Name = "ToolStripStatusLabel2"
+        Me.ToolStripStatusLabel2.Size = New System.Drawing.Size(287, 17)
+        Me.ToolStripStatusLabel2.Spring = True
+        Me.ToolStripStatusLabel2.Text = "可用控制卡数量："
+        '
+        'ToolStripStatusLabel3
+        '
+        Me.ToolStripStatusLabel3.BackColor = System.Drawing.SystemColors.ButtonFace
+        Me.ToolStripStatusLabel3.Name = "ToolStripStatusLabel3"
+        Me.ToolStripStatusLabel3.Size = New System.Drawing.Size(287, 17)
+        Me.ToolStripStatusLabel3.Spring = True
+        Me.ToolStripStatusLabel3.Text = "库函数版本号："
+        '
+        'ToolStripStatusLabel1
+        '
+        Me.ToolStripStatusLabel1.BackColor = System.Drawing.SystemColors.ButtonFace
+        Me.ToolStripStatusLabel1.Name = "ToolStripStatusLabel1"
+        Me.ToolStripStatusLabel1.Size = New System.Drawing.Size(287, 17)
+        Me.ToolStripStatusLabel1.Spring = True
+        Me.ToolStripStatusLabel1.Text = "硬件版本："
+        '
+        'Timer1
+        '
+        Me.Timer1.Enabled = True
+        '
+        'Timer2
+        '
+        Me.Timer2.Enabled = True
+        '
+        'TabPage6
+        '
+        Me.TabPage6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TabPage6.Controls.Add(Me.Label9)
+        Me.TabPage6.Controls.Add(Me.GroupBox14)
+        Me.TabPage6.Controls.Add(Me.Label8)
+        Me.TabPage6.Controls.Add(Me.GroupBox13)
+        Me.TabPage6.Location = New System.Drawing.Point(4, 24)
+        Me.TabPage6.Name = "TabPage6"
+        Me.TabPage6.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage6.Size = New System.Drawing.Size(862, 314)
+        Me.TabPage6.TabIndex = 5
+        Me.TabPage6.Text = "IO检测"
+        Me.TabPage6.UseVisualStyleBackColor = True
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.Location = New System.Drawing.Point(711, 8)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(53, 12)
+        Me.Label9.TabIndex = 2
+        Me.Label9.Text = "输出检测"
+        '
+        'GroupBox14
+        '
+        Me.GroupBox14.Controls.Add(Me.Btn_GO)
+        Me.GroupBox14.Controls.Add(Me.BtnAllClose)
+        Me.GroupBox14.Controls.Add(Me.BtnAllOpen)
+        Me.GroupBox14.Controls.Add(Me.OUT11)
+        Me.GroupBox14.Controls.Add(Me.Btn_GI)
+        Me.GroupBox14.Controls.Add(Me.OUT10)
+        Me.GroupBox14.Controls.Add(Me.OUT15)
+        Me.GroupBox14.Controls.Add(Me.OUT5)
+        Me.GroupBox14.Controls.Add(Me.OUT9)
+        Me.GroupBox14.Controls.Add(Me.OUT14)
+        Me.GroupBox14.Controls.Add(Me.OUT4)
+        Me.GroupBox14.Controls.Add(Me.OUT8)
+        Me.GroupBox14.Controls.Add(Me.OUT13)
+        Me.GroupBox14.Controls.Add(Me.OUT3)
+        Me.GroupBox14.Controls.Add(Me.OUT7)
+        Me.GroupBox14.Controls.Add(Me.OUT12)
+        Me.GroupBox14.Controls.Add(Me.OUT2)
+        Me.GroupBox14.Controls.Add(Me.OUT6)
+        Me.GroupBox14.Controls.Add(Me.OUT1)
+        Me.GroupBox14.Controls.Add(Me.OUT0)
+        Me.GroupBox14.Location = New System.Drawing.Point(596, 17)
+        Me.GroupBox14.Name = "GroupBox14"
+        Me.GroupBox14.Size = New System.Drawing.Size(258, 273)
+        Me.GroupBox14.TabIndex = 3
+        Me.GroupBox14.TabStop = False
+        '
+        'Btn_GO
+        '
+        Me.Btn_GO.Location = New System.Drawing.Point(151, 238)
+        Me.Btn_GO.Name = "Btn_GO"
+        Me.Btn_GO.Size = New System.Drawing.Size(88, 24)
+        Me.Btn_GO.TabIndex = 1
+        Me.Btn_GO.Text = "配置通用输出"
+        Me.Btn_GO.UseVisualStyleBackColor = True
+        '
+        'BtnAllClose
+        '
+        Me.BtnAllClose.Location = New System.Drawing.Point(151, 203)
+        Me.BtnAllClose.Name = "BtnAllClose"
+        Me.BtnAllClose.Size = New System.Drawing.Size(82, 24)
+        Me.BtnAllClose.TabIndex = 1
+        Me.BtnAllClose.Text = "输出全关"
+        Me.BtnAllClose.UseVisualStyleBackColor = True
+        '
+        'BtnAllOpen
+        '
+        Me.BtnAllOpen.Location = New System.Drawing.Point(39, 203)
+        Me.BtnAllOpen.Name = "BtnAllOpen"
+        Me.BtnAllOpen.Size = New System.Drawing.Size(82, 24)
+        Me.BtnAllOpen.TabIndex = 1
+        Me.BtnAllOpen.Text = "输出全开"
+        Me.BtnAllOpen.UseVisualStyleBackColor = True
+        '
+        'OUT11
+        '
+        Me.OUT11.Appearance = System.Windows.Forms.Appearance.Button
+        Me.OUT11.AutoSize = True
+        Me.OUT11.BackColor = System.Drawing.SystemColors.Control
+        Me.OUT11.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.OUT11.Location = New System.Drawing.Point(200, 124)
+        Me.OUT11.Name = "OUT11"
+        Me.OUT11.Size = New System.Drawing.Size(45, 22)
+        Me.OUT11.TabIndex = 0
+        Me.OUT11.Text = "OUT11"
+        Me.OUT11.UseVisualStyleBackColor = False
+        '
+        'Btn_GI
+        '
+        Me.Btn_GI.Location = New System.Drawing.Point(39, 238)
+        Me.Btn_GI.Name = "Btn_GI"
+        Me.Btn_GI.Size = New System.Drawing.Size(90, 24)
+        Me.Btn_GI.TabIndex = 1
+        Me.Btn_GI.Text = "配置通用输入"
+        Me.Btn_GI.UseVisualStyleBackColor = True
+        '
+        'OUT10
+        '
+        Me.OUT10.Appearance = System.Windows.Forms.Appearance.Button
+        Me.OUT10.AutoSize = True
+        Me.OUT10.BackColor = System.Drawing.SystemColors.Control
+        Me.OUT10.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.OUT10.Location = New System.Drawing.Point(141, 124)
+        Me.OUT10.Name = "OUT10"
+        Me.OUT10.Size = New System.Drawing.Size(45, 22)
+        Me.OUT10.TabIndex = 0
+        Me.OUT10.Text = "OUT10"
+        Me.OUT10.UseVisualStyleBackColor = False
+        '
+        'OUT15
+        '
+        Me.OUT15.Appearance = System.Windows.Forms.Appearance.Button
+        Me.OUT15.AutoSize = True
+        Me.OUT15.BackColor = System.Drawing.SystemColors.Control
+        Me.OUT15.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.OUT15.Location = New System.Drawing.Point(200, 162)
+        Me.OUT15.Name = "OUT15"
+        Me.OUT15.Size = New System.Drawing.Size(45, 22)
+        Me.OUT15.TabIndex = 0
+        Me.OUT15.Text = "OUT15"
+        Me.OUT15.UseVisualStyleBackColor = False
+        '
+        'OUT5
+        '
+        Me.OUT5.Appearance = System.Windows.Forms.Appearance.Button
+        Me.OUT5.AutoSize = True
+        Me.OUT5.BackColor = System.Drawing.SystemColors.Control
+        Me.OUT5.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.OUT5.Location = New System.Drawing.Point(82, 83)
+        Me.OUT5.Name = "OUT5"
+        Me.OUT5.Size = New System.Drawing.Size(39, 22)
+        Me.OUT5.TabIndex = 0
+        Me.OUT5.Text = "OUT5"
+        Me.OUT5.UseVisualStyleBackColor = False
+        '
+        'OUT9
+        '
+        Me.OUT9.Appearance = System.Windows.Forms.Appearance.Button
+        Me.OUT9.AutoSize = True
+        Me.OUT9.BackColor = System.Drawing.SystemColors.Control
+        Me.OUT9.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.OUT9.Location = New System.Drawing.Point(82, 124)
+        Me.OUT9.Name = "OUT9"
+        Me.OUT9.Size = New System.Drawing.Size(39, 22)
+        Me.OUT9.TabIndex = 0
+        Me.OUT9.Text = "OUT9"
+        Me.OUT9.UseVisualStyleBackColor = False
+        '
+        'OUT14
+        '
+        Me.OUT14.Appearance = System.Windows.Forms.Appearance.Button
+        Me.OUT14.AutoSize = True
+        Me.OUT14.BackColor = System.Drawing.SystemColors.Control
+        Me.OUT14.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.OUT14.Location = New System.Drawing.Point(141, 162)
+        Me.OUT14.Name = "OUT14"
+        Me.OUT14.Size = New System.Drawing.Size(45, 22)
+        Me.OUT14.TabIndex = 0
+        Me.OUT14.Text = "OUT14"
+        Me.OUT14.UseVisualStyleBackColor = False
+        '
+        'OUT4
+        '
+        Me.OUT4.Appearance = System.Windows.Forms.Appearance.Button
+        Me.OUT4.AutoSize = True
+        Me.OUT4.BackColor = System.Drawing.SystemColors.Control
+        Me.OUT4.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.OUT4.Location = New System.Drawing.Point(23, 83)
+        Me.OUT4.Name = "OUT4"
+        Me.OUT4.Size = New System.Drawing.Size(39, 22)
+        Me.OUT4.TabIndex = 0
+        Me.OUT4.Text = "OUT4"
+        Me.OUT4.UseVisualStyleBackColor = False
+        '
+        'OUT8
+        '
+        Me.OUT8.Appearance = System.Windows.Forms.Appearance.Button
+        Me.OUT8.AutoSize = True
+        Me.OUT8.BackColor = System.Drawing.SystemColors.Control
+        Me.OUT8.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.OUT8.Location = New System.Drawing.Point(23, 124)
+        Me.OUT8.Name = "OUT8"
+        Me.OUT8.Size = New System.Drawing.Size(39, 22)
+        Me.OUT8.TabIndex = 0
+        Me.OUT8.Text = "OUT8"
+        Me.OUT8.UseVisualStyleBackColor = False
+        '
+        'OUT13
+        '
+        Me.OUT13.Appearance = System.Windows.Forms.Appearance.Button
+        Me.OUT13.AutoSize = True
+        Me.OUT13.BackColor = System.Drawing.SystemColors.Control
+        Me.OUT13.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.OUT13.Location = New System.Drawing.Point(82, 162)
+        Me.OUT13.Name = "OUT13"
+        Me.OUT13.Size = New System.Drawing.Size(45, 22)
+        Me.OUT13.TabIndex = 0
+        Me.OUT13.Text = "OUT13"
+        Me.OUT13.UseVisualStyleBackColor = False
+        '
+        'OUT3
+        '
+        Me.OUT3.Appearance = System.Windows.Forms.Appearance.Button
+        Me.OUT3.AutoSize = True
+        Me.OUT3.BackColor = System.Drawing.SystemColors.Control
+        Me.OUT3.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.OUT3.Location = New System.Drawing.Point(200, 42)
+        Me.OUT3.Name = "OUT3"
+        Me.OUT3.Size = New System.Drawing.Size(39, 22)
+        Me.OUT3.TabIndex = 0
+        Me.OUT3.Text = "OUT3"
+        Me.OUT3.UseVisualStyleBackColor = False
+        '
+        'OUT7
+        '
+        Me.OUT7.Appearance = System.Windows.Forms.Appearance.Button
+        Me.OUT7.AutoSize = True
+        Me.OUT7.BackColor = System.Drawing.SystemColors.Control
+        Me.OUT7.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.OUT7.Location = New System.Drawing.Point(200, 83)
+        Me.OUT7.Name = "OUT7"
+        Me.OUT7.Size = New System.Drawing.Size(39, 22)
+        Me.OUT7.TabIndex = 0
+        Me.OUT7.Text = "OUT7"
+        Me.OUT7.UseVisualStyleBackColor = False
+        '
+        'OUT12
+        '
+        Me.OUT12.Appearance = System.Windows.Forms.Appearance.Button
+        Me.OUT12.AutoSize = True
+        Me.OUT12.BackColor = System.Drawing.SystemColors.Control
+        Me.OUT12.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.OUT12.Location = New System.Drawing.Point(23, 162)
+        Me.OUT12.Name = "OUT12"
+        Me.OUT12.Size = New System.Drawing.Size(45, 22)
+        Me.OUT12.TabIndex = 0
+        Me.OUT12.Text = "OUT12"
+        Me.OUT12.UseVisualStyleBackColor = False
+        '
+        'OUT2
+        '
+        Me.OUT2.Appearance = System.Windows.Forms.Appearance.Button
+        Me.OUT2.AutoSize = True
+        Me.OUT2.BackColor = System.Drawing.SystemColors.Control
+        Me.OUT2.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.OUT2.Location = New System.Drawing.Point(141, 42)
+        Me.OUT2.Name = "OUT2"
+        Me.OUT2.Size = New System.Drawing.Size(39, 22)
+        Me.OUT2.TabIndex = 0
+        Me.OUT2.Text = "OUT2"
+        Me.OUT2.UseVisualStyleBackColor = False
+        '
+        'OUT6
+        '
+        Me.OUT6.Appearance = System.Windows.Forms.Appearance.Button
+        Me.OUT6.AutoSize = True
+        Me.OUT6.BackColor = System.Drawing.SystemColors.Control
+        Me.OUT6.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.OUT6.Location = New System.Drawing.Point(141, 83)
+        Me.OUT6.Name = "OUT6"
+        Me.OUT6.Size = New System.Drawing.Size(39, 22)
+        Me.OUT6.TabIndex = 0
+        Me.OUT6.Text = "OUT6"
+        Me.OUT6.UseVisualStyleBackColor = False
+        '
+        'OUT1
+        '
+        Me.OUT1.Appearance = System.Windows.Forms.Appearance.Button
+        Me.OUT1.AutoSize = True
+        Me.OUT1.BackColor = System.Drawing.SystemColors.Control
+        Me.OUT1.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.OUT1.Location = New System.Drawing.Point(82, 42)
+        Me.OUT1.Name = "OUT1"
+        Me.OUT1.Size = New System.Drawing.Size(39, 22)
+        Me.OUT1.TabIndex = 0
+        Me.OUT1.Text = "OUT1"
+        Me.OUT1.UseVisualStyleBackColor = False
+        '
+        'OUT0
+        '
+        Me.OUT0.Appearance = System.Windows.Forms.Appearance.Button
+        Me.OUT0.AutoSize = True
+        Me.OUT0.BackColor = System.Drawing.SystemColors.Control
+        Me.OUT0.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.OUT0.Location = New System.Drawing.Point(23, 42)
+        Me.OUT0.Name = "OUT0"
+        Me.OUT0.Size = New System.Drawing.Size(39, 22)
+        Me.OUT0.TabIndex = 0
+        Me.OUT0.Text = "OUT0"
+        Me.OUT0.UseVisualStyleBackColor = False
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Location = New System.Drawing.Point(197, 8)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(53, 12)
+        Me.Label8.TabIndex = 2
+        Me.Label8.Text = "输入检测"
+        '
+        'GroupBox13
+        '
+        Me.GroupBox13.Controls.Add(Me.I15)
+        Me.GroupBox13.Controls.Add(Me.I14)
+        Me.GroupBox13.Controls.Add(Me.I07)
+        Me.GroupBox13.Controls.Add(Me.I13)
+        Me.GroupBox13.Controls.Add(Me.I06)
+        Me.GroupBox13.Controls.Add(Me.I12)
+        Me.GroupBox13.Controls.Add(Me.I05)
+        Me.GroupBox13.Controls.Add(Me.I11)
+        Me.GroupBox13.Controls.Add(Me.I04)
+        Me.GroupBox13.Controls.Add(Me.I10)
+        Me.GroupBox13.Controls.Add(Me.I03)
+        Me.GroupBox13.Controls.Add(Me.I09)
+        Me.GroupBox13.Controls.Add(Me.I02)
+        Me.GroupBox13.Controls.Add(Me.I08)
+        Me.GroupBox13.Controls.Add(Me.I01)
+        Me.GroupBox13.Controls.Add(Me.I00)
+        Me.GroupBox13.Controls.Add(Me.O10)
+        Me.GroupBox13.Controls.Add(Me.O05)
+        Me.GroupBox13.Controls.Add(Me.O15)
+        Me.GroupBox13.Controls.Add(Me.O14)
+        Me.GroupBox13.Controls.Add(Me.O13)
+        Me.GroupBox13.Controls.Add(Me.O09)
+        Me.GroupBox13.Controls.Add(Me.O08)
+        Me.GroupBox13.Controls.Add(Me.O12)
+        Me.GroupBox13.Controls.Add(Me.O04)
+        Me.GroupBox13.Controls.Add(Me.O07)
+        Me.GroupBox13.Controls.Add(Me.O11)
+        Me.GroupBox13.Controls.Add(Me.O03)
+        Me.GroupBox13.Controls.Add(Me.O06)
+        Me.GroupBox13.Controls.Add(Me.O02)
+        Me.GroupBox13.Controls.Add(Me.O00)
+        Me.GroupBox13.Controls.Add(Me.O01)
+        Me.GroupBox13.Controls.Add(Me.Label24)
+        Me.GroupBox13.Controls.Add(Me.PictureBox55)
+        Me.GroupBox13.Controls.Add(Me.IN23)
+        Me.GroupBox13.Controls.Add(Me.IN19)
+        Me.GroupBox13.Controls.Add(Me.IN22)
+        Me.GroupBox13.Controls.Add(Me.IN18)
+        Me.GroupBox13.Controls.Add(Me.IN21)
+        Me.GroupBox13.Controls.Add(Me.IN17)
+        Me.GroupBox13.Controls.Add(Me.IN20)
+        Me.GroupBox13.Controls.Add(Me.IN16)
+        Me.GroupBox13.Controls.Add(Me.IN31)
+        Me.GroupBox13.Controls.Add(Me.IN43)
+        Me.GroupBox13.Controls.Add(Me.IN42)
+        Me.GroupBox13.Controls.Add(Me.IN41)
+        Me.GroupBox13.Controls.Add(Me.IN40)
+        Me.GroupBox13.Controls.Add(Me.IN39)
+        Me.GroupBox13.Controls.Add(Me.IN38)
+        Me.GroupBox13.Controls.Add(Me.IN37)
+        Me.GroupBox13.Controls.Add(Me.IN36)
+        Me.GroupBox13.Controls.Add(Me.IN35)
+        Me.GroupBox13.Controls.Add(Me.IN34)
+        Me.GroupBox13.Controls.Add(Me.IN27)
+        Me.GroupBox13.Controls.Add(Me.IN30)
+        Me.GroupBox13.Controls.Add(Me.IN26)
+        Me.GroupBox13.Controls.Add(Me.IN33)
+        Me.GroupBox13.Controls.Add(Me.IN29)
+        Me.GroupBox13.Controls.Add(Me.IN25)
+        Me.GroupBox13.Controls.Add(Me.IN15)
+        Me.GroupBox13.Controls.Add(Me.IN11)
+        Me.GroupBox13.Controls.Add(Me.IN14)
+        Me.GroupBox13.Controls.Add(Me.IN10)
+        Me.GroupBox13.Controls.Add(Me.IN13)
+        Me.GroupBox13.Controls.Add(Me.IN7)
+        Me.GroupBox13.Controls.Add(Me.IN9)
+        Me.GroupBox13.Controls.Add(Me.IN12)
+        Me.GroupBox13.Controls.Add(Me.IN6)
+        Me.GroupBox13.Controls.Add(Me.IN8)
+        Me.GroupBox13.Controls.Add(Me.IN32)
+        Me.GroupBox13.Controls.Add(Me.IN5)
+        Me.GroupBox13.Controls.Add(Me.IN28)
+        Me.GroupBox13.Controls.Add(Me.IN4)
+        Me.GroupBox13.Controls.Add(Me.IN24)
+        Me.GroupBox13.Controls.Add(Me.IN3)
+        Me.GroupBox13.Controls.Add(Me.IN2)
+        Me.GroupBox13.Controls.Add(Me.IN1)
+        Me.GroupBox13.Controls.Add(Me.INO)
+        Me.GroupBox13.Location = New System.Drawing.Point(33, 15)
+        Me.GroupBox13.Name = "GroupBox13"
+        Me.GroupBox13.Size = New System.Drawing.Size(555, 275)
+        Me.GroupBox13.TabIndex = 1
+        Me.GroupBox13.TabStop = False
+        '
+        'I15
+        '
+        Me.I15.AutoSize = True
+        Me.I15.Location = New System.Drawing.Point(406, 248)
+        Me.I15.Name = "I15"
+        Me.I15.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.I15.Size = New System.Drawing.Size(48, 16)
+        Me.I15.TabIndex = 30
+        Me.I15.Text = "I/15"
+        Me.I15.UseVisualStyleBackColor = True
+        Me.I15.Visible = False
+        '
+        'I14
+        '
+        Me.I14.AutoSize = True
+        Me.I14.Location = New System.Drawing.Point(352, 248)
+        Me.I14.Name = "I14"
+        Me.I14.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.I14.Size = New System.Drawing.Size(48, 16)
+        Me.I14.TabIndex = 31
+        Me.I14.Text = "I/14"
+        Me.I14.UseVisualStyleBackColor = True
+        Me.I14.Visible = False
+        '
+        'I07
+        '
+        Me.I07.AutoSize = True
+        Me.I07.Location = New System.Drawing.Point(406, 220)
+        Me.I07.Name = "I07"
+        Me.I07.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.I07.Size = New System.Drawing.Size(48, 16)
+        Me.I07.TabIndex = 28
+        Me.I07.Text = "I/07"
+        Me.I07.UseVisualStyleBackColor = True
+        Me.I07.Visible = False
+        '
+        'I13
+        '
+        Me.I13.AutoSize = True
+        Me.I13.Location = New System.Drawing.Point(298, 248)
+        Me.I13.Name = "I13"
+        Me.I13.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.I13.Size = New System.Drawing.Size(48, 16)
+        Me.I13.TabIndex = 29
+        Me.I13.Text = "I/13"
+        Me.I13.UseVisualStyleBackColor = True
+        Me.I13.Visible = False
+        '
+        'I06
+        '
+        Me.I06.AutoSize = True
+        Me.I06.Location = New System.Drawing.Point(352, 220)
+        Me.I06.Name = "I06"
+        Me.I06.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.I06.Size = New System.Drawing.Size(48, 16)
+        Me.I06.TabIndex = 34
+        Me.I06.Text = "I/06"
+        Me.I06.UseVisualStyleBackColor = True
+        Me.I06.Visible = False
+        '
+        'I12
+        '
+        Me.I12.AutoSize = True
+        Me.I12.Location = New System.Drawing.Point(239, 248)
+        Me.I12.Name = "I12"
+        Me.I12.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.I12.Size = New System.Drawing.Size(48, 16)
+        Me.I12.TabIndex = 35
+        Me.I12.Text = "I/12"
+        Me.I12.UseVisualStyleBackColor = True
+        Me.I12.Visible = False
+        '
+        'I05
+        '
+        Me.I05.AutoSize = True
+        Me.I05.Location = New System.Drawing.Point(298, 220)
+        Me.I05.Name = "I05"
+        Me.I05.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.I05.Size = New System.Drawing.Size(48, 16)
+        Me.I05.TabIndex = 32
+        Me.I05.Text = "I/05"
+        Me.I05.UseVisualStyleBackColor = True
+        Me.I05.Visible = False
+        '
+        'I11
+        '
+        Me.I11.AutoSize = True
+        Me.I11.Location = New System.Drawing.Point(181, 248)
+        Me.I11.Name = "I11"
+        Me.I11.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.I11.Size = New System.Drawing.Size(48, 16)
+        Me.I11.TabIndex = 33
+        Me.I11.Text = "I/11"
+        Me.I11.UseVisualStyleBackColor = True
+        Me.I11.Visible = False
+        '
+        'I04
+        '
+        Me.I04.AutoSize = True
+        Me.I04.Location = New System.Drawing.Point(239, 220)
+        Me.I04.Name = "I04"
+        Me.I04.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.I04.Size = New System.Drawing.Size(48, 16)
+        Me.I04.TabIndex = 22
+        Me.I04.Text = "I/04"
+        Me.I04.UseVisualStyleBackColor = True
+        Me.I04.Visible = False
+        '
+        'I10
+        '
+        Me.I10.AutoSize = True
+        Me.I10.Location = New System.Drawing.Point(123, 248)
+        Me.I10.Name = "I10"
+        Me.I10.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.I10.Size = New System.Drawing.Size(48, 16)
+        Me.I10.TabIndex = 23
+        Me.I10.Text = "I/10"
+        Me.I10.UseVisualStyleBackColor = True
+        Me.I10.Visible = False
+        '
+        'I03
+        '
+        Me.I03.AutoSize = True
+        Me.I03.Location = New System.Drawing.Point(181, 220)
+        Me.I03.Name = "I03"
+        Me.I03.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.I03.Size = New System.Drawing.Size(48, 16)
+        Me.I03.TabIndex = 20
+        Me.I03.Text = "I/03"
+        Me.I03.UseVisualStyleBackColor = True
+        Me.I03.Visible = False
+        '
+        'I09
+        '
+        Me.I09.AutoSize = True
+        Me.I09.Location = New System.Drawing.Point(69, 248)
+        Me.I09.Name = "I09"
+        Me.I09.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.I09.Size = New System.Drawing.Size(48, 16)
+        Me.I09.TabIndex = 21
+        Me.I09.Text = "I/09"
+        Me.I09.UseVisualStyleBackColor = True
+        Me.I09.Visible = False
+        '
+        'I02
+        '
+        Me.I02.AutoSize = True
+        Me.I02.Location = New System.Drawing.Point(123, 220)
+        Me.I02.Name = "I02"
+        Me.I02.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.I02.Size = New System.Drawing.Size(48, 16)
+        Me.I02.TabIndex = 26
+        Me.I02.Text = "I/02"
+        Me.I02.UseVisualStyleBackColor = True
+        Me.I02.Visible = False
+        '
+        'I08
+        '
+        Me.I08.AutoSize = True
+        Me.I08.Location = New System.Drawing.Point(12, 248)
+        Me.I08.Name = "I08"
+        Me.I08.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.I08.Size = New System.Drawing.Size(48, 16)
+        Me.I08.TabIndex = 27
+        Me.I08.Text = "I/08"
+        Me.I08.UseVisualStyleBackColor = True
+        Me.I08.Visible = False
+        '
+        'I01
+        '
+        Me.I01.AutoSize = True
+        Me.I01.Location = New System.Drawing.Point(69, 220)
+        Me.I01.Name = "I01"
+        Me.I01.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.I01.Size = New System.Drawing.Size(48, 16)
+        Me.I01.TabIndex = 24
+        Me.I01.Text = "I/01"
+        Me.I01.UseVisualStyleBackColor = True
+        Me.I01.Visible = False
+        '
+        'I00
+        '
+        Me.I00.AutoSize = True
+        Me.I00.Location = New System.Drawing.Point(12, 220)
+        Me.I00.Name = "I00"
+        Me.I00.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.I00.Size = New System.Drawing.Size(48, 16)
+        Me.I00.TabIndex = 25
+        Me.I00.Text = "I/00"
+        Me.I00.UseVisualStyleBackColor = True
+        Me.I00.Visible = False
+        '
+        'O10
+        '
+        Me.O10.Appearance = System.Windows.Forms.Appearance.Button
+        Me.O10.AutoSize = True
+        Me.O10.Location = New System.Drawing.Point(125, 244)
+        Me.O10.Name = "O10"
+        Me.O10.Size = New System.Drawing.Size(39, 22)
+        Me.O10.TabIndex = 19
+        Me.O10.Text = "O/10"
+        Me.O10.UseVisualStyleBackColor = True
+        '
+        'O05
+        '
+        Me.O05.Appearance = System.Windows.Forms.Appearance.Button
+        Me.O05.AutoSize = True
+        Me.O05.Location = New System.Drawing.Point(293, 216)
+        Me.O05.Name = "O05"
+        Me.O05.Size = New System.Drawing.Size(39, 22)
+        Me.O05.TabIndex = 19
+        Me.O05.Text = "O/05"
+        Me.O05.UseVisualStyleBackColor = True
+        '
+        'O15
+        '
+        Me.O15.Appearance = System.Windows.Forms.Appearance.Button
+        Me.O15.AutoSize = True
+        Me.O15.Location = New System.Drawing.Point(405, 244)
+        Me.O15.Name = "O15"
+        Me.O15.Size = New System.Drawing.Size(39, 22)
+        Me.O15.TabIndex = 19
+        Me.O15.Text = "O/15"
+        Me.O15.UseVisualStyleBackColor = True
+        '
+        'O14
+        '
+        Me.O14.Appearance = System.Windows.Forms.Appearance.Button
+        Me.O14.AutoSize = True
+        Me.O14.Location = New System.Drawing.Point(349, 244)
+        Me.O14.Name = "O14"
+        Me.O14.Size = New System.Drawing.Size(39, 22)
+        Me.O14.TabIndex = 19
+        Me.O14.Text = "O/14"
+        Me.O14.UseVisualStyleBackColor = True
+        '
+        'O13
+        '
+        Me.O13.Appearance = System.Windows.Forms.Appearance.Button
+        Me.O13.AutoSize = True
+        Me.O13.Location = New System.Drawing.Point(293, 244)
+        Me.O13.Name = "O13"
+        Me.O13.Size = New System.Drawing.Size(39, 22)
+        Me.O13.TabIndex = 19
+        Me.O13.Text = "O/13"
+        Me.O13.UseVisualStyleBackColor = True
+        '
+        'O09
+        '
+        Me.O09.Appearance = System.Windows.Forms.Appearance.Button
+        Me.O09.AutoSize = True
+        Me.O09.Location = New System.Drawing.Point(70, 244)
+        Me.O09.Name = "O09"
+        Me.O09.Size = New System.Drawing.Size(39, 22)
+        Me.O09.TabIndex = 19
+        Me.O09.Text = "O/09"
+        Me.O09.UseVisualStyleBackColor = True
+        '
+        'O08
+        '
+        Me.O08.Appearance = System.Windows.Forms.Appearance.Button
+        Me.O08.AutoSize = True
+        Me.O08.Location = New System.Drawing.Point(13, 244)
+        Me.O08.Name = "O08"
+        Me.O08.Size = New System.Drawing.Size(39, 22)
+        Me.O08.TabIndex = 19
+        Me.O08.Text = "O/08"
+        Me.O08.UseVisualStyleBackColor = True
+        '
+        'O12
+        '
+        Me.O12.Appearance = System.Windows.Forms.Appearance.Button
+        Me.O12.AutoSize = True
+        Me.O12.Location = New System.Drawing.Point(237, 244)
+        Me.O12.Name = "O12"
+        Me.O12.Size = New System.Drawing.Size(39, 22)
+        Me.O12.TabIndex = 19
+        Me.O12.Text = "O/12"
+        Me.O12.UseVisualStyleBackColor = True
+        '
+        'O04
+        '
+        Me.O04.Appearance = System.Windows.Forms.Appearance.Button
+        Me.O04.AutoSize = True
+        Me.O04.Location = New System.Drawing.Point(237, 216)
+        Me.O04.Name = "O04"
+        Me.O04.Size = New System.Drawing.Size(39, 22)
+        Me.O04.TabIndex = 19
+        Me.O04.Text = "O/04"
+        Me.O04.UseVisualStyleBackColor = True
+        '
+        'O07
+        '
+        Me.O07.Appearance = System.Windows.Forms.Appearance.Button
+        Me.O07.AutoSize = True
+        Me.O07.Location = New System.Drawing.Point(405, 216)
+        Me.O07.Name = "O07"
+        Me.O07.Size = New System.Drawing.Size(39, 22)
+        Me.O07.TabIndex = 19
+        Me.O07.Text = "O/07"
+        Me.O07.UseVisualStyleBackColor = True
+        '
+        'O11
+        '
+        Me.O11.Appearance = System.Windows.Forms.Appearance.Button
+        Me.O11.AutoSize = True
+        Me.O11.Location = New System.Drawing.Point(181, 244)
+        Me.O11.Name = "O11"
+        Me.O11.Size = New System.Drawing.Size(39, 22)
+        Me.O11.TabIndex = 19
+        Me.O11.Text = "O/11"
+        Me.O11.UseVisualStyleBackColor = True
+        '
+        'O03
+        '
+        Me.O03.Appearance = System.Windows.Forms.Appearance.Button
+        Me.O03.AutoSize = True
+        Me.O03.Location = New System.Drawing.Point(181, 216)
+        Me.O03.Name = "O03"
+        Me.O03.Size = New System.Drawing.Size(39, 22)
+        Me.O03.TabIndex = 19
+        Me.O03.Text = "O/03"
+        Me.O03.UseVisualStyleBackColor = True
+        '
+        'O06
+        '
+        Me.O06.Appearance = System.Windows.Forms.Appearance.Button
+        Me.O06.AutoSize = True
+        Me.O06.Location = New System.Drawing.Point(349, 214)
+        Me.O06.Name = "O06"
+        Me.O06.Size = New System.Drawing.Size(39, 22)
+        Me.O06.TabIndex = 19
+        Me.O06.Text = "O/06"
+        Me.O06.UseVisualStyleBackColor = True
+        '
+        'O02
+        '
+        Me.O02.Appearance = System.Windows.Forms.Appearance.Button
+        Me.O02.AutoSize = True
+        Me.O02.Location = New System.Drawing.Point(125, 216)
+        Me.O02.Name = "O02"
+        Me.O02.Size = New System.Drawing.Size(39, 22)
+        Me.O02.TabIndex = 19
+        Me.O02.Text = "O/02"
+        Me.O02.UseVisualStyleBackColor = True
+        '
+        'O00
+        '
+        Me.O00.Appearance = System.Windows.Forms.Appearance.Button
+        Me.O00.AutoSize = True
+        Me.O00.Location = New System.Drawing.Point(13, 216)
+        Me.O00.Name = "O00"
+        Me.O00.Size = New System.Drawing.Size(39, 22)
+        Me.O00.TabIndex = 19
+        Me.O00.Text = "O/00"
+        Me.O00.UseVisualStyleBackColor = True
+        '
+        'O01
+        '
+        Me.O01.Appearance = System.Windows.Forms.Appearance.Button
+        Me.O01.AutoSize = True
+        Me.O01.Location = New System.Drawing.Point(69, 216)
+        Me.O01.Name = "O01"
+        Me.O01.Size = New System.Drawing.Size(39, 22)
+        Me.O01.TabIndex = 19
+        Me.O01.Text = "O/01"
+        Me.O01.UseVisualStyleBackColor = True
+        '
+        'Label24
+        '
+        Me.Label24.AutoSize = True
+        Me.Label24.Location = New System.Drawing.Point(13, 201)
+        Me.Label24.Name = "Label24"
+        Me.Label24.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label24.Size = New System.Drawing.Size(149, 12)
+        Me.Label24.TabIndex = 18
+        Me.Label24.Text = "可配置通用输入输出信号："
+        '
+        'PictureBox55
+        '
+        Me.PictureBox55.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox55.Location = New System.Drawing.Point(4, 194)
+        Me.PictureBox55.Name = "PictureBox55"
+        Me.PictureBox55.Size = New System.Drawing.Size(539, 1)
+        Me.PictureBox55.TabIndex = 17
+        Me.PictureBox55.TabStop = False
+        '
+        'IN23
+        '
+        Me.IN23.AutoSize = True
+        Me.IN23.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN23.Location = New System.Drawing.Point(462, 83)
+        Me.IN23.Name = "IN23"
+        Me.IN23.Size = New System.Drawing.Size(90, 16)
+        Me.IN23.TabIndex = 14
+        Me.IN23.Text = "CSTOP1/IN23"
+        Me.IN23.UseVisualStyleBackColor = True
+        '
+        'IN19
+        '
+        Me.IN19.AutoSize = True
+        Me.IN19.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN19.Location = New System.Drawing.Point(368, 83)
+        Me.IN19.Name = "IN19"
+        Me.IN19.Size = New System.Drawing.Size(90, 16)
+        Me.IN19.TabIndex = 13
+        Me.IN19.Text = "BSTOP1/IN19"
+        Me.IN19.UseVisualStyleBackColor = True
+        '
+        'IN22
+        '
+        Me.IN22.AutoSize = True
+        Me.IN22.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN22.Location = New System.Drawing.Point(462, 62)
+        Me.IN22.Name = "IN22"
+        Me.IN22.Size = New System.Drawing.Size(90, 16)
+        Me.IN22.TabIndex = 16
+        Me.IN22.Text = "CSTOP0/IN22"
+        Me.IN22.UseVisualStyleBackColor = True
+        '
+        'IN18
+        '
+        Me.IN18.AutoSize = True
+        Me.IN18.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN18.Location = New System.Drawing.Point(368, 62)
+        Me.IN18.Name = "IN18"
+        Me.IN18.Size = New System.Drawing.Size(90, 16)
+        Me.IN18.TabIndex = 15
+        Me.IN18.Text = "BSTOP0/IN18"
+        Me.IN18.UseVisualStyleBackColor = True
+        '
+        'IN21
+        '
+        Me.IN21.AutoSize = True
+        Me.IN21.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN21.Location = New System.Drawing.Point(462, 41)
+        Me.IN21.Name = "IN21"
+        Me.IN21.Size = New System.Drawing.Size(84, 16)
+        Me.IN21.TabIndex = 10
+        Me.IN21.Text = "CLMT-/IN21"
+        Me.IN21.UseVisualStyleBackColor = True
+        '
+        'IN17
+        '
+        Me.IN17.AutoSize = True
+        Me.IN17.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN17.Location = New System.Drawing.Point(368, 41)
+        Me.IN17.Name = "IN17"
+        Me.IN17.Size = New System.Drawing.Size(84, 16)
+        Me.IN17.TabIndex = 9
+        Me.IN17.Text = "BLMT-/IN17"
+        Me.IN17.UseVisualStyleBackColor = True
+        '
+        'IN20
+        '
+        Me.IN20.AutoSize = True
+        Me.IN20.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN20.Location = New System.Drawing.Point(462, 19)
+        Me.IN20.Name = "IN20"
+        Me.IN20.Size = New System.Drawing.Size(84, 16)
+        Me.IN20.TabIndex = 12
+        Me.IN20.Text = "CLMT+/IN20"
+        Me.IN20.UseVisualStyleBackColor = True
+        '
+        'IN16
+        '
+        Me.IN16.AutoSize = True
+        Me.IN16.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN16.Location = New System.Drawing.Point(368, 19)
+        Me.IN16.Name = "IN16"
+        Me.IN16.Size = New System.Drawing.Size(84, 16)
+        Me.IN16.TabIndex = 11
+        Me.IN16.Text = "BLMT+/IN16"
+        Me.IN16.UseVisualStyleBackColor = True
+        '
+        'IN31
+        '
+        Me.IN31.AutoSize = True
+        Me.IN31.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN31.Location = New System.Drawing.Point(92, 126)
+        Me.IN31.Name = "IN31"
+        Me.IN31.Size = New System.Drawing.Size(48, 16)
+        Me.IN31.TabIndex = 0
+        Me.IN31.Text = "IN31"
+        Me.IN31.UseVisualStyleBackColor = True
+        '
+        'IN43
+        '
+        Me.IN43.AutoSize = True
+        Me.IN43.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN43.Location = New System.Drawing.Point(92, 174)
+        Me.IN43.Name = "IN43"
+        Me.IN43.Size = New System.Drawing.Size(78, 16)
+        Me.IN43.TabIndex = 0
+        Me.IN43.Text = "CECB/IN43"
+        Me.IN43.UseVisualStyleBackColor = True
+        '
+        'IN42
+        '
+        Me.IN42.AutoSize = True
+        Me.IN42.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN42.Location = New System.Drawing.Point(4, 174)
+        Me.IN42.Name = "IN42"
+        Me.IN42.Size = New System.Drawing.Size(78, 16)
+        Me.IN42.TabIndex = 0
+        Me.IN42.Text = "CECA/IN42"
+        Me.IN42.UseVisualStyleBackColor = True
+        '
+        'IN41
+        '
+        Me.IN41.AutoSize = True
+        Me.IN41.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN41.Location = New System.Drawing.Point(462, 150)
+        Me.IN41.Name = "IN41"
+        Me.IN41.Size = New System.Drawing.Size(78, 16)
+        Me.IN41.TabIndex = 0
+        Me.IN41.Text = "BECB/IN41"
+        Me.IN41.UseVisualStyleBackColor = True
+        '
+        'IN40
+        '
+        Me.IN40.AutoSize = True
+        Me.IN40.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN40.Location = New System.Drawing.Point(368, 150)
+        Me.IN40.Name = "IN40"
+        Me.IN40.Size = New System.Drawing.Size(78, 16)
+        Me.IN40.TabIndex = 0
+        Me.IN40.Text = "BECA/IN40"
+        Me.IN40.UseVisualStyleBackColor = True
+        '
+        'IN39
+        '
+        Me.IN39.AutoSize = True
+        Me.IN39.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN39.Location = New System.Drawing.Point(279, 150)
+        Me.IN39.Name = "IN39"
+        Me.IN39.Size = New System.Drawing.Size(78, 16)
+        Me.IN39.TabIndex = 0
+        Me.IN39.Text = "AECB/IN39"
+        Me.IN39.UseVisualStyleBackColor = True
+        '
+        'IN38
+        '
+        Me.IN38.AutoSize = True
+        Me.IN38.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN38.Location = New System.Drawing.Point(185, 150)
+        Me.IN38.Name = "IN38"
+        Me.IN38.Size = New System.Drawing.Size(78, 16)
+        Me.IN38.TabIndex = 0
+        Me.IN38.Text = "AECA/IN38"
+        Me.IN38.UseVisualStyleBackColor = True
+        '
+        'IN37
+        '
+        Me.IN37.AutoSize = True
+        Me.IN37.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN37.Location = New System.Drawing.Point(92, 150)
+        Me.IN37.Name = "IN37"
+        Me.IN37.Size = New System.Drawing.Size(78, 16)
+        Me.IN37.TabIndex = 0
+        Me.IN37.Text = "ZECB/IN37"
+        Me.IN37.UseVisualStyleBackColor = True
+        '
+        'IN36
+        '
+        Me.IN36.AutoSize = True
+        Me.IN36.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN36.Location = New System.Drawing.Point(5, 150)
+        Me.IN36.Name = "IN36"
+        Me.IN36.Size = New System.Drawing.Size(78, 16)
+        Me.IN36.TabIndex = 0
+        Me.IN36.Text = "ZECA/IN36"
+        Me.IN36.UseVisualStyleBackColor = True
+        '
+        'IN35
+        '
+        Me.IN35.AutoSize = True
+        Me.IN35.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN35.Location = New System.Drawing.Point(462, 129)
+        Me.IN35.Name = "IN35"
+        Me.IN35.Size = New System.Drawing.Size(78, 16)
+        Me.IN35.TabIndex = 0
+        Me.IN35.Text = "YECB/IN35"
+        Me.IN35.UseVisualStyleBackColor = True
+        '
+        'IN34
+        '
+        Me.IN34.AutoSize = True
+        Me.IN34.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN34.Location = New System.Drawing.Point(369, 129)
+        Me.IN34.Name = "IN34"
+        Me.IN34.Size = New System.Drawing.Size(78, 16)
+        Me.IN34.TabIndex = 0
+        Me.IN34.Text = "YECA/IN34"
+        Me.IN34.UseVisualStyleBackColor = True
+        '
+        'IN27
+        '
+        Me.IN27.AutoSize = True
+        Me.IN27.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN27.Location = New System.Drawing.Point(279, 105)
+        Me.IN27.Name = "IN27"
+        Me.IN27.Size = New System.Drawing.Size(48, 16)
+        Me.IN27.TabIndex = 0
+        Me.IN27.Text = "IN27"
+        Me.IN27.UseVisualStyleBackColor = True
+        '
+        'IN30
+        '
+        Me.IN30.AutoSize = True
+        Me.IN30.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN30.Location = New System.Drawing.Point(5, 126)
+        Me.IN30.Name = "IN30"
+        Me.IN30.Size = New System.Drawing.Size(48, 16)
+        Me.IN30.TabIndex = 0
+        Me.IN30.Text = "IN30"
+        Me.IN30.UseVisualStyleBackColor = True
+        '
+        'IN26
+        '
+        Me.IN26.AutoSize = True
+        Me.IN26.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN26.Location = New System.Drawing.Point(185, 105)
+        Me.IN26.Name = "IN26"
+        Me.IN26.Size = New System.Drawing.Size(48, 16)
+        Me.IN26.TabIndex = 0
+        Me.IN26.Text = "IN26"
+        Me.IN26.UseVisualStyleBackColor = True
+        '
+        'IN33
+        '
+        Me.IN33.AutoSize = True
+        Me.IN33.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN33.Location = New System.Drawing.Point(279, 129)
+        Me.IN33.Name = "IN33"
+        Me.IN33.Size = New System.Drawing.Size(78, 16)
+        Me.IN33.TabIndex = 0
+        Me.IN33.Text = "XECB/IN33"
+        Me.IN33.UseVisualStyleBackColor = True
+        '
+        'IN29
+        '
+        Me.IN29.AutoSize = True
+        Me.IN29.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN29.Location = New System.Drawing.Point(462, 105)
+        Me.IN29.Name = "IN29"
+        Me.IN29.Size = New System.Drawing.Size(48, 16)
+        Me.IN29.TabIndex = 0
+        Me.IN29.Text = "IN29"
+        Me.IN29.UseVisualStyleBackColor = True
+        '
+        'IN25
+        '
+        Me.IN25.AutoSize = True
+        Me.IN25.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN25.Location = New System.Drawing.Point(92, 105)
+        Me.IN25.Name = "IN25"
+        Me.IN25.Size = New System.Drawing.Size(48, 16)
+        Me.IN25.TabIndex = 0
+        Me.IN25.Text = "IN25"
+        Me.IN25.UseVisualStyleBackColor = True
+        '
+        'IN15
+        '
+        Me.IN15.AutoSize = True
+        Me.IN15.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN15.Location = New System.Drawing.Point(279, 83)
+        Me.IN15.Name = "IN15"
+        Me.IN15.Size = New System.Drawing.Size(90, 16)
+        Me.IN15.TabIndex = 0
+        Me.IN15.Text = "ASTOP1/IN15"
+        Me.IN15.UseVisualStyleBackColor = True
+        '
+        'IN11
+        '
+        Me.IN11.AutoSize = True
+        Me.IN11.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN11.Location = New System.Drawing.Point(185, 83)
+        Me.IN11.Name = "IN11"
+        Me.IN11.Size = New System.Drawing.Size(90, 16)
+        Me.IN11.TabIndex = 0
+        Me.IN11.Text = "ZSTOP1/IN11"
+        Me.IN11.UseVisualStyleBackColor = True
+        '
+        'IN14
+        '
+        Me.IN14.AutoSize = True
+        Me.IN14.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN14.Location = New System.Drawing.Point(279, 62)
+        Me.IN14.Name = "IN14"
+        Me.IN14.Size = New System.Drawing.Size(90, 16)
+        Me.IN14.TabIndex = 0
+        Me.IN14.Text = "ASTOP0/IN14"
+        Me.IN14.UseVisualStyleBackColor = True
+        '
+        'IN10
+        '
+        Me.IN10.AutoSize = True
+        Me.IN10.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN10.Location = New System.Drawing.Point(185, 62)
+        Me.IN10.Name = "IN10"
+        Me.IN10.Size = New System.Drawing.Size(90, 16)
+        Me.IN10.TabIndex = 0
+        Me.IN10.Text = "ZSTOP0/IN10"
+        Me.IN10.UseVisualStyleBackColor = True
+        '
+        'IN13
+        '
+        Me.IN13.AutoSize = True
+        Me.IN13.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN13.Location = New System.Drawing.Point(279, 41)
+        Me.IN13.Name = "IN13"
+        Me.IN13.Size = New System.Drawing.Size(84, 16)
+        Me.IN13.TabIndex = 0
+        Me.IN13.Text = "ALMT+/IN13"
+        Me.IN13.UseVisualStyleBackColor = True
+        '
+        'IN7
+        '
+        Me.IN7.AutoSize = True
+        Me.IN7.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN7.Location = New System.Drawing.Point(92, 83)
+        Me.IN7.Name = "IN7"
+        Me.IN7.Size = New System.Drawing.Size(84, 16)
+        Me.IN7.TabIndex = 0
+        Me.IN7.Text = "YSTOP1/IN7"
+        Me.IN7.UseVisualStyleBackColor = True
+        '
+        'IN9
+        '
+        Me.IN9.AutoSize = True
+        Me.IN9.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN9.Location = New System.Drawing.Point(185, 41)
+        Me.IN9.Name = "IN9"
+        Me.IN9.Size = New System.Drawing.Size(78, 16)
+        Me.IN9.TabIndex = 0
+        Me.IN9.Text = "ZLMT+/IN9"
+        Me.IN9.UseVisualStyleBackColor = True
+        '
+        'IN12
+        '
+        Me.IN12.AutoSize = True
+        Me.IN12.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN12.Location = New System.Drawing.Point(279, 19)
+        Me.IN12.Name = "IN12"
+        Me.IN12.Size = New System.Drawing.Size(84, 16)
+        Me.IN12.TabIndex = 0
+        Me.IN12.Text = "ALMT-/IN12"
+        Me.IN12.UseVisualStyleBackColor = True
+        '
+        'IN6
+        '
+        Me.IN6.AutoSize = True
+        Me.IN6.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN6.Location = New System.Drawing.Point(92, 62)
+        Me.IN6.Name = "IN6"
+        Me.IN6.Size = New System.Drawing.Size(84, 16)
+        Me.IN6.TabIndex = 0
+        Me.IN6.Text = "YSTOP0/IN6"
+        Me.IN6.UseVisualStyleBackColor = True
+        '
+        'IN8
+        '
+        Me.IN8.AutoSize = True
+        Me.IN8.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN8.Location = New System.Drawing.Point(185, 19)
+        Me.IN8.Name = "IN8"
+        Me.IN8.Size = New System.Drawing.Size(78, 16)
+        Me.IN8.TabIndex = 0
+        Me.IN8.Text = "ZLMT-/IN8"
+        Me.IN8.UseVisualStyleBackColor = True
+        '
+        'IN32
+        '
+        Me.IN32.AutoSize = True
+        Me.IN32.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN32.Location = New System.Drawing.Point(185, 129)
+        Me.IN32.Name = "IN32"
+        Me.IN32.Size = New System.Drawing.Size(78, 16)
+        Me.IN32.TabIndex = 0
+        Me.IN32.Text = "XECA/IN32"
+        Me.IN32.UseVisualStyleBackColor = True
+        '
+        'IN5
+        '
+        Me.IN5.AutoSize = True
+        Me.IN5.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN5.Location = New System.Drawing.Point(92, 41)
+        Me.IN5.Name = "IN5"
+        Me.IN5.Size = New System.Drawing.Size(78, 16)
+        Me.IN5.TabIndex = 0
+        Me.IN5.Text = "YLMT+/IN5"
+        Me.IN5.UseVisualStyleBackColor = True
+        '
+        'IN28
+        '
+        Me.IN28.AutoSize = True
+        Me.IN28.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN28.Location = New System.Drawing.Point(369, 105)
+        Me.IN28.Name = "IN28"
+        Me.IN28.Size = New System.Drawing.Size(48, 16)
+        Me.IN28.TabIndex = 0
+        Me.IN28.Text = "IN28"
+        Me.IN28.UseVisualStyleBackColor = True
+        '
+        'IN4
+        '
+        Me.IN4.AutoSize = True
+        Me.IN4.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN4.Location = New System.Drawing.Point(92, 19)
+        Me.IN4.Name = "IN4"
+        Me.IN4.Size = New System.Drawing.Size(78, 16)
+        Me.IN4.TabIndex = 0
+        Me.IN4.Text = "YLMT-/IN4"
+        Me.IN4.UseVisualStyleBackColor = True
+        '
+        'IN24
+        '
+        Me.IN24.AutoSize = True
+        Me.IN24.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN24.Location = New System.Drawing.Point(5, 105)
+        Me.IN24.Name = "IN24"
+        Me.IN24.Size = New System.Drawing.Size(48, 16)
+        Me.IN24.TabIndex = 0
+        Me.IN24.Text = "IN24"
+        Me.IN24.UseVisualStyleBackColor = True
+        '
+        'IN3
+        '
+        Me.IN3.AutoSize = True
+        Me.IN3.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN3.Location = New System.Drawing.Point(5, 83)
+        Me.IN3.Name = "IN3"
+        Me.IN3.Size = New System.Drawing.Size(84, 16)
+        Me.IN3.TabIndex = 0
+        Me.IN3.Text = "XSTOP1/IN3"
+        Me.IN3.UseVisualStyleBackColor = True
+        '
+        'IN2
+        '
+        Me.IN2.AutoSize = True
+        Me.IN2.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN2.Location = New System.Drawing.Point(5, 62)
+        Me.IN2.Name = "IN2"
+        Me.IN2.Size = New System.Drawing.Size(84, 16)
+        Me.IN2.TabIndex = 0
+        Me.IN2.Text = "XSTOP0/IN2"
+        Me.IN2.UseVisualStyleBackColor = True
+        '
+        'IN1
+        '
+        Me.IN1.AutoSize = True
+        Me.IN1.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN1.Location = New System.Drawing.Point(5, 41)
+        Me.IN1.Name = "IN1"
+        Me.IN1.Size = New System.Drawing.Size(78, 16)
+        Me.IN1.TabIndex = 0
+        Me.IN1.Text = "XLMT-/IN1"
+        Me.IN1.UseVisualStyleBackColor = True
+        '
+        'INO
+        '
+        Me.INO.AutoSize = True
+        Me.INO.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.INO.Location = New System.Drawing.Point(5, 19)
+        Me.INO.Name = "INO"
+        Me.INO.Size = New System.Drawing.Size(78, 16)
+        Me.INO.TabIndex = 0
+        Me.INO.Text = "XLMT+/IN0"
+        Me.INO.UseVisualStyleBackColor = True
+        '
+        'TabPage4
+        '
+        Me.TabPage4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TabPage4.Controls.Add(Me.GroupBox5)
+        Me.TabPage4.Controls.Add(Me.GroupBox4)
+        Me.TabPage4.Location = New System.Drawing.Point(4, 24)
+        Me.TabPage4.Name = "TabPage4"
+        Me.TabPage4.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage4.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.TabPage4.Size = New System.Drawing.Size(862, 314)
+        Me.TabPage4.TabIndex = 3
+        Me.TabPage4.Text = "锁存/延时"
+        Me.TabPage4.UseVisualStyleBackColor = True
+        '
+        'GroupBox5
+        '
+        Me.GroupBox5.Controls.Add(Me.DelatStatus)
+        Me.GroupBox5.Controls.Add(Me.BtnStartDelay)
+        Me.GroupBox5.Controls.Add(Me.DelayTime)
+        Me.GroupBox5.Controls.Add(Me.Label7)
+        Me.GroupBox5.Controls.Add(Me.Label2)
+        Me.GroupBox5.Location = New System.Drawing.Point(34, 49)
+        Me.GroupBox5.Name = "GroupBox5"
+        Me.GroupBox5.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.GroupBox5.Size = New System.Drawing.Size(369, 216)
+        Me.GroupBox5.TabIndex = 23
+        Me.GroupBox5.TabStop = False
+        Me.GroupBox5.Text = "延时"
+        '
+        'DelatStatus
+        '
+        Me.DelatStatus.AutoSize = True
+        Me.DelatStatus.Location = New System.Drawing.Point(147, 109)
+        Me.DelatStatus.Name = "DelatStatus"
+        Me.DelatStatus.Size = New System.Drawing.Size(72, 16)
+        Me.DelatStatus.TabIndex = 3
+        Me.DelatStatus.Text = "延时状态"
+        Me.DelatStatus.UseVisualStyleBackColor = True
+        '
+        'BtnStartDelay
+        '
+        Me.BtnStartDelay.Location = New System.Drawing.Point(29, 101)
+        Me.BtnStartDelay.Name = "BtnStartDelay"
+        Me.BtnStartDelay.Size = New System.Drawing.Size(98, 30)
+        Me.BtnStartDelay.TabIndex = 2
+        Me.BtnStartDelay.Text = "开始延时"
+        Me.BtnStartDelay.UseVisualStyleBackColor = True
+        '
+        'DelayTime
+        '
+        Me.DelayTime.Location = New System.Drawing.Point(95, 47)
+        Me.DelayTime.Name = "DelayTime"
+        Me.DelayTime.Size = New System.Drawing.Size(130, 21)
+        Me.DelayTime.TabIndex = 1
+        Me.DelayTime.Text = "1000000"
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Location = New System.Drawing.Point(231, 56)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(17, 12)
+        Me.Label7.TabIndex = 0
+        Me.Label7.Text = "us"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(28, 51)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(65, 12)
+        Me.Label2.TabIndex = 0
+        Me.Label2.Text = "延时时间："
+        '
+        'GroupBox4
+        '
+        Me.GroupBox4.Controls.Add(Me.BtnClearLock)
+        Me.GroupBox4.Controls.Add(Me.GroupBox33)
+        Me.GroupBox4.Controls.Add(Me.BtnLockPos)
+        Me.GroupBox4.Controls.Add(Me.GroupBox32)
+        Me.GroupBox4.Controls.Add(Me.BtnLockMode)
+        Me.GroupBox4.Location = New System.Drawing.Point(438, 49)
+        Me.GroupBox4.Name = "GroupBox4"
+        Me.GroupBox4.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.GroupBox4.Size = New System.Drawing.Size(357, 217)
+        Me.GroupBox4.TabIndex = 22
+        Me.GroupBox4.TabStop = False
+        Me.GroupBox4.Text = "锁存"
+        '
+        'BtnClearLock
+        '
+        Me.BtnClearLock.Location = New System.Drawing.Point(35, 151)
+        Me.BtnClearLock.Name = "BtnClearLock"
+        Me.BtnClearLock.Size = New System.Drawing.Size(111, 33)
+        Me.BtnClearLock.TabIndex = 22
+        Me.BtnClearLock.Text = "清除锁存"
+        Me.BtnClearLock.UseVisualStyleBackColor = True
+        '
+        'GroupBox33
+        '
+        Me.GroupBox33.Controls.Add(Me.RLHigh)
+        Me.GroupBox33.Controls.Add(Me.RLLow)
+        Me.GroupBox33.Location = New System.Drawing.Point(197, 121)
+        Me.GroupBox33.Name = "GroupBox33"
+        Me.GroupBox33.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.GroupBox33.Size = New System.Drawing.Size(118, 70)
+        Me.GroupBox33.TabIndex = 19
+        Me.GroupBox33.TabStop = False
+        Me.GroupBox33.Text = "电平信号"
+        '
+        'RLHigh
+        '
+        Me.RLHigh.AutoSize = True
+        Me.RLHigh.Location = New System.Drawing.Point(11, 39)
+        Me.RLHigh.Name = "RLHigh"
+        Me.RLHigh.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.RLHigh.Size = New System.Drawing.Size(83, 16)
+        Me.RLHigh.TabIndex = 8
+        Me.RLHigh.TabStop = True
+        Me.RLHigh.Text = "高电平有效"
+        Me.RLHigh.UseVisualStyleBackColor = True
+        '
+        'RLLow
+        '
+        Me.RLLow.AutoSize = True
+        Me.RLLow.Checked = True
+        Me.RLLow.Location = New System.Drawing.Point(10, 23)
+        Me.RLLow.Name = "RLLow"
+        Me.RLLow.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.RLLow.Size = New System.Drawing.Size(83, 16)
+        Me.RLLow.TabIndex = 8
+        Me.RLLow.TabStop = True
+        Me.RLLow.Text = "低电平有效"
+        Me.RLLow.UseVisualStyleBackColor = True
+        '
+        'BtnLockPos
+        '
+        Me.BtnLockPos.Location = New System.Drawing.Point(35, 98)
+        Me.BtnLockPos.Name = "BtnLockPos"
+        Me.BtnLockPos.Size = New System.Drawing.Size(111, 33)
+        Me.BtnLockPos.TabIndex = 21
+        Me.BtnLockPos.Text = "锁存位置"
+        Me.BtnLockPos.UseVisualStyleBackColor = True
+        '
+        'GroupBox32
+        '
+        Me.GroupBox32.Controls.Add(Me.RLAct)
+        Me.GroupBox32.Controls.Add(Me.RLLog)
+        Me.GroupBox32.Location = New System.Drawing.Point(197, 29)
+        Me.GroupBox32.Name = "GroupBox32"
+        Me.GroupBox32.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.GroupBox32.Size = New System.Drawing.Size(118, 70)
+        Me.GroupBox32.TabIndex = 19
+        Me.GroupBox32.TabStop = False
+        Me.GroupBox32.Text = "锁存计数器模式"
+        '
+        'RLAct
+        '
+        Me.RLAct.AutoSize = True
+        Me.RLAct.Location = New System.Drawing.Point(11, 39)
+        Me.RLAct.Name = "RLAct"
+        Me.RLAct.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.RLAct.Size = New System.Drawing.Size(83, 16)
+        Me.RLAct.TabIndex = 8
+        Me.RLAct.TabStop = True
+        Me.RLAct.Text = "实数计数器"
+        Me.RLAct.UseVisualStyleBackColor = True
+        '
+        'RLLog
+        '
+        Me.RLLog.AutoSize = True
+        Me.RLLog.Checked = True
+        Me.RLLog.Location = New System.Drawing.Point(10, 23)
+        Me.RLLog.Name = "RLLog"
+        Me.RLLog.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.RLLog.Size = New System.Drawing.Size(83, 16)
+        Me.RLLog.TabIndex = 8
+        Me.RLLog.TabStop = True
+        Me.RLLog.Text = "逻辑计数器"
+        Me.RLLog.UseVisualStyleBackColor = True
+        '
+        'BtnLockMode
+        '
+        Me.BtnLockMode.Location = New System.Drawing.Point(35, 54)
+        Me.BtnLockMode.Name = "BtnLockMode"
+        Me.BtnLockMode.Size = New System.Drawing.Size(111, 34)
+        Me.BtnLockMode.TabIndex = 20
+        Me.BtnLockMode.Text = "锁存模式"
+        Me.BtnLockMode.UseVisualStyleBackColor = True
+        '
+        'TabPage5
+        '
+        Me.TabPage5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TabPage5.Controls.Add(Me.GroupBox10)
+        Me.TabPage5.Controls.Add(Me.BtnSure)
+        Me.TabPage5.Controls.Add(Me.GroupBox19)
+        Me.TabPage5.Controls.Add(Me.GroupBox18)
+        Me.TabPage5.Controls.Add(Me.GroupBox23)
+        Me.TabPage5.Controls.Add(Me.GroupBox22)
+        Me.TabPage5.Controls.Add(Me.GroupBox21)
+        Me.TabPage5.Controls.Add(Me.GroupBox20)
+        Me.TabPage5.Controls.Add(Me.GroupBox16)
+        Me.TabPage5.Location = New System.Drawing.Point(4, 24)
+        Me.TabPage5.Name = "TabPage5"
+        Me.TabPage5.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage5.Size = New System.Drawing.Size(862, 314)
+        Me.TabPage5.TabIndex = 4
+        Me.TabPage5.Text = "参数设置"
+        Me.TabPage5.UseVisualStyleBackColor = True
+        '
+        'GroupBox10
+        '
+        Me.GroupBox10.Controls.Add(Me.HARHIGH)
+        Me.GroupBox10.Controls.Add(Me.HARLOW)
+        Me.GroupBox10.Location = New System.Drawing.Point(438, 192)
+        Me.GroupBox10.Name = "GroupBox10"
+        Me.GroupBox10.Size = New System.Drawing.Size(149, 37)
+        Me.GroupBox10.TabIndex = 20
+        Me.GroupBox10.TabStop = False
+        '
+        'HARHIGH
+        '
+        Me.HARHIGH.AutoSize = True
+        Me.HARHIGH.Location = New System.Drawing.Point(67, 15)
+        Me.HARHIGH.Name = "HARHIGH"
+        Me.HARHIGH.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.HARHIGH.Size = New System.Drawing.Size(59, 16)
+        Me.HARHIGH.TabIndex = 8
+        Me.HARHIGH.TabStop = True
+        Me.HARHIGH.Text = "高电平"
+        Me.HARHIGH.UseVisualStyleBackColor = True
+        '
+        'HARLOW
+        '
+        Me.HARLOW.AutoSize = True
+        Me.HARLOW.Checked = True
+        Me.HARLOW.Location = New System.Drawing.Point(5, 15)
+        Me.HARLOW.Name = "HARLOW"
+        Me.HARLOW.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.HARLOW.Size = New System.Drawing.Size(59, 16)
+        Me.HARLOW.TabIndex = 8
+        Me.HARLOW.TabStop = True
+        Me.HARLOW.Text = "低电平"
+        Me.HARLOW.UseVisualStyleBackColor = True
+        '
+        'BtnSure
+        '
+        Me.BtnSure.Location = New System.Drawing.Point(625, 185)
+        Me.BtnSure.Name = "BtnSure"
+        Me.BtnSure.Size = New System.Drawing.Size(60, 29)
+        Me.BtnSure.TabIndex = 19
+        Me.BtnSure.Text = "确定"
+        Me.BtnSure.UseVisualStyleBackColor = True
+        '
+        'GroupBox19
+        '
+        Me.GroupBox19.Controls.Add(Me.Stop1Signal2)
+        Me.GroupBox19.Controls.Add(Me.Stop1Signal1)
+        Me.GroupBox19.Location = New System.Drawing.Point(142, 157)
+        Me.GroupBox19.Name = "GroupBox19"
+        Me.GroupBox19.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.GroupBox19.Size = New System.Drawing.Size(118, 70)
+        Me.GroupBox19.TabIndex = 17
+        Me.GroupBox19.TabStop = False
+        Me.GroupBox19.Text = "Stop1"
+        '
+        'Stop1Signal2
+        '
+        Me.Stop1Signal2.AutoSize = True
+        Me.Stop1Signal2.Location = New System.Drawing.Point(11, 39)
+        Me.Stop1Signal2.Name = "Stop1Signal2"
+        Me.Stop1Signal2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Stop1Signal2.Size = New System.Drawing.Size(47, 16)
+        Me.Stop1Signal2.TabIndex = 8
+        Me.Stop1Signal2.TabStop = True
+        Me.Stop1Signal2.Text = "有效"
+        Me.Stop1Signal2.UseVisualStyleBackColor = True
+        '
+        'Stop1Signal1
+        '
+        Me.Stop1Signal1.AutoSize = True
+        Me.Stop1Signal1.Checked = True
+        Me.Stop1Signal1.Location = New System.Drawing.Point(10, 23)
+        Me.Stop1Signal1.Name = "Stop1Signal1"
+        Me.Stop1Signal1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Stop1Signal1.Size = New System.Drawing.Size(47, 16)
+        Me.Stop1Signal1.TabIndex = 8
+        Me.Stop1Signal1.TabStop = True
+        Me.Stop1Signal1.Text = "无效"
+        Me.Stop1Signal1.UseVisualStyleBackColor = True
+        '
+        'GroupBox18
+        '
+        Me.GroupBox18.Controls.Add(Me.Stop0Signal2)
+        Me.GroupBox18.Controls.Add(Me.Stop0Signal1)
+        Me.GroupBox18.Location = New System.Drawing.Point(577, 46)
+        Me.GroupBox18.Name = "GroupBox18"
+        Me.GroupBox18.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.GroupBox18.Size = New System.Drawing.Size(118, 70)
+        Me.GroupBox18.TabIndex = 17
+        Me.GroupBox18.TabStop = False
+        Me.GroupBox18.Text = "Stop0"
+        '
+        'Stop0Signal2
+        '
+        Me.Stop0Signal2.AutoSize = True
+        Me.Stop0Signal2.Location = New System.Drawing.Point(11, 39)
+        Me.Stop0Signal2.Name = "Stop0Signal2"
+        Me.Stop0Signal2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Stop0Signal2.Size = New System.Drawing.Size(47, 16)
+        Me.Stop0Signal2.TabIndex = 8
+        Me.Stop0Signal2.TabStop = True
+        Me.Stop0Signal2.Text = "有效"
+        Me.Stop0Signal2.UseVisualStyleBackColor = True
+        '
+        'Stop0Signal1
+        '
+        Me.Stop0Signal1.AutoSize = True
+        Me.Stop0Signal1.Checked = True
+        Me.Stop0Signal1.Location = New System.Drawing.Point(10, 23)
+        Me.Stop0Signal1.Name = "Stop0Signal1"
+        Me.Stop0Signal1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Stop0Signal1.Size = New System.Drawing.Size(47, 16)
+        Me.Stop0Signal1.TabIndex = 8
+        Me.Stop0Signal1.TabStop = True
+        Me.Stop0Signal1.Text = "无效"
+        Me.Stop0Signal1.UseVisualStyleBackColor = True
+        '
+        'GroupBox23
+        '
+        Me.GroupBox23.Controls.Add(Me.effectiveHigh)
+        Me.GroupBox23.Controls.Add(Me.effectiveLow)
+        Me.GroupBox23.Location = New System.Drawing.Point(289, 157)
+        Me.GroupBox23.Name = "GroupBox23"
+        Me.GroupBox23.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.GroupBox23.Size = New System.Drawing.Size(118, 70)
+        Me.GroupBox23.TabIndex = 15
+        Me.GroupBox23.TabStop = False
+        Me.GroupBox23.Text = "有效电平"
+        '
+        'effectiveHigh
+        '
+        Me.effectiveHigh.AutoSize = True
+        Me.effectiveHigh.Location = New System.Drawing.Point(15, 41)
+        Me.effectiveHigh.Name = "effectiveHigh"
+        Me.effectiveHigh.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.effectiveHigh.Size = New System.Drawing.Size(59, 16)
+        Me.effectiveHigh.TabIndex = 8
+        Me.effectiveHigh.TabStop = True
+        Me.effectiveHigh.Text = "高电平"
+        Me.effectiveHigh.UseVisualStyleBackColor = True
+        '
+        'effectiveLow
+        '
+        Me.effectiveLow.AutoSize = True
+        Me.effectiveLow.Checked = True
+        Me.effectiveLow.Location = New System.Drawing.Point(15, 23)
+        Me.effectiveLow.Name = "effectiveLow"
+        Me.effectiveLow.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.effectiveLow.Size = New System.Drawing.Size(59, 16)
+        Me.effectiveLow.TabIndex = 8
+        Me.effectiveLow.TabStop = True
+        Me.effectiveLow.Text = "低电平"
+        Me.effectiveLow.UseVisualStyleBackColor = True
+        '
+        'GroupBox22
+        '
+        Me.GroupBox22.Controls.Add(Me.ENABLE_LMT2)
+        Me.GroupBox22.Controls.Add(Me.DISABLE_LMT2)
+        Me.GroupBox22.Location = New System.Drawing.Point(432, 46)
+        Me.GroupBox22.Name = "GroupBox22"
+        Me.GroupBox22.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.GroupBox22.Size = New System.Drawing.Size(118, 70)
+        Me.GroupBox22.TabIndex = 15
+        Me.GroupBox22.TabStop = False
+        Me.GroupBox22.Text = "负限位"
+        '
+        'ENABLE_LMT2
+        '
+        Me.ENABLE_LMT2.AutoSize = True
+        Me.ENABLE_LMT2.Checked = True
+        Me.ENABLE_LMT2.Location = New System.Drawing.Point(6, 20)
+        Me.ENABLE_LMT2.Name = "ENABLE_LMT2"
+        Me.ENABLE_LMT2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.ENABLE_LMT2.Size = New System.Drawing.Size(47, 16)
+        Me.ENABLE_LMT2.TabIndex = 8
+        Me.ENABLE_LMT2.TabStop = True
+        Me.ENABLE_LMT2.Text = "有效"
+        Me.ENABLE_LMT2.UseVisualStyleBackColor = True
+        '
+        'DISABLE_LMT2
+        '
+        Me.DISABLE_LMT2.AutoSize = True
+        Me.DISABLE_LMT2.Location = New System.Drawing.Point(6, 39)
+        Me.DISABLE_LMT2.Name = "DISABLE_LMT2"
+        Me.DISABLE_LMT2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.DISABLE_LMT2.Size = New System.Drawing.Size(47, 16)
+        Me.DISABLE_LMT2.TabIndex = 8
+        Me.DISABLE_LMT2.Text = "无效"
+        Me.DISABLE_LMT2.UseVisualStyleBackColor = True
+        '
+        'GroupBox21
+        '
+        Me.GroupBox21.Controls.Add(Me.ENABLE_LMT1)
+        Me.GroupBox21.Controls.Add(Me.DISABLE_LMT1)
+        Me.GroupBox21.Location = New System.Drawing.Point(285, 46)
+        Me.GroupBox21.Name = "GroupBox21"
+        Me.GroupBox21.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.GroupBox21.Size = New System.Drawing.Size(118, 70)
+        Me.GroupBox21.TabIndex = 15
+        Me.GroupBox21.TabStop = False
+        Me.GroupBox21.Text = "正限位"
+        '
+        'ENABLE_LMT1
+        '
+        Me.ENABLE_LMT1.AutoSize = True
+        Me.ENABLE_LMT1.Checked = True
+        Me.ENABLE_LMT1.Location = New System.Drawing.Point(6, 20)
+        Me.ENABLE_LMT1.Name = "ENABLE_LMT1"
+        Me.ENABLE_LMT1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.ENABLE_LMT1.Size = New System.Drawing.Size(47, 16)
+        Me.ENABLE_LMT1.TabIndex = 8
+        Me.ENABLE_LMT1.TabStop = True
+        Me.ENABLE_LMT1.Text = "有效"
+        Me.ENABLE_LMT1.UseVisualStyleBackColor = True
+        '
+        'DISABLE_LMT1
+        '
+        Me.DISABLE_LMT1.AutoSize = True
+        Me.DISABLE_LMT1.Location = New System.Drawing.Point(6, 39)
+        Me.DISABLE_LMT1.Name = "DISABLE_LMT1"
+        Me.DISABLE_LMT1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.DISABLE_LMT1.Size = New System.Drawing.Size(47, 16)
+        Me.DISABLE_LMT1.TabIndex = 8
+        Me.DISABLE_LMT1.Text = "无效"
+        Me.DISABLE_LMT1.UseVisualStyleBackColor = True
+        '
+        'GroupBox20
+        '
+        Me.GroupBox20.Controls.Add(Me.ENABLE_HAR)
+        Me.GroupBox20.Controls.Add(Me.DISABLE_HAR)
+        Me.GroupBox20.Location = New System.Drawing.Point(434, 157)
+        Me.GroupBox20.Name = "GroupBox20"
+        Me.GroupBox20.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.GroupBox20.Size = New System.Drawing.Size(151, 39)
+        Me.GroupBox20.TabIndex = 15
+        Me.GroupBox20.TabStop = False
+        Me.GroupBox20.Text = "硬件停止"
+        '
+        'ENABLE_HAR
+        '
+        Me.ENABLE_HAR.AutoSize = True
+        Me.ENABLE_HAR.Location = New System.Drawing.Point(67, 18)
+        Me.ENABLE_HAR.Name = "ENABLE_HAR"
+        Me.ENABLE_HAR.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.ENABLE_HAR.Size = New System.Drawing.Size(47, 16)
+        Me.ENABLE_HAR.TabIndex = 8
+        Me.ENABLE_HAR.TabStop = True
+        Me.ENABLE_HAR.Text = "有效"
+        Me.ENABLE_HAR.UseVisualStyleBackColor = True
+        '
+        'DISABLE_HAR
+        '
+        Me.DISABLE_HAR.AutoSize = True
+        Me.DISABLE_HAR.Checked = True
+        Me.DISABLE_HAR.Location = New System.Drawing.Point(6, 20)
+        Me.DISABLE_HAR.Name = "DISABLE_HAR"
+        Me.DISABLE_HAR.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.DISABLE_HAR.Size = New System.Drawing.Size(47, 16)
+        Me.DISABLE_HAR.TabIndex = 8
+        Me.DISABLE_HAR.TabStop = True
+        Me.DISABLE_HAR.Text = "无效"
+        Me.DISABLE_HAR.UseVisualStyleBackColor = True
+        '
+        'GroupBox16
+        '
+        Me.GroupBox16.Controls.Add(Me.pulseMode2)
+        Me.GroupBox16.Controls.Add(Me.pulseMode1)
+        Me.GroupBox16.Location = New System.Drawing.Point(142, 46)
+        Me.GroupBox16.Name = "GroupBox16"
+        Me.GroupBox16.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.GroupBox16.Size = New System.Drawing.Size(118, 70)
+        Me.GroupBox16.TabIndex = 15
+        Me.GroupBox16.TabStop = False
+        Me.GroupBox16.Text = "脉冲输出方式"
+        '
+        'pulseMode2
+        '
+        Me.pulseMode2.AutoSize = True
+        Me.pulseMode2.Checked = True
+        Me.pulseMode2.Location = New System.Drawing.Point(15, 41)
+        Me.pulseMode2.Name = "pulseMode2"
+        Me.pulseMode2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.pulseMode2.Size = New System.Drawing.Size(77, 16)
+        Me.pulseMode2.TabIndex = 8
+        Me.pulseMode2.TabStop = True
+        Me.pulseMode2.Text = "脉冲+方式"
+        Me.pulseMode2.UseVisualStyleBackColor = True
+        '
+        'pulseMode1
+        '
+        Me.pulseMode1.AutoSize = True
+        Me.pulseMode1.Location = New System.Drawing.Point(15, 23)
+        Me.pulseMode1.Name = "pulseMode1"
+        Me.pulseMode1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.pulseMode1.Size = New System.Drawing.Size(77, 16)
+        Me.pulseMode1.TabIndex = 8
+        Me.pulseMode1.Text = "脉冲+脉冲"
+        Me.pulseMode1.UseVisualStyleBackColor = True
+        '
+        'TabPage2
+        '
+        Me.TabPage2.AutoScroll = True
+        Me.TabPage2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TabPage2.Controls.Add(Me.BtnChangeV2)
+        Me.TabPage2.Controls.Add(Me.BtnStart2)
+        Me.TabPage2.Controls.Add(Me.GroupBox7)
+        Me.TabPage2.Controls.Add(Me.GroupBox6)
+        Me.TabPage2.Controls.Add(Me.GroupBox2)
+        Me.TabPage2.Location = New System.Drawing.Point(4, 24)
+        Me.TabPage2.Name = "TabPage2"
+        Me.TabPage2.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage2.Size = New System.Drawing.Size(862, 314)
+        Me.TabPage2.TabIndex = 1
+        Me.TabPage2.Text = "复合运动"
+        Me.TabPage2.UseVisualStyleBackColor = True
+        '
+        'BtnChangeV2
+        '
+        Me.BtnChangeV2.Location = New System.Drawing.Point(663, 255)
+        Me.BtnChangeV2.Name = "BtnChangeV2"
+        Me.BtnChangeV2.Size = New System.Drawing.Size(88, 33)
+        Me.BtnChangeV2.TabIndex = 4
+        Me.BtnChangeV2.Text = "变速"
+        Me.BtnChangeV2.UseVisualStyleBackColor = True
+        '
+        'BtnStart2
+        '
+        Me.BtnStart2.Location = New System.Drawing.Point(661, 211)
+        Me.BtnStart2.Name = "BtnStart2"
+        Me.BtnStart2.Size = New System.Drawing.Size(88, 33)
+        Me.BtnStart2.TabIndex = 3
+        Me.BtnStart2.Text = "启动"
+        Me.BtnStart2.UseVisualStyleBackColor = True
+        '
+        'GroupBox7
+        '
+        Me.GroupBox7.Controls.Add(Me.Motion2)
+        Me.GroupBox7.Controls.Add(Me.Motion1)
+        Me.GroupBox7.Location = New System.Drawing.Point(656, 139)
+        Me.GroupBox7.Name = "GroupBox7"
+        Me.GroupBox7.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.GroupBox7.Size = New System.Drawing.Size(111, 64)
+        Me.GroupBox7.TabIndex = 2
+        Me.GroupBox7.TabStop = False
+        '
+        'Motion2
+        '
+        Me.Motion2.AutoSize = True
+        Me.Motion2.Location = New System.Drawing.Point(13, 39)
+        Me.Motion2.Name = "Motion2"
+        Me.Motion2.Size = New System.Drawing.Size(71, 16)
+        Me.Motion2.TabIndex = 0
+        Me.Motion2.TabStop = True
+        Me.Motion2.Text = "直线插补"
+        Me.Motion2.UseVisualStyleBackColor = True
+        '
+        'Motion1
+        '
+        Me.Motion1.AutoSize = True
+        Me.Motion1.Location = New System.Drawing.Point(14, 17)
+        Me.Motion1.Name = "Motion1"
+        Me.Motion1.Size = New System.Drawing.Size(71, 16)
+        Me.Motion1.TabIndex = 0
+        Me.Motion1.TabStop = True
+        Me.Motion1.Text = "单轴运动"
+        Me.Motion1.UseVisualStyleBackColor = True
+        '
+        'GroupBox6
+        '
+        Me.GroupBox6.Controls.Add(Me.absolute)
+        Me.GroupBox6.Controls.Add(Me.relative)
+        Me.GroupBox6.Location = New System.Drawing.Point(656, 62)
+        Me.GroupBox6.Name = "GroupBox6"
+        Me.GroupBox6.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.GroupBox6.Size = New System.Drawing.Size(104, 64)
+        Me.GroupBox6.TabIndex = 2
+        Me.GroupBox6.TabStop = False
+        '
+        'absolute
+        '
+        Me.absolute.AutoSize = True
+        Me.absolute.Location = New System.Drawing.Point(6, 40)
+        Me.absolute.Name = "absolute"
+        Me.absolute.Size = New System.Drawing.Size(71, 16)
+        Me.absolute.TabIndex = 0
+        Me.absolute.TabStop = True
+        Me.absolute.Text = "绝对运动"
+        Me.absolute.UseVisualStyleBackColor = True
+        '
+        'relative
+        '
+        Me.relative.AutoSize = True
+        Me.relative.Location = New System.Drawing.Point(7, 17)
+        Me.relative.Name = "relative"
+        Me.relative.Size = New System.Drawing.Size(71, 16)
+        Me.relative.TabIndex = 0
+        Me.relative.TabStop = True
+        Me.relative.Text = "相对运动"
+        Me.relative.UseVisualStyleBackColor = True
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Controls.Add(Me.VAcc_C)
+        Me.GroupBox2.Controls.Add(Me.VAcc_B)
+        Me.GroupBox2.Controls.Add(Me.VAcc_A)
+        Me.GroupBox2.Controls.Add(Me.VAcc_Z)
+        Me.GroupBox2.Controls.Add(Me.VAcc_Y)
+        Me.GroupBox2.Controls.Add(Me.VAcc_X)
+        Me.GroupBox2.Controls.Add(Me.Label22)
+        Me.GroupBox2.Controls.Add(Me.Label23)
+        Me.GroupBox2.Controls.Add(Me.TAccC)
+        Me.GroupBox2.Controls.Add(Me.TAccB)
+        Me.GroupBox2.Controls.Add(Me.Speed_C1)
+        Me.GroupBox2.Controls.Add(Me.Speed_B1)
+        Me.GroupBox2.Controls.Add(Me.StartV_C1)
+        Me.GroupBox2.Controls.Add(Me.StartV_B1)
+        Me.GroupBox2.Controls.Add(Me.Label10)
+        Me.GroupBox2.Controls.Add(Me.Label11)
+        Me.GroupBox2.Controls.Add(Me.PictureBox34)
+        Me.GroupBox2.Controls.Add(Me.Label12)
+        Me.GroupBox2.Controls.Add(Me.PictureBox25)
+        Me.GroupBox2.Controls.Add(Me.Label13)
+        Me.GroupBox2.Controls.Add(Me.PictureBox26)
+        Me.GroupBox2.Controls.Add(Me.PictureBox27)
+        Me.GroupBox2.Controls.Add(Me.PictureBox56)
+        Me.GroupBox2.Controls.Add(Me.PictureBox52)
+        Me.GroupBox2.Controls.Add(Me.PictureBox51)
+        Me.GroupBox2.Controls.Add(Me.PictureBox28)
+        Me.GroupBox2.Controls.Add(Me.PictureBox53)
+        Me.GroupBox2.Controls.Add(Me.PictureBox54)
+        Me.GroupBox2.Controls.Add(Me.PictureBox29)
+        Me.GroupBox2.Controls.Add(Me.PictureBox30)
+        Me.GroupBox2.Controls.Add(Me.PictureBox31)
+        Me.GroupBox2.Controls.Add(Me.PictureBox32)
+        Me.GroupBox2.Controls.Add(Me.PictureBox33)
+        Me.GroupBox2.Controls.Add(Me.TAccA)
+        Me.GroupBox2.Controls.Add(Me.TAccZ)
+        Me.GroupBox2.Controls.Add(Me.Speed_A1)
+        Me.GroupBox2.Controls.Add(Me.TAccY)
+        Me.GroupBox2.Controls.Add(Me.Speed_Z1)
+        Me.GroupBox2.Controls.Add(Me.StartV_A1)
+        Me.GroupBox2.Controls.Add(Me.Speed_Y1)
+        Me.GroupBox2.Controls.Add(Me.StartV_Z1)
+        Me.GroupBox2.Controls.Add(Me.TAccX)
+        Me.GroupBox2.Controls.Add(Me.StartV_Y1)
+        Me.GroupBox2.Controls.Add(Me.Speed_X1)
+        Me.GroupBox2.Controls.Add(Me.StartV_X1)
+        Me.GroupBox2.Controls.Add(Me.Label29)
+        Me.GroupBox2.Controls.Add(Me.Label3)
+        Me.GroupBox2.Controls.Add(Me.Label4)
+        Me.GroupBox2.Controls.Add(Me.Label5)
+        Me.GroupBox2.Controls.Add(Me.Label6)
+        Me.GroupBox2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.GroupBox2.Location = New System.Drawing.Point(86, 6)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(492, 286)
+        Me.GroupBox2.TabIndex = 1
+        Me.GroupBox2.TabStop = False
+        '
+        'VAcc_C
+        '
+        Me.VAcc_C.Location = New System.Drawing.Point(402, 254)
+        Me.VAcc_C.Name = "VAcc_C"
+        Me.VAcc_C.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.VAcc_C.Size = New System.Drawing.Size(75, 21)
+        Me.VAcc_C.TabIndex = 16
+        Me.VAcc_C.Text = "500"
+        '
+        'VAcc_B
+        '
+        Me.VAcc_B.Location = New System.Drawing.Point(402, 214)
+        Me.VAcc_B.Name = "VAcc_B"
+        Me.VAcc_B.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.VAcc_B.Size = New System.Drawing.Size(75, 21)
+        Me.VAcc_B.TabIndex = 16
+        Me.VAcc_B.Text = "500"
+        '
+        'VAcc_A
+        '
+        Me.VAcc_A.Location = New System.Drawing.Point(402, 167)
+        Me.VAcc_A.Name = "VAcc_A"
+        Me.VAcc_A.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.VAcc_A.Size = New System.Drawing.Size(75, 21)
+        Me.VAcc_A.TabIndex = 16
+        Me.VAcc_A.Text = "500"
+        '
+        'VAcc_Z
+        '
+        Me.VAcc_Z.Location = New System.Drawing.Point(402, 131)
+        Me.VAcc_Z.Name = "VAcc_Z"
+        Me.VAcc_Z.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.VAcc_Z.Size = New System.Drawing.Size(75, 21)
+        Me.VAcc_Z.TabIndex = 16
+        Me.VAcc_Z.Text = "500"
+        '
+        'VAcc_Y
+        '
+        Me.VAcc_Y.Location = New System.Drawing.Point(402, 94)
+        Me.VAcc_Y.Name = "VAcc_Y"
+        Me.VAcc_Y.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.VAcc_Y.Size = New System.Drawing.Size(75, 21)
+        Me.VAcc_Y.TabIndex = 16
+        Me.VAcc_Y.Text = "500"
+        '
+        'VAcc_X
+        '
+        Me.VAcc_X.Location = New System.Drawing.Point(402, 57)
+        Me.VAcc_X.Name = "VAcc_X"
+        Me.VAcc_X.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.VAcc_X.Size = New System.Drawing.Size(75, 21)
+        Me.VAcc_X.TabIndex = 16
+        Me.VAcc_X.Text = "500"
+        '
+        'Label22
+        '
+        Me.Label22.AutoSize = True
+        Me.Label22.Location = New System.Drawing.Point(20, 217)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(11, 12)
+        Me.Label22.TabIndex = 15
+        Me.Label22.Text = "B"
+        '
+        'Label23
+        '
+        Me.Label23.AutoSize = True
+        Me.Label23.Location = New System.Drawing.Point(20, 257)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(11, 12)
+        Me.Label23.TabIndex = 14
+        Me.Label23.Text = "C"
+        '
+        'TAccC
+        '
+        Me.TAccC.Location = New System.Drawing.Point(288, 252)
+        Me.TAccC.Name = "TAccC"
+        Me.TAccC.Size = New System.Drawing.Size(75, 21)
+        Me.TAccC.TabIndex = 12
+        Me.TAccC.Text = "0.1"
+        Me.TAccC.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'TAccB
+        '
+        Me.TAccB.Location = New System.Drawing.Point(288, 212)
+        Me.TAccB.Name = "TAccB"
+        Me.TAccB.Size = New System.Drawing.Size(75, 21)
+        Me.TAccB.TabIndex = 13
+        Me.TAccB.Text = "0.1"
+        Me.TAccB.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Speed_C1
+        '
+        Me.Speed_C1.Location = New System.Drawing.Point(188, 252)
+        Me.Speed_C1.Name = "Speed_C1"
+        Me.Speed_C1.Size = New System.Drawing.Size(75, 21)
+        Me.Speed_C1.TabIndex = 9
+        Me.Speed_C1.Text = "2000"
+        Me.Speed_C1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Speed_B1
+        '
+        Me.Speed_B1.Location = New System.Drawing.Point(188, 212)
+        Me.Speed_B1.Name = "Speed_B1"
+        Me.Speed_B1.Size = New System.Drawing.Size(75, 21)
+        Me.Speed_B1.TabIndex = 8
+        Me.Speed_B1.Text = "2000"
+        Me.Speed_B1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'StartV_C1
+        '
+        Me.StartV_C1.Location = New System.Drawing.Point(75, 252)
+        Me.StartV_C1.Name = "StartV_C1"
+        Me.StartV_C1.Size = New System.Drawing.Size(75, 21)
+        Me.StartV_C1.TabIndex = 11
+        Me.StartV_C1.Text = "1000"
+        Me.StartV_C1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'StartV_B1
+        '
+        Me.StartV_B1.Location = New System.Drawing.Point(75, 212)
+        Me.StartV_B1.Name = "StartV_B1"
+        Me.StartV_B1.Size = New System.Drawing.Size(75, 21)
+        Me.StartV_B1.TabIndex = 10
+        Me.StartV_B1.Text = "1000"
+        Me.StartV_B1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.Location = New System.Drawing.Point(21, 136)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(11, 12)
+        Me.Label10.TabIndex = 6
+        Me.Label10.Text = "Z"
+        '
+        'Label11
+        '
+        Me.Label11.AutoSize = True
+        Me.Label11.Location = New System.Drawing.Point(21, 103)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(11, 12)
+        Me.Label11.TabIndex = 7
+        Me.Label11.Text = "Y"
+        '
+        'PictureBox34
+        '
+        Me.PictureBox34.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox34.Location = New System.Drawing.Point(494, 14)
+        Me.PictureBox34.Name = "PictureBox34"
+        Me.PictureBox34.Size = New System.Drawing.Size(1, 200)
+        Me.PictureBox34.TabIndex = 1
+        Me.PictureBox34.TabStop = False
+        '
+        'Label12
+        '
+        Me.Label12.AutoSize = True
+        Me.Label12.Location = New System.Drawing.Point(21, 65)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(11, 12)
+        Me.Label12.TabIndex = 4
+        Me.Label12.Text = "X"
+        '
+        'PictureBox25
+        '
+        Me.PictureBox25.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox25.Location = New System.Drawing.Point(387, 13)
+        Me.PictureBox25.Name = "PictureBox25"
+        Me.PictureBox25.Size = New System.Drawing.Size(1, 200)
+        Me.PictureBox25.TabIndex = 1
+        Me.PictureBox25.TabStop = False
+        '
+        'Label13
+        '
+        Me.Label13.AutoSize = True
+        Me.Label13.Location = New System.Drawing.Point(21, 176)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(11, 12)
+        Me.Label13.TabIndex = 5
+        Me.Label13.Text = "A"
+        '
+        'PictureBox26
+        '
+        Me.PictureBox26.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        '
+        'PictureBox26
+        '
+        Me.PictureBox26.Location = New System.Drawing.Point(275, 13)
+        Me.PictureBox26.Name = "PictureBox26"
+        Me.PictureBox26.Size = New System.Drawing.Size(1, 200)
+        Me.PictureBox26.TabIndex = 1
+        Me.PictureBox26.TabStop = False
+        '
+        'PictureBox27
+        '
+        Me.PictureBox27.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox27.Location = New System.Drawing.Point(170, 14)
+        Me.PictureBox27.Name = "PictureBox27"
+        Me.PictureBox27.Size = New System.Drawing.Size(1, 200)
+        Me.PictureBox27.TabIndex = 1
+        Me.PictureBox27.TabStop = False
+        '
+        'PictureBox56
+        '
+        Me.PictureBox56.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox56.Location = New System.Drawing.Point(387, 20)
+        Me.PictureBox56.Name = "PictureBox56"
+        Me.PictureBox56.Size = New System.Drawing.Size(1, 271)
+        Me.PictureBox56.TabIndex = 1
+        Me.PictureBox56.TabStop = False
+        '
+        'PictureBox52
+        '
+        Me.PictureBox52.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox52.Location = New System.Drawing.Point(275, 20)
+        Me.PictureBox52.Name = "PictureBox52"
+        Me.PictureBox52.Size = New System.Drawing.Size(1, 271)
+        Me.PictureBox52.TabIndex = 1
+        Me.PictureBox52.TabStop = False
+        '
+        'PictureBox51
+        '
+        Me.PictureBox51.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox51.Location = New System.Drawing.Point(170, 20)
+        Me.PictureBox51.Name = "PictureBox51"
+        Me.PictureBox51.Size = New System.Drawing.Size(1, 271)
+        Me.PictureBox51.TabIndex = 1
+        Me.PictureBox51.TabStop = False
+        '
+        'PictureBox28
+        '
+        Me.PictureBox28.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox28.Location = New System.Drawing.Point(56, 14)
+        Me.PictureBox28.Name = "PictureBox28"
+        Me.PictureBox28.Size = New System.Drawing.Size(1, 271)
+        Me.PictureBox28.TabIndex = 1
+        Me.PictureBox28.TabStop = False
+        '
+        'PictureBox53
+        '
+        Me.PictureBox53.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox53.Location = New System.Drawing.Point(-2, 242)
+        Me.PictureBox53.Name = "PictureBox53"
+        Me.PictureBox53.Size = New System.Drawing.Size(593, 1)
+        Me.PictureBox53.TabIndex = 1
+        Me.PictureBox53.TabStop = False
+        '
+        'PictureBox54
+        '
+        Me.PictureBox54.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox54.Location = New System.Drawing.Point(3, 161)
+        Me.PictureBox54.Name = "PictureBox54"
+        Me.PictureBox54.Size = New System.Drawing.Size(593, 1)
+        Me.PictureBox54.TabIndex = 1
+        Me.PictureBox54.TabStop = False
+        '
+        'PictureBox29
+        '
+        Me.PictureBox29.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox29.Location = New System.Drawing.Point(-2, 204)
+        Me.PictureBox29.Name = "PictureBox29"
+        Me.PictureBox29.Size = New System.Drawing.Size(593, 1)
+        Me.PictureBox29.TabIndex = 1
+        Me.PictureBox29.TabStop = False
+        '
+        'PictureBox30
+        '
+        Me.PictureBox30.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox30.Location = New System.Drawing.Point(5, 124)
+        Me.PictureBox30.Name = "PictureBox30"
+        Me.PictureBox30.Size = New System.Drawing.Size(593, 1)
+        Me.PictureBox30.TabIndex = 1
+        Me.PictureBox30.TabStop = False
+        '
+        'PictureBox31
+        '
+        Me.PictureBox31.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox31.Location = New System.Drawing.Point(5, 89)
+        Me.PictureBox31.Name = "PictureBox31"
+        Me.PictureBox31.Size = New System.Drawing.Size(593, 1)
+        Me.PictureBox31.TabIndex = 1
+        Me.PictureBox31.TabStop = False
+        '
+        'PictureBox32
+        '
+        Me.PictureBox32.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox32.Location = New System.Drawing.Point(35, 205)
+        Me.PictureBox32.Name = "PictureBox32"
+        Me.PictureBox32.Size = New System.Drawing.Size(0, 0)
+        Me.PictureBox32.TabIndex = 1
+        Me.PictureBox32.TabStop = False
+        '
+        'PictureBox33
+        '
+        Me.PictureBox33.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox33.Location = New System.Drawing.Point(5, 49)
+        Me.PictureBox33.Name = "PictureBox33"
+        Me.PictureBox33.Size = New System.Drawing.Size(593, 1)
+        Me.PictureBox33.TabIndex = 1
+        Me.PictureBox33.TabStop = False
+        '
+        'TAccA
+        '
+        Me.TAccA.Location = New System.Drawing.Point(289, 171)
+        Me.TAccA.Name = "TAccA"
+        Me.TAccA.Size = New System.Drawing.Size(75, 21)
+        Me.TAccA.TabIndex = 1
+        Me.TAccA.Text = "0.1"
+        Me.TAccA.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'TAccZ
+        '
+        Me.TAccZ.Location = New System.Drawing.Point(289, 131)
+        Me.TAccZ.Name = "TAccZ"
+        Me.TAccZ.Size = New System.Drawing.Size(75, 21)
+        Me.TAccZ.TabIndex = 1
+        Me.TAccZ.Text = "0.1"
+        Me.TAccZ.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Speed_A1
+        '
+        Me.Speed_A1.Location = New System.Drawing.Point(189, 171)
+        Me.Speed_A1.Name = "Speed_A1"
+        Me.Speed_A1.Size = New System.Drawing.Size(75, 21)
+        Me.Speed_A1.TabIndex = 1
+        Me.Speed_A1.Text = "2000"
+        Me.Speed_A1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'TAccY
+        '
+        Me.TAccY.Location = New System.Drawing.Point(289, 98)
+        Me.TAccY.Name = "TAccY"
+        Me.TAccY.Size = New System.Drawing.Size(75, 21)
+        Me.TAccY.TabIndex = 1
+        Me.TAccY.Text = "0.1"
+        Me.TAccY.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Speed_Z1
+        '
+        Me.Speed_Z1.Location = New System.Drawing.Point(189, 131)
+        Me.Speed_Z1.Name = "Speed_Z1"
+        Me.Speed_Z1.Size = New System.Drawing.Size(75, 21)
+        Me.Speed_Z1.TabIndex = 1
+        Me.Speed_Z1.Text = "2000"
+        Me.Speed_Z1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'StartV_A1
+        '
+        Me.StartV_A1.Location = New System.Drawing.Point(76, 171)
+        Me.StartV_A1.Name = "StartV_A1"
+        Me.StartV_A1.Size = New System.Drawing.Size(75, 21)
+        Me.StartV_A1.TabIndex = 1
+        Me.StartV_A1.Text = "1000"
+        Me.StartV_A1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Speed_Y1
+        '
+        Me.Speed_Y1.Location = New System.Drawing.Point(189, 98)
+        Me.Speed_Y1.Name = "Speed_Y1"
+        Me.Speed_Y1.Size = New System.Drawing.Size(75, 21)
+        Me.Speed_Y1.TabIndex = 1
+        Me.Speed_Y1.Text = "2000"
+        Me.Speed_Y1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'StartV_Z1
+        '
+        Me.StartV_Z1.Location = New System.Drawing.Point(76, 131)
+        Me.StartV_Z1.Name = "StartV_Z1"
+        Me.StartV_Z1.Size = New System.Drawing.Size(75, 21)
+        Me.StartV_Z1.TabIndex = 1
+        Me.StartV_Z1.Text = "1000"
+        Me.StartV_Z1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'TAccX
+        '
+        Me.TAccX.Location = New System.Drawing.Point(287, 57)
+        Me.TAccX.Name = "TAccX"
+        Me.TAccX.Size = New System.Drawing.Size(75, 21)
+        Me.TAccX.TabIndex = 1
+        Me.TAccX.Text = "0.1"
+        Me.TAccX.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'StartV_Y1
+        '
+        Me.StartV_Y1.Location = New System.Drawing.Point(76, 98)
+        Me.StartV_Y1.Name = "StartV_Y1"
+        Me.StartV_Y1.Size = New System.Drawing.Size(75, 21)
+        Me.StartV_Y1.TabIndex = 1
+        Me.StartV_Y1.Text = "1000"
+        Me.StartV_Y1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Speed_X1
+        '
+        Me.Speed_X1.Location = New System.Drawing.Point(189, 60)
+        Me.Speed_X1.Name = "Speed_X1"
+        Me.Speed_X1.Size = New System.Drawing.Size(75, 21)
+        Me.Speed_X1.TabIndex = 1
+        Me.Speed_X1.Text = "2000"
+        Me.Speed_X1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'StartV_X1
+        '
+        Me.StartV_X1.Location = New System.Drawing.Point(76, 60)
+        Me.StartV_X1.Name = "StartV_X1"
+        Me.StartV_X1.Size = New System.Drawing.Size(75, 21)
+        Me.StartV_X1.TabIndex = 1
+        Me.StartV_X1.Text = "1000"
+        Me.StartV_X1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Label29
+        '
+        Me.Label29.AutoSize = True
+        Me.Label29.Location = New System.Drawing.Point(402, 24)
+        Me.Label29.Name = "Label29"
+        Me.Label29.Size = New System.Drawing.Size(77, 12)
+        Me.Label29.TabIndex = 0
+        Me.Label29.Text = "加速度变化率"
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(306, 24)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(53, 12)
+        Me.Label3.TabIndex = 0
+        Me.Label3.Text = "加速时间"
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(200, 24)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(53, 12)
+        Me.Label4.TabIndex = 0
+        Me.Label4.Text = "驱动速度"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Location = New System.Drawing.Point(20, 24)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(29, 12)
+        Me.Label5.TabIndex = 0
+        Me.Label5.Text = "轴号"
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Location = New System.Drawing.Point(87, 24)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(53, 12)
+        Me.Label6.TabIndex = 0
+        Me.Label6.Text = "初始速度"
+        '
+        'TabPage1
+        '
+        Me.TabPage1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TabPage1.Controls.Add(Me.GroupBox24)
+        Me.TabPage1.Controls.Add(Me.BtnChangeV1)
+        Me.TabPage1.Controls.Add(Me.Return0)
+        Me.TabPage1.Controls.Add(Me.GroupBox3)
+        Me.TabPage1.Controls.Add(Me.MotioType)
+        Me.TabPage1.Controls.Add(Me.BasicMotionPara)
+        Me.TabPage1.Location = New System.Drawing.Point(4, 24)
+        Me.TabPage1.Name = "TabPage1"
+        Me.TabPage1.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage1.Size = New System.Drawing.Size(862, 314)
+        Me.TabPage1.TabIndex = 0
+        Me.TabPage1.Text = "基本运动"
+        Me.TabPage1.UseVisualStyleBackColor = True
+        '
+        'GroupBox24
+        '
+        Me.GroupBox24.Controls.Add(Me.Panel1)
+        Me.GroupBox24.Location = New System.Drawing.Point(711, 167)
+        Me.GroupBox24.Name = "GroupBox24"
+        Me.GroupBox24.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.GroupBox24.Size = New System.Drawing.Size(97, 82)
+        Me.GroupBox24.TabIndex = 6
+        Me.GroupBox24.TabStop = False
+        Me.GroupBox24.Text = "连续运动方向"
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.ConMoveN)
+        Me.Panel1.Controls.Add(Me.ConMoveP)
+        Me.Panel1.Location = New System.Drawing.Point(6, 16)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(69, 64)
+        Me.Panel1.TabIndex = 0
+        '
+        'ConMoveN
+        '
+        Me.ConMoveN.AutoSize = True
+        Me.ConMoveN.Location = New System.Drawing.Point(6, 37)
+        Me.ConMoveN.Name = "ConMoveN"
+        Me.ConMoveN.Size = New System.Drawing.Size(47, 16)
+        Me.ConMoveN.TabIndex = 1
+        Me.ConMoveN.Text = "负向"
+        Me.ConMoveN.UseVisualStyleBackColor = True
+        '
+        'ConMoveP
+        '
+        Me.ConMoveP.AutoSize = True
+        Me.ConMoveP.Checked = True
+        Me.ConMoveP.Location = New System.Drawing.Point(6, 8)
+        Me.ConMoveP.Name = "ConMoveP"
+        Me.ConMoveP.Size = New System.Drawing.Size(47, 16)
+        Me.ConMoveP.TabIndex = 0
+        Me.ConMoveP.TabStop = True
+        Me.ConMoveP.Text = "正向"
+        Me.ConMoveP.UseVisualStyleBackColor = True
+        '
+        'BtnChangeV1
+        '
+        Me.BtnChangeV1.Location = New System.Drawing.Point(507, 271)
+        Me.BtnChangeV1.Name = "BtnChangeV1"
+        Me.BtnChangeV1.Size = New System.Drawing.Size(82, 26)
+        Me.BtnChangeV1.TabIndex = 5
+        Me.BtnChangeV1.Text = "变速"
+        Me.BtnChangeV1.UseVisualStyleBackColor = True
+        '
+        'Return0
+        '
+        Me.Return0.Location = New System.Drawing.Point(602, 271)
+        Me.Return0.Name = "Return0"
+        Me.Return0.Size = New System.Drawing.Size(82, 26)
+        Me.Return0.TabIndex = 4
+        Me.Return0.Text = "回原点"
+        Me.Return0.UseVisualStyleBackColor = True
+        '
+        'GroupBox3
+        '
+        Me.GroupBox3.Controls.Add(Me.CheckManual)
+        Me.GroupBox3.Controls.Add(Me.m_bManualContinue)
+        Me.GroupBox3.Location = New System.Drawing.Point(512, 51)
+        Me.GroupBox3.Name = "GroupBox3"
+        Me.GroupBox3.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.GroupBox3.Size = New System.Drawing.Size(185, 89)
+        Me.GroupBox3.TabIndex = 3
+        Me.GroupBox3.TabStop = False
+        '
+        'CheckManual
+        '
+        Me.CheckManual.Appearance = System.Windows.Forms.Appearance.Button
+        Me.CheckManual.AutoSize = True
+        Me.CheckManual.Location = New System.Drawing.Point(29, 51)
+        Me.CheckManual.Name = "CheckManual"
+        Me.CheckManual.Size = New System.Drawing.Size(87, 22)
+        Me.CheckManual.TabIndex = 2
+        Me.CheckManual.Text = "启用手轮驱动"
+        Me.CheckManual.UseVisualStyleBackColor = True
+        '
+        'm_bManualContinue
+        '
+        Me.m_bManualContinue.AutoSize = True
+        Me.m_bManualContinue.Location = New System.Drawing.Point(44, 22)
+        Me.m_bManualContinue.Name = "m_bManualContinue"
+        Me.m_bManualContinue.Size = New System.Drawing.Size(72, 16)
+        Me.m_bManualContinue.TabIndex = 0
+        Me.m_bManualContinue.Text = "手动连续"
+        Me.m_bManualContinue.UseVisualStyleBackColor = True
+        '
+        'MotioType
+        '
+        Me.MotioType.Controls.Add(Me.Start)
+        Me.MotioType.Controls.Add(Me.LineInp)
+        Me.MotioType.Controls.Add(Me.Cmove)
+        Me.MotioType.Controls.Add(Me.Pmove)
+        Me.MotioType.Location = New System.Drawing.Point(512, 157)
+        Me.MotioType.Name = "MotioType"
+        Me.MotioType.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.MotioType.Size = New System.Drawing.Size(185, 107)
+        Me.MotioType.TabIndex = 2
+        Me.MotioType.TabStop = False
+        Me.MotioType.Text = "运动类型"
+        '
+        'Start
+        '
+        Me.Start.Location = New System.Drawing.Point(111, 40)
+        Me.Start.Name = "Start"
+        Me.Start.Size = New System.Drawing.Size(61, 27)
+        Me.Start.TabIndex = 4
+        Me.Start.Text = "启动"
+        Me.Start.UseVisualStyleBackColor = True
+        '
+        'LineInp
+        '
+        Me.LineInp.AutoSize = True
+        Me.LineInp.Location = New System.Drawing.Point(20, 66)
+        Me.LineInp.Name = "LineInp"
+        Me.LineInp.Size = New System.Drawing.Size(71, 16)
+        Me.LineInp.TabIndex = 2
+        Me.LineInp.TabStop = True
+        Me.LineInp.Text = "直线插补"
+        Me.LineInp.UseVisualStyleBackColor = True
+        '
+        'Cmove
+        '
+        Me.Cmove.AutoSize = True
+        Me.Cmove.Location = New System.Drawing.Point(20, 45)
+        Me.Cmove.Name = "Cmove"
+        Me.Cmove.Size = New System.Drawing.Size(71, 16)
+        Me.Cmove.TabIndex = 1
+        Me.Cmove.TabStop = True
+        Me.Cmove.Text = "连续运动"
+        Me.Cmove.UseVisualStyleBackColor = True
+        '
+        'Pmove
+        '
+        Me.Pmove.AutoSize = True
+        Me.Pmove.Location = New System.Drawing.Point(20, 23)
+        Me.Pmove.Name = "Pmove"
+        Me.Pmove.Size = New System.Drawing.Size(47, 16)
+        Me.Pmove.TabIndex = 0
+        Me.Pmove.TabStop = True
+        Me.Pmove.Text = "联动"
+        Me.Pmove.UseVisualStyleBackColor = True
+        '
+        'BasicMotionPara
+        '
+        Me.BasicMotionPara.Controls.Add(Me.Label21)
+        Me.BasicMotionPara.Controls.Add(Me.Label_AxiC1)
+        Me.BasicMotionPara.Controls.Add(Me.PictureBox7)
+        Me.BasicMotionPara.Controls.Add(Me.PictureBox6)
+        Me.BasicMotionPara.Controls.Add(Me.PictureBox5)
+        Me.BasicMotionPara.Controls.Add(Me.PictureBox40)
+        Me.BasicMotionPara.Controls.Add(Me.PictureBox39)
+        Me.BasicMotionPara.Controls.Add(Me.PictureBox4)
+        Me.BasicMotionPara.Controls.Add(Me.Acc_C)
+        Me.BasicMotionPara.Controls.Add(Me.PictureBox3)
+        Me.BasicMotionPara.Controls.Add(Me.Acc_B)
+        Me.BasicMotionPara.Controls.Add(Me.Label_AxiZ1)
+        Me.BasicMotionPara.Controls.Add(Me.PictureBox2)
+        Me.BasicMotionPara.Controls.Add(Me.Speed_C)
+        Me.BasicMotionPara.Controls.Add(Me.Label_AxiY1)
+        Me.BasicMotionPara.Controls.Add(Me.PictureBox10)
+        Me.BasicMotionPara.Controls.Add(Me.Speed_B)
+        Me.BasicMotionPara.Controls.Add(Me.Label_AxiX1)
+        Me.BasicMotionPara.Controls.Add(Me.StartV_B)
+        Me.BasicMotionPara.Controls.Add(Me.line1)
+        Me.BasicMotionPara.Controls.Add(Me.StartV_C)
+        Me.BasicMotionPara.Controls.Add(Me.Label_AxiA1)
+        Me.BasicMotionPara.Controls.Add(Me.Acc_A)
+        Me.BasicMotionPara.Controls.Add(Me.Acc_Z)
+        Me.BasicMotionPara.Controls.Add(Me.Speed_A)
+        Me.BasicMotionPara.Controls.Add(Me.Acc_Y)
+        Me.BasicMotionPara.Controls.Add(Me.Speed_Z)
+        Me.BasicMotionPara.Controls.Add(Me.StartV_A)
+        Me.BasicMotionPara.Controls.Add(Me.Speed_Y)
+        Me.BasicMotionPara.Controls.Add(Me.StartV_Z)
+        Me.BasicMotionPara.Controls.Add(Me.Acc_X)
+        Me.BasicMotionPara.Controls.Add(Me.StartV_Y)
+        Me.BasicMotionPara.Controls.Add(Me.Speed_X)
+        Me.BasicMotionPara.Controls.Add(Me.StartV_X)
+        Me.BasicMotionPara.Controls.Add(Me.Label_Acc1)
+        Me.BasicMotionPara.Controls.Add(Me.Label_Speed1)
+        Me.BasicMotionPara.Controls.Add(Me.Lable_AxiNo1)
+        Me.BasicMotionPara.Controls.Add(Me.Label_StartV1)
+        Me.BasicMotionPara.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BasicMotionPara.Location = New System.Drawing.Point(71, 6)
+        Me.BasicMotionPara.Name = "BasicMotionPara"
+        Me.BasicMotionPara.Size = New System.Drawing.Size(378, 284)
+        Me.BasicMotionPara.TabIndex = 0
+        Me.BasicMotionPara.TabStop = False
+        '
+        'Label21
+        '
+        Me.Label21.AutoSize = True
+        Me.Label21.Location = New System.Drawing.Point(20, 214)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Size = New System.Drawing.Size(11, 12)
+        Me.Label21.TabIndex = 33
+        Me.Label21.Text = "B"
+        '
+        'Label_AxiC1
+        '
+        Me.Label_AxiC1.AutoSize = True
+        Me.Label_AxiC1.Location = New System.Drawing.Point(20, 252)
+        Me.Label_AxiC1.Name = "Label_AxiC1"
+        Me.Label_AxiC1.Size = New System.Drawing.Size(11, 12)
+        Me.Label_AxiC1.TabIndex = 32
+        Me.Label_AxiC1.Text = "C"
+        '
+        'PictureBox7
+        '
+        Me.PictureBox7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox7.Location = New System.Drawing.Point(277, 17)
+        Me.PictureBox7.Name = "PictureBox7"
+        Me.PictureBox7.Size = New System.Drawing.Size(1, 270)
+        Me.PictureBox7.TabIndex = 1
+        Me.PictureBox7.TabStop = False
+        '
+        'PictureBox6
+        '
+        Me.PictureBox6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox6.Location = New System.Drawing.Point(55, 11)
+        Me.PictureBox6.Name = "PictureBox6"
+        Me.PictureBox6.Size = New System.Drawing.Size(1, 270)
+        Me.PictureBox6.TabIndex = 1
+        Me.PictureBox6.TabStop = False
+        '
+        'PictureBox5
+        '
+        Me.PictureBox5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox5.Location = New System.Drawing.Point(174, 14)
+        Me.PictureBox5.Name = "PictureBox5"
+        Me.PictureBox5.Size = New System.Drawing.Size(1, 270)
+        Me.PictureBox5.TabIndex = 1
+        Me.PictureBox5.TabStop = False
+        '
+        'PictureBox40
+        '
+        Me.PictureBox40.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox40.Location = New System.Drawing.Point(1, 200)
+        Me.PictureBox40.Name = "PictureBox40"
+        Me.PictureBox40.Size = New System.Drawing.Size(493, 1)
+        Me.PictureBox40.TabIndex = 1
+        Me.PictureBox40.TabStop = False
+        '
+        'PictureBox39
+        '
+        Me.PictureBox39.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox39.Location = New System.Drawing.Point(1, 240)
+        Me.PictureBox39.Name = "PictureBox39"
+        Me.PictureBox39.Size = New System.Drawing.Size(493, 1)
+        Me.PictureBox39.TabIndex = 1
+        Me.PictureBox39.TabStop = False
+        '
+        'PictureBox4
+        '
+        Me.PictureBox4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox4.Location = New System.Drawing.Point(0, 161)
+        Me.PictureBox4.Name = "PictureBox4"
+        Me.PictureBox4.Size = New System.Drawing.Size(493, 1)
+        Me.PictureBox4.TabIndex = 1
+        Me.PictureBox4.TabStop = False
+        '
+        'Acc_C
+        '
+        Me.Acc_C.Location = New System.Drawing.Point(289, 248)
+        Me.Acc_C.Name = "Acc_C"
+        Me.Acc_C.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Acc_C.Size = New System.Drawing.Size(75, 21)
+        Me.Acc_C.TabIndex = 37
+        Me.Acc_C.Text = "1500"
+        '
+        'PictureBox3
+        '
+        Me.PictureBox3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox3.Location = New System.Drawing.Point(5, 124)
+        Me.PictureBox3.Name = "PictureBox3"
+        Me.PictureBox3.Size = New System.Drawing.Size(493, 1)
+        Me.PictureBox3.TabIndex = 1
+        Me.PictureBox3.TabStop = False
+        '
+        'Acc_B
+        '
+        Me.Acc_B.Location = New System.Drawing.Point(289, 208)
+        Me.Acc_B.Name = "Acc_B"
+        Me.Acc_B.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Acc_B.Size = New System.Drawing.Size(75, 21)
+        Me.Acc_B.TabIndex = 38
+        Me.Acc_B.Text = "1500"
+        '
+        'Label_AxiZ1
+        '
+        Me.Label_AxiZ1.AutoSize = True
+        Me.Label_AxiZ1.Location = New System.Drawing.Point(20, 135)
+        Me.Label_AxiZ1.Name = "Label_AxiZ1"
+        Me.Label_AxiZ1.Size = New System.Drawing.Size(11, 12)
+        Me.Label_AxiZ1.TabIndex = 0
+        Me.Label_AxiZ1.Text = "Z"
+        '
+        'PictureBox2
+        '
+        Me.PictureBox2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox2.Location = New System.Drawing.Point(5, 89)
+        Me.PictureBox2.Name = "PictureBox2"
+        Me.PictureBox2.Size = New System.Drawing.Size(493, 1)
+        Me.PictureBox2.TabIndex = 1
+        Me.PictureBox2.TabStop = False
+        '
+        'Speed_C
+        '
+        Me.Speed_C.Location = New System.Drawing.Point(189, 248)
+        Me.Speed_C.Name = "Speed_C"
+        Me.Speed_C.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Speed_C.Size = New System.Drawing.Size(75, 21)
+        Me.Speed_C.TabIndex = 39
+        Me.Speed_C.Text = "3000"
+        '
+        'Label_AxiY1
+        '
+        Me.Label_AxiY1.AutoSize = True
+        Me.Label_AxiY1.Location = New System.Drawing.Point(20, 102)
+        Me.Label_AxiY1.Name = "Label_AxiY1"
+        Me.Label_AxiY1.Size = New System.Drawing.Size(11, 12)
+        Me.Label_AxiY1.TabIndex = 0
+        Me.Label_AxiY1.Text = "Y"
+        '
+        'PictureBox10
+        '
+        Me.PictureBox10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox10.Location = New System.Drawing.Point(35, 205)
+        Me.PictureBox10.Name = "PictureBox10"
+        Me.PictureBox10.Size = New System.Drawing.Size(0, 0)
+        Me.PictureBox10.TabIndex = 1
+        Me.PictureBox10.TabStop = False
+        '
+        'Speed_B
+        '
+        Me.Speed_B.Location = New System.Drawing.Point(189, 208)
+        Me.Speed_B.Name = "Speed_B"
+        Me.Speed_B.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Speed_B.Size = New System.Drawing.Size(75, 21)
+        Me.Speed_B.TabIndex = 34
+        Me.Speed_B.Text = "3000"
+        '
+        'Label_AxiX1
+        '
+        Me.Label_AxiX1.AutoSize = True
+        Me.Label_AxiX1.Location = New System.Drawing.Point(20, 64)
+        Me.Label_AxiX1.Name = "Label_AxiX1"
+        Me.Label_AxiX1.Size = New System.Drawing.Size(11, 12)
+        Me.Label_AxiX1.TabIndex = 0
+        Me.Label_AxiX1.Text = "X"
+        '
+        'StartV_B
+        '
+        Me.StartV_B.Location = New System.Drawing.Point(76, 208)
+        Me.StartV_B.Name = "StartV_B"
+        Me.StartV_B.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.StartV_B.Size = New System.Drawing.Size(75, 21)
+        Me.StartV_B.TabIndex = 36
+        Me.StartV_B.Text = "1000"
+        '
+        'line1
+        '
+        Me.line1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.line1.Location = New System.Drawing.Point(5, 49)
+        Me.line1.Name = "line1"
+        Me.line1.Size = New System.Drawing.Size(493, 1)
+        Me.line1.TabIndex = 1
+        Me.line1.TabStop = False
+        '
+        'StartV_C
+        '
+        Me.StartV_C.Location = New System.Drawing.Point(76, 248)
+        Me.StartV_C.Name = "StartV_C"
+        Me.StartV_C.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.StartV_C.Size = New System.Drawing.Size(75, 21)
+        Me.StartV_C.TabIndex = 35
+        Me.StartV_C.Text = "1000"
+        '
+        'Label_AxiA1
+        '
+        Me.Label_AxiA1.AutoSize = True
+        Me.Label_AxiA1.Location = New System.Drawing.Point(20, 175)
+        Me.Label_AxiA1.Name = "Label_AxiA1"
+        Me.Label_AxiA1.Size = New System.Drawing.Size(11, 12)
+        Me.Label_AxiA1.TabIndex = 0
+        Me.Label_AxiA1.Text = "A"
+        '
+        'Acc_A
+        '
+        Me.Acc_A.Location = New System.Drawing.Point(289, 171)
+        Me.Acc_A.Name = "Acc_A"
+        Me.Acc_A.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Acc_A.Size = New System.Drawing.Size(75, 21)
+        Me.Acc_A.TabIndex = 1
+        Me.Acc_A.Text = "1500"
+        '
+        'Acc_Z
+        '
+        Me.Acc_Z.Location = New System.Drawing.Point(289, 131)
+        Me.Acc_Z.Name = "Acc_Z"
+        Me.Acc_Z.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Acc_Z.Size = New System.Drawing.Size(75, 21)
+        Me.Acc_Z.TabIndex = 1
+        Me.Acc_Z.Text = "1500"
+        '
+        'Speed_A
+        '
+        Me.Speed_A.Location = New System.Drawing.Point(189, 171)
+        Me.Speed_A.Name = "Speed_A"
+        Me.Speed_A.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Speed_A.Size = New System.Drawing.Size(75, 21)
+        Me.Speed_A.TabIndex = 1
+        Me.Speed_A.Text = "3000"
+        '
+        'Acc_Y
+        '
+        Me.Acc_Y.Location = New System.Drawing.Point(289, 98)
+        Me.Acc_Y.Name = "Acc_Y"
+        Me.Acc_Y.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Acc_Y.Size = New System.Drawing.Size(75, 21)
+        Me.Acc_Y.TabIndex = 1
+        Me.Acc_Y.Text = "1500"
+        '
+        'Speed_Z
+        '
+        Me.Speed_Z.Location = New System.Drawing.Point(189, 131)
+        Me.Speed_Z.Name = "Speed_Z"
+        Me.Speed_Z.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Speed_Z.Size = New System.Drawing.Size(75, 21)
+        Me.Speed_Z.TabIndex = 1
+        Me.Speed_Z.Text = "3000"
+        '
+        'StartV_A
+        '
+        Me.StartV_A.Location = New System.Drawing.Point(76, 171)
+        Me.StartV_A.Name = "StartV_A"
+        Me.StartV_A.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.StartV_A.Size = New System.Drawing.Size(75, 21)
+        Me.StartV_A.TabIndex = 1
+        Me.StartV_A.Text = "1000"
+        '
+        'Speed_Y
+        '
+        Me.Speed_Y.Location = New System.Drawing.Point(189, 98)
+        Me.Speed_Y.Name = "Speed_Y"
+        Me.Speed_Y.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Speed_Y.Size = New System.Drawing.Size(75, 21)
+        Me.Speed_Y.TabIndex = 1
+        Me.Speed_Y.Text = "3000"
+        '
+        'StartV_Z
+        '
+        Me.StartV_Z.Location = New System.Drawing.Point(76, 131)
+        Me.StartV_Z.Name = "StartV_Z"
+        Me.StartV_Z.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.StartV_Z.Size = New System.Drawing.Size(75, 21)
+        Me.StartV_Z.TabIndex = 1
+        Me.StartV_Z.Text = "1000"
+        '
+        'Acc_X
+        '
+        Me.Acc_X.Location = New System.Drawing.Point(289, 60)
+        Me.Acc_X.Name = "Acc_X"
+        Me.Acc_X.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Acc_X.Size = New System.Drawing.Size(75, 21)
+        Me.Acc_X.TabIndex = 1
+        Me.Acc_X.Text = "1500"
+        '
+        'StartV_Y
+        '
+        Me.StartV_Y.Location = New System.Drawing.Point(76, 98)
+        Me.StartV_Y.Name = "StartV_Y"
+        Me.StartV_Y.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.StartV_Y.Size = New System.Drawing.Size(75, 21)
+        Me.StartV_Y.TabIndex = 1
+        Me.StartV_Y.Text = "1000"
+        '
+        'Speed_X
+        '
+        Me.Speed_X.Location = New System.Drawing.Point(189, 60)
+        Me.Speed_X.Name = "Speed_X"
+        Me.Speed_X.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Speed_X.Size = New System.Drawing.Size(75, 21)
+        Me.Speed_X.TabIndex = 1
+        Me.Speed_X.Text = "3000"
+        '
+        'StartV_X
+        '
+        Me.StartV_X.Location = New System.Drawing.Point(76, 60)
+        Me.StartV_X.Name = "StartV_X"
+        Me.StartV_X.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.StartV_X.Size = New System.Drawing.Size(75, 21)
+        Me.StartV_X.TabIndex = 1
+        Me.StartV_X.Text = "1000"
+        '
+        'Label_Acc1
+        '
+        Me.Label_Acc1.AutoSize = True
+        Me.Label_Acc1.Location = New System.Drawing.Point(306, 24)
+        Me.Label_Acc1.Name = "Label_Acc1"
+        Me.Label_Acc1.Size = New System.Drawing.Size(41, 12)
+        Me.Label_Acc1.TabIndex = 0
+        Me.Label_Acc1.Text = "加速度"
+        '
+        'Label_Speed1
+        '
+        Me.Label_Speed1.AutoSize = True
+        Me.Label_Speed1.Location = New System.Drawing.Point(200, 24)
+        Me.Label_Speed1.Name = "Label_Speed1"
+        Me.Label_Speed1.Size = New System.Drawing.Size(53, 12)
+        Me.Label_Speed1.TabIndex = 0
+        Me.Label_Speed1.Text = "驱动速度"
+        '
+        'Lable_AxiNo1
+        '
+        Me.Lable_AxiNo1.AutoSize = True
+        Me.Lable_AxiNo1.Location = New System.Drawing.Point(20, 24)
+        Me.Lable_AxiNo1.Name = "Lable_AxiNo1"
+        Me.Lable_AxiNo1.Size = New System.Drawing.Size(29, 12)
+        Me.Lable_AxiNo1.TabIndex = 0
+        Me.Lable_AxiNo1.Text = "轴号"
+        '
+        'Label_StartV1
+        '
+        Me.Label_StartV1.AutoSize = True
+        Me.Label_StartV1.Location = New System.Drawing.Point(87, 24)
+        Me.Label_StartV1.Name = "Label_StartV1"
+        Me.Label_StartV1.Size = New System.Drawing.Size(53, 12)
+        Me.Label_StartV1.TabIndex = 0
+        Me.Label_StartV1.Text = "初始速度"
+        '
+        'TabControl1
+        '
+        Me.TabControl1.AccessibleRole = System.Windows.Forms.AccessibleRole.TitleBar
+        Me.TabControl1.Appearance = System.Windows.Forms.TabAppearance.FlatButtons
+        Me.TabControl1.Controls.Add(Me.TabPage1)
+        Me.TabControl1.Controls.Add(Me.TabPage2)
+        Me.TabControl1.Controls.Add(Me.TabPage5)
+        Me.TabControl1.Controls.Add(Me.TabPage4)
+        Me.TabControl1.Controls.Add(Me.TabPage6)
+        Me.TabControl1.Controls.Add(Me.TabPage3)
+        Me.TabControl1.Controls.Add(Me.TabPage7)
+        Me.TabControl1.ImeMode = System.Windows.Forms.ImeMode.Disable
+        Me.TabControl1.Location = New System.Drawing.Point(2, 60)
+        Me.TabControl1.Name = "TabControl1"
+        Me.TabControl1.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.TabControl1.SelectedIndex = 0
+        Me.TabControl1.Size = New System.Drawing.Size(870, 342)
+        Me.TabControl1.TabIndex = 4
+        '
+        'TabPage3
+        '
+        Me.TabPage3.Controls.Add(Me.BtnFifoInp)
+        Me.TabPage3.Controls.Add(Me.CmdNum)
+        Me.TabPage3.Controls.Add(Me.Label20)
+        Me.TabPage3.Controls.Add(Me.GroupBox8)
+        Me.TabPage3.Location = New System.Drawing.Point(4, 24)
+        Me.TabPage3.Name = "TabPage3"
+        Me.TabPage3.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage3.Size = New System.Drawing.Size(862, 314)
+        Me.TabPage3.TabIndex = 6
+        Me.TabPage3.Text = "缓存插补"
+        Me.TabPage3.UseVisualStyleBackColor = True
+        '
+        'BtnFifoInp
+        '
+        Me.BtnFifoInp.Location = New System.Drawing.Point(527, 142)
+        Me.BtnFifoInp.Name = "BtnFifoInp"
+        Me.BtnFifoInp.Size = New System.Drawing.Size(96, 27)
+        Me.BtnFifoInp.TabIndex = 0
+        Me.BtnFifoInp.Text = "缓存插补"
+        Me.BtnFifoInp.UseVisualStyleBackColor = True
+        '
+        'CmdNum
+        '
+        Me.CmdNum.Location = New System.Drawing.Point(592, 107)
+        Me.CmdNum.Name = "CmdNum"
+        Me.CmdNum.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.CmdNum.Size = New System.Drawing.Size(76, 21)
+        Me.CmdNum.TabIndex = 7
+        Me.CmdNum.Text = "50"
+        '
+        'Label20
+        '
+        Me.Label20.AutoSize = True
+        Me.Label20.Location = New System.Drawing.Point(525, 111)
+        Me.Label20.Name = "Label20"
+        Me.Label20.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label20.Size = New System.Drawing.Size(65, 12)
+        Me.Label20.TabIndex = 6
+        Me.Label20.Text = "指令条数："
+        '
+        'GroupBox8
+        '
+        Me.GroupBox8.Controls.Add(Me.Label30)
+        Me.GroupBox8.Controls.Add(Me.PictureBox8)
+        Me.GroupBox8.Controls.Add(Me.Label31)
+        Me.GroupBox8.Controls.Add(Me.PictureBox59)
+        Me.GroupBox8.Controls.Add(Me.PictureBox23)
+        Me.GroupBox8.Controls.Add(Me.Speed_C2)
+        Me.GroupBox8.Controls.Add(Me.Speed_B2)
+        Me.GroupBox8.Controls.Add(Me.PictureBox58)
+        Me.GroupBox8.Controls.Add(Me.PictureBox57)
+        Me.GroupBox8.Controls.Add(Me.PictureBox24)
+        Me.GroupBox8.Controls.Add(Me.Pulse_C2)
+        Me.GroupBox8.Controls.Add(Me.PictureBox35)
+        Me.GroupBox8.Controls.Add(Me.Pulse_B2)
+        Me.GroupBox8.Controls.Add(Me.Label14)
+        Me.GroupBox8.Controls.Add(Me.PictureBox36)
+        Me.GroupBox8.Controls.Add(Me.Label15)
+        Me.GroupBox8.Controls.Add(Me.PictureBox37)
+        Me.GroupBox8.Controls.Add(Me.Label16)
+        Me.GroupBox8.Controls.Add(Me.PictureBox38)
+        Me.GroupBox8.Controls.Add(Me.Label17)
+        Me.GroupBox8.Controls.Add(Me.Speed_A2)
+        Me.GroupBox8.Controls.Add(Me.Speed_Z2)
+        Me.GroupBox8.Controls.Add(Me.Pulse_A2)
+        Me.GroupBox8.Controls.Add(Me.Speed_Y2)
+        Me.GroupBox8.Controls.Add(Me.Pulse_Z2)
+        Me.GroupBox8.Controls.Add(Me.Pulse_Y2)
+        Me.GroupBox8.Controls.Add(Me.Speed_X2)
+        Me.GroupBox8.Controls.Add(Me.Pulse_X2)
+        Me.GroupBox8.Controls.Add(Me.Label18)
+        Me.GroupBox8.Controls.Add(Me.Label19)
+        Me.GroupBox8.Controls.Add(Me.Label_SPulse)
+        Me.GroupBox8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.GroupBox8.Location = New System.Drawing.Point(168, 18)
+        Me.GroupBox8.Name = "GroupBox8"
+        Me.GroupBox8.Size = New System.Drawing.Size(282, 261)
+        Me.GroupBox8.TabIndex = 5
+        Me.GroupBox8.TabStop = False
+        '
+        'Label30
+        '
+        Me.Label30.AutoSize = True
+        Me.Label30.Location = New System.Drawing.Point(20, 204)
+        Me.Label30.Name = "Label30"
+        Me.Label30.Size = New System.Drawing.Size(11, 12)
+        Me.Label30.TabIndex = 9
+        Me.Label30.Text = "B"
+        '
+        'PictureBox8
+        '
+        Me.PictureBox8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox8.Location = New System.Drawing.Point(170, 14)
+        Me.PictureBox8.Name = "PictureBox8"
+        Me.PictureBox8.Size = New System.Drawing.Size(1, 200)
+        Me.PictureBox8.TabIndex = 1
+        Me.PictureBox8.TabStop = False
+        '
+        'Label31
+        '
+        Me.Label31.AutoSize = True
+        Me.Label31.Location = New System.Drawing.Point(20, 234)
+        Me.Label31.Name = "Label31"
+        Me.Label31.Size = New System.Drawing.Size(11, 12)
+        Me.Label31.TabIndex = 8
+        Me.Label31.Text = "C"
+        '
+        'PictureBox59
+        '
+        Me.PictureBox59.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox59.Location = New System.Drawing.Point(170, 14)
+        Me.PictureBox59.Name = "PictureBox59"
+        Me.PictureBox59.Size = New System.Drawing.Size(1, 250)
+        Me.PictureBox59.TabIndex = 1
+        Me.PictureBox59.TabStop = False
+        '
+        'PictureBox23
+        '
+        Me.PictureBox23.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox23.Location = New System.Drawing.Point(61, 14)
+        Me.PictureBox23.Name = "PictureBox23"
+        Me.PictureBox23.Size = New System.Drawing.Size(1, 250)
+        Me.PictureBox23.TabIndex = 1
+        Me.PictureBox23.TabStop = False
+        '
+        'Speed_C2
+        '
+        Me.Speed_C2.Location = New System.Drawing.Point(189, 230)
+        Me.Speed_C2.Name = "Speed_C2"
+        Me.Speed_C2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Speed_C2.Size = New System.Drawing.Size(75, 21)
+        Me.Speed_C2.TabIndex = 12
+        Me.Speed_C2.Text = "3000"
+        '
+        'Speed_B2
+        '
+        Me.Speed_B2.Location = New System.Drawing.Point(189, 200)
+        Me.Speed_B2.Name = "Speed_B2"
+        Me.Speed_B2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Speed_B2.Size = New System.Drawing.Size(75, 21)
+        Me.Speed_B2.TabIndex = 13
+        Me.Speed_B2.Text = "3000"
+        '
+        'PictureBox58
+        '
+        Me.PictureBox58.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox58.Location = New System.Drawing.Point(1, 225)
+        Me.PictureBox58.Name = "PictureBox58"
+        Me.PictureBox58.Size = New System.Drawing.Size(493, 1)
+        Me.PictureBox58.TabIndex = 1
+        Me.PictureBox58.TabStop = False
+        '
+        'PictureBox57
+        '
+        Me.PictureBox57.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox57.Location = New System.Drawing.Point(1, 195)
+        Me.PictureBox57.Name = "PictureBox57"
+        Me.PictureBox57.Size = New System.Drawing.Size(493, 1)
+        Me.PictureBox57.TabIndex = 1
+        Me.PictureBox57.TabStop = False
+        '
+        'PictureBox24
+        '
+        Me.PictureBox24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox24.Location = New System.Drawing.Point(0, 161)
+        Me.PictureBox24.Name = "PictureBox24"
+        Me.PictureBox24.Size = New System.Drawing.Size(493, 1)
+        Me.PictureBox24.TabIndex = 1
+        Me.PictureBox24.TabStop = False
+        '
+        'Pulse_C2
+        '
+        Me.Pulse_C2.Location = New System.Drawing.Point(76, 230)
+        Me.Pulse_C2.Name = "Pulse_C2"
+        Me.Pulse_C2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Pulse_C2.Size = New System.Drawing.Size(75, 21)
+        Me.Pulse_C2.TabIndex = 10
+        Me.Pulse_C2.Text = "100"
+        '
+        'PictureBox35
+        '
+        Me.PictureBox35.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox35.Location = New System.Drawing.Point(5, 124)
+        Me.PictureBox35.Name = "PictureBox35"
+        Me.PictureBox35.Size = New System.Drawing.Size(493, 1)
+        Me.PictureBox35.TabIndex = 1
+        Me.PictureBox35.TabStop = False
+        '
+        'Pulse_B2
+        '
+        Me.Pulse_B2.Location = New System.Drawing.Point(76, 200)
+        Me.Pulse_B2.Name = "Pulse_B2"
+        Me.Pulse_B2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Pulse_B2.Size = New System.Drawing.Size(75, 21)
+        Me.Pulse_B2.TabIndex = 11
+        Me.Pulse_B2.Text = "100"
+        '
+        'Label14
+        '
+        Me.Label14.AutoSize = True
+        Me.Label14.Location = New System.Drawing.Point(20, 135)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(11, 12)
+        Me.Label14.TabIndex = 0
+        Me.Label14.Text = "Z"
+        '
+        'PictureBox36
+        '
+        Me.PictureBox36.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox36.Location = New System.Drawing.Point(5, 89)
+        Me.PictureBox36.Name = "PictureBox36"
+        Me.PictureBox36.Size = New System.Drawing.Size(493, 1)
+        Me.PictureBox36.TabIndex = 1
+        Me.PictureBox36.TabStop = False
+        '
+        'Label15
+        '
+        Me.Label15.AutoSize = True
+        Me.Label15.Location = New System.Drawing.Point(20, 102)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(11, 12)
+        Me.Label15.TabIndex = 0
+        Me.Label15.Text = "Y"
+        '
+        'PictureBox37
+        '
+        Me.PictureBox37.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox37.Location = New System.Drawing.Point(35, 205)
+        Me.PictureBox37.Name = "PictureBox37"
+        Me.PictureBox37.Size = New System.Drawing.Size(0, 0)
+        Me.PictureBox37.TabIndex = 1
+        Me.PictureBox37.TabStop = False
+        '
+        'Label16
+        '
+        Me.Label16.AutoSize = True
+        Me.Label16.Location = New System.Drawing.Point(20, 64)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(11, 12)
+        Me.Label16.TabIndex = 0
+        Me.Label16.Text = "X"
+        '
+        'PictureBox38
+        '
+        Me.PictureBox38.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox38.Location = New System.Drawing.Point(5, 49)
+        Me.PictureBox38.Name = "PictureBox38"
+        Me.PictureBox38.Size = New System.Drawing.Size(493, 1)
+        Me.PictureBox38.TabIndex = 1
+        Me.PictureBox38.TabStop = False
+        '
+        'Label17
+        '
+        Me.Label17.AutoSize = True
+        Me.Label17.Location = New System.Drawing.Point(20, 175)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(11, 12)
+        Me.Label17.TabIndex = 0
+        Me.Label17.Text = "A"
+        '
+        'Speed_A2
+        '
+        Me.Speed_A2.Location = New System.Drawing.Point(189, 168)
+        Me.Speed_A2.Name = "Speed_A2"
+        Me.Speed_A2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Speed_A2.Size = New System.Drawing.Size(75, 21)
+        Me.Speed_A2.TabIndex = 1
+        Me.Speed_A2.Text = "3000"
+        '
+        'Speed_Z2
+        '
+        Me.Speed_Z2.Location = New System.Drawing.Point(189, 133)
+        Me.Speed_Z2.Name = "Speed_Z2"
+        Me.Speed_Z2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Speed_Z2.Size = New System.Drawing.Size(75, 21)
+        Me.Speed_Z2.TabIndex = 1
+        Me.Speed_Z2.Text = "3000"
+        '
+        'Pulse_A2
+        '
+        Me.Pulse_A2.Location = New System.Drawing.Point(76, 168)
+        Me.Pulse_A2.Name = "Pulse_A2"
+        Me.Pulse_A2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Pulse_A2.Size = New System.Drawing.Size(75, 21)
+        Me.Pulse_A2.TabIndex = 1
+        Me.Pulse_A2.Text = "100"
+        '
+        'Speed_Y2
+        '
+        Me.Speed_Y2.Location = New System.Drawing.Point(189, 98)
+        Me.Speed_Y2.Name = "Speed_Y2"
+        Me.Speed_Y2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Speed_Y2.Size = New System.Drawing.Size(75, 21)
+        Me.Speed_Y2.TabIndex = 1
+        Me.Speed_Y2.Text = "3000"
+        '
+        'Pulse_Z2
+        '
+        Me.Pulse_Z2.Location = New System.Drawing.Point(76, 133)
+        Me.Pulse_Z2.Name = "Pulse_Z2"
+        Me.Pulse_Z2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Pulse_Z2.Size = New System.Drawing.Size(75, 21)
+        Me.Pulse_Z2.TabIndex = 1
+        Me.Pulse_Z2.Text = "100"
+        '
+        'Pulse_Y2
+        '
+        Me.Pulse_Y2.Location = New System.Drawing.Point(76, 98)
+        Me.Pulse_Y2.Name = "Pulse_Y2"
+        Me.Pulse_Y2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Pulse_Y2.Size = New System.Drawing.Size(75, 21)
+        Me.Pulse_Y2.TabIndex = 1
+        Me.Pulse_Y2.Text = "100"
+        '
+        'Speed_X2
+        '
+        Me.Speed_X2.Location = New System.Drawing.Point(189, 60)
+        Me.Speed_X2.Name = "Speed_X2"
+        Me.Speed_X2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Speed_X2.Size = New System.Drawing.Size(75, 21)
+        Me.Speed_X2.TabIndex = 1
+        Me.Speed_X2.Text = "3000"
+        '
+        'Pulse_X2
+        '
+        Me.Pulse_X2.Location = New System.Drawing.Point(76, 60)
+        Me.Pulse_X2.Name = "Pulse_X2"
+        Me.Pulse_X2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Pulse_X2.Size = New System.Drawing.Size(75, 21)
+        Me.Pulse_X2.TabIndex = 1
+        Me.Pulse_X2.Text = "100"
+        '
+        'Label18
+        '
+        Me.Label18.AutoSize = True
+        Me.Label18.Location = New System.Drawing.Point(200, 24)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(53, 12)
+        Me.Label18.TabIndex = 0
+        Me.Label18.Text = "驱动速度"
+        '
+        'Label19
+        '
+        Me.Label19.AutoSize = True
+        Me.Label19.Location = New System.Drawing.Point(20, 24)
+        Me.Label19.Name = "Label19"
+        Me.Label19.Size = New System.Drawing.Size(29, 12)
+        Me.Label19.TabIndex = 0
+        Me.Label19.Text = "轴号"
+        '
+        'Label_SPulse
+        '
+        Me.Label_SPulse.AutoSize = True
+        Me.Label_SPulse.Location = New System.Drawing.Point(87, 24)
+        Me.Label_SPulse.Name = "Label_SPulse"
+        Me.Label_SPulse.Size = New System.Drawing.Size(53, 12)
+        Me.Label_SPulse.TabIndex = 0
+        Me.Label_SPulse.Text = "单条脉冲"
+        '
+        'TabPage7
+        '
+        Me.TabPage7.Controls.Add(Me.StopHome)
+        Me.TabPage7.Controls.Add(Me.StartHome)
+        Me.TabPage7.Controls.Add(Me.GroupBox17)
+        Me.TabPage7.Controls.Add(Me.GroupBox15)
+        Me.TabPage7.Controls.Add(Me.GroupBox11)
+        Me.TabPage7.Location = New System.Drawing.Point(4, 24)
+        Me.TabPage7.Name = "TabPage7"
+        Me.TabPage7.Size = New System.Drawing.Size(862, 314)
+        Me.TabPage7.TabIndex = 7
+        Me.TabPage7.Text = "回零"
+        Me.TabPage7.UseVisualStyleBackColor = True
+        '
+        'StopHome
+        '
+        Me.StopHome.Location = New System.Drawing.Point(449, 277)
+        Me.StopHome.Name = "StopHome"
+        Me.StopHome.Size = New System.Drawing.Size(75, 23)
+        Me.StopHome.TabIndex = 14
+        Me.StopHome.Text = "停止回零"
+        Me.StopHome.UseVisualStyleBackColor = True
+        '
+        'StartHome
+        '
+        Me.StartHome.Location = New System.Drawing.Point(227, 277)
+        Me.StartHome.Name = "StartHome"
+        Me.StartHome.Size = New System.Drawing.Size(75, 23)
+        Me.StartHome.TabIndex = 13
+        Me.StartHome.Text = "启动回零"
+        Me.StartHome.UseVisualStyleBackColor = True
+        '
+        'GroupBox17
+        '
+        Me.GroupBox17.Controls.Add(Me.HomeAcc)
+        Me.GroupBox17.Controls.Add(Me.Label42)
+        Me.GroupBox17.Controls.Add(Me.HomeZSpeed)
+        Me.GroupBox17.Controls.Add(Me.HomeSpeed)
+        Me.GroupBox17.Controls.Add(Me.HomeSearchv)
+        Me.GroupBox17.Controls.Add(Me.HomeStartv)
+        Me.GroupBox17.Controls.Add(Me.Label43)
+        Me.GroupBox17.Controls.Add(Me.Label44)
+        Me.GroupBox17.Controls.Add(Me.Label45)
+        Me.GroupBox17.Controls.Add(Me.Label46)
+        Me.GroupBox17.Location = New System.Drawing.Point(6, 199)
+        Me.GroupBox17.Name = "GroupBox17"
+        Me.GroupBox17.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.GroupBox17.Size = New System.Drawing.Size(710, 62)
+        Me.GroupBox17.TabIndex = 12
+        Me.GroupBox17.TabStop = False
+        Me.GroupBox17.Text = "回零速度设置"
+        '
+        'HomeAcc
+        '
+        Me.HomeAcc.Location = New System.Drawing.Point(641, 25)
+        Me.HomeAcc.Name = "HomeAcc"
+        Me.HomeAcc.Size = New System.Drawing.Size(61, 21)
+        Me.HomeAcc.TabIndex = 9
+        Me.HomeAcc.Text = "100"
+        '
+        'Label42
+        '
+        Me.Label42.AutoSize = True
+        Me.Label42.Location = New System.Drawing.Point(582, 28)
+        Me.Label42.Name = "Label42"
+        Me.Label42.Size = New System.Drawing.Size(53, 12)
+        Me.Label42.TabIndex = 8
+        Me.Label42.Text = "加速度："
+        '
+        'HomeZSpeed
+        '
+        Me.HomeZSpeed.Location = New System.Drawing.Point(495, 25)
+        Me.HomeZSpeed.Name = "HomeZSpeed"
+        Me.HomeZSpeed.Size = New System.Drawing.Size(58, 21)
+        Me.HomeZSpeed.TabIndex = 7
+        Me.HomeZSpeed.Text = "500"
+        '
+        'HomeSpeed
+        '
+        Me.HomeSpeed.Location = New System.Drawing.Point(348, 25)
+        Me.HomeSpeed.Name = "HomeSpeed"
+        Me.HomeSpeed.Size = New System.Drawing.Size(58, 21)
+        Me.HomeSpeed.TabIndex = 6
+        Me.HomeSpeed.Text = "500"
+        '
+        'HomeSearchv
+        '
+        Me.HomeSearchv.Location = New System.Drawing.Point(204, 25)
+        Me.HomeSearchv.Name = "HomeSearchv"
+        Me.HomeSearchv.Size = New System.Drawing.Size(58, 21)
+        Me.HomeSearchv.TabIndex = 5
+        Me.HomeSearchv.Text = "1000"
+        '
+        'HomeStartv
+        '
+        Me.HomeStartv.Location = New System.Drawing.Point(60, 25)
+        Me.HomeStartv.Name = "HomeStartv"
+        Me.HomeStartv.Size = New System.Drawing.Size(58, 21)
+        Me.HomeStartv.TabIndex = 4
+        Me.HomeStartv.Text = "100"
+        '
+        'Label43
+        '
+        Me.Label43.AutoSize = True
+        Me.Label43.Location = New System.Drawing.Point(436, 28)
+        Me.Label43.Name = "Label43"
+        Me.Label43.Size = New System.Drawing.Size(59, 12)
+        Me.Label43.TabIndex = 3
+        Me.Label43.Text = "Z相速度："
+        '
+        'Label44
+        '
+        Me.Label44.AutoSize = True
+        Me.Label44.Location = New System.Drawing.Point(277, 28)
+        Me.Label44.Name = "Label44"
+        Me.Label44.Size = New System.Drawing.Size(65, 12)
+        Me.Label44.TabIndex = 2
+        Me.Label44.Text = "反向慢速："
+        '
+        'Label45
+        '
+        Me.Label45.AutoSize = True
+        Me.Label45.Location = New System.Drawing.Point(133, 28)
+        Me.Label45.Name = "Label45"
+        Me.Label45.Size = New System.Drawing.Size(65, 12)
+        Me.Label45.TabIndex = 1
+        Me.Label45.Text = "搜索速度："
+        '
+        'Label46
+        '
+        Me.Label46.AutoSize = True
+        Me.Label46.Location = New System.Drawing.Point(8, 28)
+        Me.Label46.Name = "Label46"
+        Me.Label46.Size = New System.Drawing.Size(53, 12)
+        Me.Label46.TabIndex = 0
+        Me.Label46.Text = "初速度："
+        '
+        'GroupBox15
+        '
+        Me.GroupBox15.Controls.Add(Me.HomeStatusA)
+        Me.GroupBox15.Controls.Add(Me.HomeStatusZ)
+        Me.GroupBox15.Controls.Add(Me.HomeStatusY)
+        Me.GroupBox15.Controls.Add(Me.HomeStatusX)
+        Me.GroupBox15.Controls.Add(Me.Label38)
+        Me.GroupBox15.Controls.Add(Me.Label39)
+        Me.GroupBox15.Controls.Add(Me.Label40)
+        Me.GroupBox15.Controls.Add(Me.Label41)
+        Me.GroupBox15.Location = New System.Drawing.Point(587, 13)
+        Me.GroupBox15.Name = "GroupBox15"
+        Me.GroupBox15.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.GroupBox15.Size = New System.Drawing.Size(182, 155)
+        Me.GroupBox15.TabIndex = 11
+        Me.GroupBox15.TabStop = False
+        Me.GroupBox15.Text = "回零状态"
+        '
+        'HomeStatusA
+        '
+        Me.HomeStatusA.Location = New System.Drawing.Point(48, 118)
+        Me.HomeStatusA.Name = "HomeStatusA"
+        Me.HomeStatusA.Size = New System.Drawing.Size(100, 21)
+        Me.HomeStatusA.TabIndex = 7
+        '
+        'HomeStatusZ
+        '
+        Me.HomeStatusZ.Location = New System.Drawing.Point(48, 88)
+        Me.HomeStatusZ.Name = "HomeStatusZ"
+        Me.HomeStatusZ.Size = New System.Drawing.Size(100, 21)
+        Me.HomeStatusZ.TabIndex = 6
+        '
+        'HomeStatusY
+        '
+        Me.HomeStatusY.Location = New System.Drawing.Point(48, 56)
+        Me.HomeStatusY.Name = "HomeStatusY"
+        Me.HomeStatusY.Size = New System.Drawing.Size(100, 21)
+        Me.HomeStatusY.TabIndex = 5
+        '
+        'HomeStatusX
+        '
+        Me.HomeStatusX.Location = New System.Drawing.Point(48, 24)
+        Me.HomeStatusX.Name = "HomeStatusX"
+        Me.HomeStatusX.Size = New System.Drawing.Size(100, 21)
+        Me.HomeStatusX.TabIndex = 4
+        '
+        'Label38
+        '
+        Me.Label38.AutoSize = True
+        Me.Label38.Location = New System.Drawing.Point(6, 121)
+        Me.Label38.Name = "Label38"
+        Me.Label38.Size = New System.Drawing.Size(35, 12)
+        Me.Label38.TabIndex = 3
+        Me.Label38.Text = "A轴："
+        '
+        'Label39
+        '
+        Me.Label39.AutoSize = True
+        Me.Label39.Location = New System.Drawing.Point(6, 91)
+        Me.Label39.Name = "Label39"
+        Me.Label39.Size = New System.Drawing.Size(35, 12)
+        Me.Label39.TabIndex = 2
+        Me.Label39.Text = "Z轴："
+        '
+        'Label40
+        '
+        Me.Label40.AutoSize = True
+        Me.Label40.Location = New System.Drawing.Point(6, 61)
+        Me.Label40.Name = "Label40"
+        Me.Label40.Size = New System.Drawing.Size(35, 12)
+        Me.Label40.TabIndex = 1
+        Me.Label40.Text = "Y轴："
+        '
+        'Label41
+        '
+        Me.Label41.AutoSize = True
+        Me.Label41.Location = New System.Drawing.Point(6, 28)
+        Me.Label41.Name = "Label41"
+        Me.Label41.Size = New System.Drawing.Size(35, 12)
+        Me.Label41.TabIndex = 0
+        Me.Label41.Text = "X轴："
+        '
+        'GroupBox11
+        '
+        Me.GroupBox11.Controls.Add(Me.Label47)
+        Me.GroupBox11.Controls.Add(Me.HomeOffset)
+        Me.GroupBox11.Controls.Add(Me.label32)
+        Me.GroupBox11.Controls.Add(Me.HomeZRange)
+        Me.GroupBox11.Controls.Add(Me.label33)
+        Me.GroupBox11.Controls.Add(Me.HomeBRange)
+        Me.GroupBox11.Controls.Add(Me.label34)
+        Me.GroupBox11.Controls.Add(Me.panel25)
+        Me.GroupBox11.Controls.Add(Me.panel26)
+        Me.GroupBox11.Controls.Add(Me.label35)
+        Me.GroupBox11.Controls.Add(Me.panel27)
+        Me.GroupBox11.Controls.Add(Me.label36)
+        Me.GroupBox11.Controls.Add(Me.label37)
+        Me.GroupBox11.Controls.Add(Me.panel28)
+        Me.GroupBox11.Controls.Add(Me.GroupBox12)
+        Me.GroupBox11.Location = New System.Drawing.Point(6, 3)
+        Me.GroupBox11.Name = "GroupBox11"
+        Me.GroupBox11.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.GroupBox11.Size = New System.Drawing.Size(519, 190)
+        Me.GroupBox11.TabIndex = 7
+        Me.GroupBox11.TabStop = False
+        Me.GroupBox11.Text = "回零模式设置"
+        '
+        'Label47
+        '
+        Me.Label47.AutoSize = True
+        Me.Label47.Location = New System.Drawing.Point(312, 61)
+        Me.Label47.Name = "Label47"
+        Me.Label47.Size = New System.Drawing.Size(35, 12)
+        Me.Label47.TabIndex = 15
+        Me.Label47.Text = "stop1"
+        '
+        'HomeOffset
+        '
+        Me.HomeOffset.Location = New System.Drawing.Point(414, 160)
+        Me.HomeOffset.Name = "HomeOffset"
+        Me.HomeOffset.Size = New System.Drawing.Size(79, 21)
+        Me.HomeOffset.TabIndex = 14
+        Me.HomeOffset.Text = "0"
+        '
+        'label32
+        '
+        Me.label32.AutoSize = True
+        Me.label32.Location = New System.Drawing.Point(354, 163)
+        Me.label32.Name = "label32"
+        Me.label32.Size = New System.Drawing.Size(65, 12)
+        Me.label32.TabIndex = 13
+        Me.label32.Text = "原点偏移："
+        '
+        'HomeZRange
+        '
+        Me.HomeZRange.Location = New System.Drawing.Point(258, 160)
+        Me.HomeZRange.Name = "HomeZRange"
+        Me.HomeZRange.Size = New System.Drawing.Size(68, 21)
+        Me.HomeZRange.TabIndex = 12
+        Me.HomeZRange.Text = "1000"
+        '
+        'label33
+        '
+        Me.label33.AutoSize = True
+        Me.label33.Location = New System.Drawing.Point(198, 163)
+        Me.label33.Name = "label33"
+        Me.label33.Size = New System.Drawing.Size(59, 12)
+        Me.label33.TabIndex = 11
+        Me.label33.Text = "Z相范围："
+        '
+        'HomeBRange
+        '
+        Me.HomeBRange.Location = New System.Drawing.Point(96, 160)
+        Me.HomeBRange.Name = "HomeBRange"
+        Me.HomeBRange.Size = New System.Drawing.Size(71, 21)
+        Me.HomeBRange.TabIndex = 10
+        Me.HomeBRange.Text = "2000"
+        '
+        'label34
+        '
+        Me.label34.AutoSize = True
+        Me.label34.Location = New System.Drawing.Point(22, 164)
+        Me.label34.Name = "label34"
+        Me.label34.Size = New System.Drawing.Size(65, 12)
+        Me.label34.TabIndex = 9
+        Me.label34.Text = "原点范围："
+        '
+        'panel25
+        '
+        Me.panel25.Controls.Add(Me.HStop1No)
+        Me.panel25.Controls.Add(Me.HStop1High)
+        Me.panel25.Controls.Add(Me.HStop1Low)
+        Me.panel25.Location = New System.Drawing.Point(297, 79)
+        Me.panel25.Name = "panel25"
+        Me.panel25.Size = New System.Drawing.Size(71, 60)
+        Me.panel25.TabIndex = 8
+        '
+        'HStop1No
+        '
+        Me.HStop1No.AutoSize = True
+        Me.HStop1No.Checked = True
+        Me.HStop1No.Location = New System.Drawing.Point(6, 39)
+        Me.HStop1No.Name = "HStop1No"
+        Me.HStop1No.Size = New System.Drawing.Size(47, 16)
+        Me.HStop1No.TabIndex = 4
+        Me.HStop1No.TabStop = True
+        Me.HStop1No.Text = "无效"
+        Me.HStop1No.UseVisualStyleBackColor = True
+        '
+        'HStop1High
+        '
+        Me.HStop1High.AutoSize = True
+        Me.HStop1High.Location = New System.Drawing.Point(6, 21)
+        Me.HStop1High.Name = "HStop1High"
+        Me.HStop1High.Size = New System.Drawing.Size(59, 16)
+        Me.HStop1High.TabIndex = 3
+        Me.HStop1High.Text = "高电平"
+        Me.HStop1High.UseVisualStyleBackColor = True
+        '
+        'HStop1Low
+        '
+        Me.HStop1Low.AutoSize = True
+        Me.HStop1Low.Location = New System.Drawing.Point(6, 4)
+        Me.HStop1Low.Name = "HStop1Low"
+        Me.HStop1Low.Size = New System.Drawing.Size(59, 16)
+        Me.HStop1Low.TabIndex = 2
+        Me.HStop1Low.Text = "低电平"
+        Me.HStop1Low.UseVisualStyleBackColor = True
+        '
+        'panel26
+        '
+        Me.panel26.Controls.Add(Me.HLimitHigh)
+        Me.panel26.Controls.Add(Me.HLimitLow)
+        Me.panel26.Location = New System.Drawing.Point(417, 79)
+        Me.panel26.Name = "panel26"
+        Me.panel26.Size = New System.Drawing.Size(73, 54)
+        Me.panel26.TabIndex = 6
+        '
+        'HLimitHigh
+        '
+        Me.HLimitHigh.AutoSize = True
+        Me.HLimitHigh.Location = New System.Drawing.Point(9, 31)
+        Me.HLimitHigh.Name = "HLimitHigh"
+        Me.HLimitHigh.Size = New System.Drawing.Size(59, 16)
+        Me.HLimitHigh.TabIndex = 3
+        Me.HLimitHigh.Text = "高电平"
+        Me.HLimitHigh.UseVisualStyleBackColor = True
+        '
+        'HLimitLow
+        '
+        Me.HLimitLow.AutoSize = True
+        Me.HLimitLow.Checked = True
+        Me.HLimitLow.Location = New System.Drawing.Point(9, 8)
+        Me.HLimitLow.Name = "HLimitLow"
+        Me.HLimitLow.Size = New System.Drawing.Size(59, 16)
+        Me.HLimitLow.TabIndex = 2
+        Me.HLimitLow.TabStop = True
+        Me.HLimitLow.Text = "低电平"
+        Me.HLimitLow.UseVisualStyleBackColor = True
+        '
+        'label35
+        '
+        Me.label35.AutoSize = True
+        Me.label35.Location = New System.Drawing.Point(425, 61)
+        Me.label35.Name = "label35"
+        Me.label35.Size = New System.Drawing.Size(53, 12)
+        Me.label35.TabIndex = 5
+        Me.label35.Text = "限位信号"
+        '
+        'panel27
+        '
+        Me.panel27.Controls.Add(Me.HStop0High)
+        Me.panel27.Controls.Add(Me.HStop0Low)
+        Me.panel27.Location = New System.Drawing.Point(181, 79)
+        Me.panel27.Name = "panel27"
+        Me.panel27.Size = New System.Drawing.Size(65, 54)
+        Me.panel27.TabIndex = 4
+        '
+        'HStop0High
+        '
+        Me.HStop0High.AutoSize = True
+        Me.HStop0High.Location = New System.Drawing.Point(4, 27)
+        Me.HStop0High.Name = "HStop0High"
+        Me.HStop0High.Size = New System.Drawing.Size(59, 16)
+        Me.HStop0High.TabIndex = 1
+        Me.HStop0High.Text = "高电平"
+        Me.HStop0High.UseVisualStyleBackColor = True
+        '
+        'HStop0Low
+        '
+        Me.HStop0Low.AutoSize = True
+        Me.HStop0Low.Checked = True
+        Me.HStop0Low.Location = New System.Drawing.Point(4, 4)
+        Me.HStop0Low.Name = "HStop0Low"
+        Me.HStop0Low.Size = New System.Drawing.Size(59, 16)
+        Me.HStop0Low.TabIndex = 0
+        Me.HStop0Low.TabStop = True
+        Me.HStop0Low.Text = "低电平"
+        Me.HStop0Low.UseVisualStyleBackColor = True
+        '
+        'label36
+        '
+        Me.label36.AutoSize = True
+        Me.label36.Location = New System.Drawing.Point(183, 61)
+        Me.label36.Name = "label36"
+        Me.label36.Size = New System.Drawing.Size(35, 12)
+        Me.label36.TabIndex = 3
+        Me.label36.Text = "stop0"
+        '
+        'label37
+        '
+        Me.label37.AutoSize = True
+        Me.label37.Location = New System.Drawing.Point(58, 61)
+        Me.label37.Name = "label37"
+        Me.label37.Size = New System.Drawing.Size(53, 12)
+        Me.label37.TabIndex = 2
+        Me.label37.Text = "回零方向"
+        '
+        'panel28
+        '
+        Me.panel28.Controls.Add(Me.HDirP)
+        Me.panel28.Controls.Add(Me.HDirN)
+        Me.panel28.Location = New System.Drawing.Point(57, 79)
+        Me.panel28.Name = "panel28"
+        Me.panel28.Size = New System.Drawing.Size(62, 54)
+        Me.panel28.TabIndex = 1
+        '
+        'HDirP
+        '
+        Me.HDirP.AutoSize = True
+        Me.HDirP.Location = New System.Drawing.Point(4, 27)
+        Me.HDirP.Name = "HDirP"
+        Me.HDirP.Size = New System.Drawing.Size(47, 16)
+        Me.HDirP.TabIndex = 1
+        Me.HDirP.Text = "正向"
+        Me.HDirP.UseVisualStyleBackColor = True
+        '
+        'HDirN
+        '
+        Me.HDirN.AutoSize = True
+        Me.HDirN.Checked = True
+        Me.HDirN.Location = New System.Drawing.Point(3, 4)
+        Me.HDirN.Name = "HDirN"
+        Me.HDirN.Size = New System.Drawing.Size(47, 16)
+        Me.HDirN.TabIndex = 0
+        Me.HDirN.TabStop = True
+        Me.HDirN.Text = "负向"
+        Me.HDirN.UseVisualStyleBackColor = True
+        '
+        'GroupBox12
+        '
+        Me.GroupBox12.Controls.Add(Me.HomeCheckA)
+        Me.GroupBox12.Controls.Add(Me.HomeCheckZ)
+        Me.GroupBox12.Controls.Add(Me.HomeCheckY)
+        Me.GroupBox12.Controls.Add(Me.HomeCheckX)
+        Me.GroupBox12.Location = New System.Drawing.Point(75, 10)
+        Me.GroupBox12.Name = "GroupBox12"
+        Me.GroupBox12.Size = New System.Drawing.Size(403, 36)
+        Me.GroupBox12.TabIndex = 0
+        Me.GroupBox12.TabStop = False
+        '
+        'HomeCheckA
+        '
+        Me.HomeCheckA.AutoSize = True
+        Me.HomeCheckA.Location = New System.Drawing.Point(335, 14)
+        Me.HomeCheckA.Name = "HomeCheckA"
+        Me.HomeCheckA.Size = New System.Drawing.Size(42, 16)
+        Me.HomeCheckA.TabIndex = 3
+        Me.HomeCheckA.Text = "A轴"
+        Me.HomeCheckA.UseVisualStyleBackColor = True
+        '
+        'HomeCheckZ
+        '
+        Me.HomeCheckZ.AutoSize = True
+        Me.HomeCheckZ.Location = New System.Drawing.Point(235, 13)
+        Me.HomeCheckZ.Name = "HomeCheckZ"
+        Me.HomeCheckZ.Size = New System.Drawing.Size(42, 16)
+        Me.HomeCheckZ.TabIndex = 2
+        Me.HomeCheckZ.Text = "Z轴"
+        Me.HomeCheckZ.UseVisualStyleBackColor = True
+        '
+        'HomeCheckY
+        '
+        Me.HomeCheckY.AutoSize = True
+        Me.HomeCheckY.Location = New System.Drawing.Point(135, 13)
+        Me.HomeCheckY.Name = "HomeCheckY"
+        Me.HomeCheckY.Size = New System.Drawing.Size(42, 16)
+        Me.HomeCheckY.TabIndex = 1
+        Me.HomeCheckY.Text = "Y轴"
+        Me.HomeCheckY.UseVisualStyleBackColor = True
+        '
+        'HomeCheckX
+        '
+        Me.HomeCheckX.AutoSize = True
+        Me.HomeCheckX.Checked = True
+        Me.HomeCheckX.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.HomeCheckX.Location = New System.Drawing.Point(35, 14)
+        Me.HomeCheckX.Name = "HomeCheckX"
+        Me.HomeCheckX.Size = New System.Drawing.Size(42, 16)
+        Me.HomeCheckX.TabIndex = 0
+        Me.HomeCheckX.Text = "X轴"
+        Me.HomeCheckX.UseVisualStyleBackColor = True
+        '
+        'GroupBox9
+        '
+        Me.GroupBox9.Controls.Add(Me.Style2)
+        Me.GroupBox9.Controls.Add(Me.Style1)
+        Me.GroupBox9.Location = New System.Drawing.Point(656, 435)
+        Me.GroupBox9.Name = "GroupBox9"
+        Me.GroupBox9.Size = New System.Drawing.Size(129, 79)
+        Me.GroupBox9.TabIndex = 13
+        Me.GroupBox9.TabStop = False
+        Me.GroupBox9.Text = "加减速方式"
+        '
+        'Style2
+        '
+        Me.Style2.AutoSize = True
+        Me.Style2.Location = New System.Drawing.Point(20, 48)
+        Me.Style2.Name = "Style2"
+        Me.Style2.Size = New System.Drawing.Size(41, 16)
+        Me.Style2.TabIndex = 0
+        Me.Style2.Text = "S型"
+        Me.Style2.UseVisualStyleBackColor = True
+        '
+        'Style1
+        '
+        Me.Style1.AutoSize = True
+        Me.Style1.Checked = True
+        Me.Style1.Location = New System.Drawing.Point(20, 26)
+        Me.Style1.Name = "Style1"
+        Me.Style1.Size = New System.Drawing.Size(41, 16)
+        Me.Style1.TabIndex = 0
+        Me.Style1.TabStop = True
+        Me.Style1.Text = "T型"
+        Me.Style1.UseVisualStyleBackColor = True
+        '
+        'MianForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.ClientSize = New System.Drawing.Size(876, 729)
+        Me.Controls.Add(Me.GroupBox9)
+        Me.Controls.Add(Me.CheckAll)
+        Me.Controls.Add(Me.StatusStrip1)
+        Me.Controls.Add(Me.BtnClear)
+        Me.Controls.Add(Me.BtnDecStop)
+        Me.Controls.Add(Me.BtnStop)
+        Me.Controls.Add(Me.Status)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.CardIndex)
+        Me.Controls.Add(Me.Title)
+        Me.Controls.Add(Me.PictureBox9)
+        Me.Controls.Add(Me.TabControl1)
+        Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Name = "MianForm"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Demo"
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox9, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Status.ResumeLayout(False)
+        Me.Status.PerformLayout()
+        CType(Me.PictureBox22, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox21, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox20, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox19, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox44, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox50, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox49, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox48, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox47, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox46, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox45, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox43, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox42, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox41, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox11, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.StatusStrip1.ResumeLayout(False)
+        Me.StatusStrip1.PerformLayout()
+        Me.TabPage6.ResumeLayout(False)
+        Me.TabPage6.PerformLayout()
+        Me.GroupBox14.ResumeLayout(False)
+        Me.GroupBox14.PerformLayout()
+        Me.GroupBox13.ResumeLayout(False)
+        Me.GroupBox13.PerformLayout()
+        CType(Me.PictureBox55, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TabPage4.ResumeLayout(False)
+        Me.GroupBox5.ResumeLayout(False)
+        Me.GroupBox5.PerformLayout()
+        Me.GroupBox4.ResumeLayout(False)
+        Me.GroupBox33.ResumeLayout(False)
+        Me.GroupBox33.PerformLayout()
+        Me.GroupBox32.ResumeLayout(False)
+        Me.GroupBox32.PerformLayout()
+        Me.TabPage5.ResumeLayout(False)
+        Me.GroupBox10.ResumeLayout(False)
+        Me.GroupBox10.PerformLayout()
+        Me.GroupBox19.ResumeLayout(False)
+        Me.GroupBox19.PerformLayout()
+        Me.GroupBox18.ResumeLayout(False)
+        Me.GroupBox18.PerformLayout()
+        Me.GroupBox23.ResumeLayout(False)
+        Me.GroupBox23.PerformLayout()
+        Me.GroupBox22.ResumeLayout(False)
+        Me.GroupBox22.PerformLayout()
+        Me.GroupBox21.ResumeLayout(False)
+        Me.GroupBox21.PerformLayout()
+        Me.GroupBox20.ResumeLayout(False)
+        Me.GroupBox20.PerformLayout()
+        Me.GroupBox16.ResumeLayout(False)
+        Me.GroupBox16.PerformLayout()
+        Me.TabPage2.ResumeLayout(False)
+        Me.GroupBox7.ResumeLayout(False)
+        Me.GroupBox7.PerformLayout()
+        Me.GroupBox6.ResumeLayout(False)
+        Me.GroupBox6.PerformLayout()
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
+        CType(Me.PictureBox34, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox25, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox26, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox27, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox56, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox52, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox51, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox28, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox53, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox54, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox29, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox30, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox31, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox32, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox33, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TabPage1.ResumeLayout(False)
+        Me.GroupBox24.ResumeLayout(False)
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        Me.GroupBox3.ResumeLayout(False)
+        Me.GroupBox3.PerformLayout()
+        Me.MotioType.ResumeLayout(False)
+        Me.MotioType.PerformLayout()
+        Me.BasicMotionPara.ResumeLayout(False)
+        Me.BasicMotionPara.PerformLayout()
+        CType(Me.PictureBox7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox40, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox39, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.line1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TabControl1.ResumeLayout(False)
+        Me.TabPage3.ResumeLayout(False)
+        Me.TabPage3.PerformLayout()
+        Me.GroupBox8.ResumeLayout(False)
+        Me.GroupBox8.PerformLayout()
+        CType(Me.PictureBox8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox59, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox23, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox58, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox57, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox24, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox35, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox36, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox37, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox38, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TabPage7.ResumeLayout(False)
+        Me.GroupBox17.ResumeLayout(False)
+        Me.GroupBox17.PerformLayout()
+        Me.GroupBox15.ResumeLayout(False)
+        Me.GroupBox15.PerformLayout()
+        Me.GroupBox11.ResumeLayout(False)
+        Me.GroupBox11.PerformLayout()
+        Me.panel25.ResumeLayout(False)
+        Me.panel25.PerformLayout()
+        Me.panel26.ResumeLayout(False)
+        Me.panel26.PerformLayout()
+        Me.panel27.ResumeLayout(False)
+        Me.panel27.PerformLayout()
+        Me.panel28.ResumeLayout(False)
+        Me.panel28.PerformLayout()
+        Me.GroupBox12.ResumeLayout(False)
+        Me.GroupBox12.PerformLayout()
+        Me.GroupBox9.ResumeLayout(False)
+        Me.GroupBox9.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
     End Sub
+
+    Friend WithEvents LNT2B As System.Windows.Forms.CheckBox
+    Friend WithEvents LNT1C As System.Windows.Forms.CheckBox
+    Friend WithEvents LNT1B As System.Windows.Forms.CheckBox
+    Friend WithEvents RunSpeedC As System.Windows.Forms.Label
+    Friend WithEvents RunSpeedB As System.Windows.Forms.Label
+    Friend WithEvents ActPosC As System.Windows.Forms.Label
+    Friend WithEvents ActPosB As System.Windows.Forms.Label
+    Friend WithEvents PulseC As System.Windows.Forms.TextBox
+    Friend WithEvents PulseB As System.Windows.Forms.TextBox
+    Friend WithEvents Label_AxiC1 As System.Windows.Forms.Label
+    Friend WithEvents Acc_C As System.Windows.Forms.TextBox
+    Friend WithEvents Acc_B As System.Windows.Forms.TextBox
+    Friend WithEvents Speed_C As System.Windows.Forms.TextBox
+    Friend WithEvents Speed_B As System.Windows.Forms.TextBox
+    Friend WithEvents StartV_C As System.Windows.Forms.TextBox
+    Friend WithEvents StartV_B As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox40 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox39 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox44 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox46 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox45 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox43 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox42 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox41 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox47 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox50 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox49 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox48 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents TAccC As System.Windows.Forms.TextBox
+    Friend WithEvents TAccB As System.Windows.Forms.TextBox
+    Friend WithEvents Speed_C1 As System.Windows.Forms.TextBox
+    Friend WithEvents Speed_B1 As System.Windows.Forms.TextBox
+    Friend WithEvents StartV_C1 As System.Windows.Forms.TextBox
+    Friend WithEvents StartV_B1 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox52 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox51 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox53 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox54 As System.Windows.Forms.PictureBox
+    Friend WithEvents IN23 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN19 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN22 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN18 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN21 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN17 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN20 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN16 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN43 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN42 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN41 As System.Windows.Forms.CheckBox
+    Friend WithEvents IN40 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox55 As System.Windows.Forms.PictureBox
+    Friend WithEvents O05 As System.Windows.Forms.CheckBox
+    Friend WithEvents O04 As System.Windows.Forms.CheckBox
+    Friend WithEvents O03 As System.Windows.Forms.CheckBox
+    Friend WithEvents O02 As System.Windows.Forms.CheckBox
+    Friend WithEvents O01 As System.Windows.Forms.CheckBox
+    Friend WithEvents O10 As System.Windows.Forms.CheckBox
+    Friend WithEvents O14 As System.Windows.Forms.CheckBox
+    Friend WithEvents O13 As System.Windows.Forms.CheckBox
+    Friend WithEvents O09 As System.Windows.Forms.CheckBox
+    Friend WithEvents O08 As System.Windows.Forms.CheckBox
+    Friend WithEvents O12 As System.Windows.Forms.CheckBox
+    Friend WithEvents O07 As System.Windows.Forms.CheckBox
+    Friend WithEvents O11 As System.Windows.Forms.CheckBox
+    Friend WithEvents O06 As System.Windows.Forms.CheckBox
+    Friend WithEvents O15 As System.Windows.Forms.CheckBox
+    Friend WithEvents Btn_GO As System.Windows.Forms.Button
+    Friend WithEvents Btn_GI As System.Windows.Forms.Button
+    Friend WithEvents PictureBox56 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents VAcc_Y As System.Windows.Forms.TextBox
+    Friend WithEvents VAcc_X As System.Windows.Forms.TextBox
+    Friend WithEvents VAcc_C As System.Windows.Forms.TextBox
+    Friend WithEvents VAcc_B As System.Windows.Forms.TextBox
+    Friend WithEvents VAcc_A As System.Windows.Forms.TextBox
+    Friend WithEvents VAcc_Z As System.Windows.Forms.TextBox
+    Friend WithEvents O00 As System.Windows.Forms.CheckBox
+    Friend WithEvents I15 As System.Windows.Forms.CheckBox
+    Friend WithEvents I14 As System.Windows.Forms.CheckBox
+    Friend WithEvents I07 As System.Windows.Forms.CheckBox
+    Friend WithEvents I13 As System.Windows.Forms.CheckBox
+    Friend WithEvents I06 As System.Windows.Forms.CheckBox
+    Friend WithEvents I12 As System.Windows.Forms.CheckBox
+    Friend WithEvents I05 As System.Windows.Forms.CheckBox
+    Friend WithEvents I11 As System.Windows.Forms.CheckBox
+    Friend WithEvents I04 As System.Windows.Forms.CheckBox
+    Friend WithEvents I10 As System.Windows.Forms.CheckBox
+    Friend WithEvents I03 As System.Windows.Forms.CheckBox
+    Friend WithEvents I09 As System.Windows.Forms.CheckBox
+    Friend WithEvents I02 As System.Windows.Forms.CheckBox
+    Friend WithEvents I08 As System.Windows.Forms.CheckBox
+    Friend WithEvents I01 As System.Windows.Forms.CheckBox
+    Friend WithEvents I00 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents Style2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Style1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Speed_C2 As System.Windows.Forms.TextBox
+    Friend WithEvents Speed_B2 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox58 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox57 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pulse_C2 As System.Windows.Forms.TextBox
+    Friend WithEvents Pulse_B2 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox59 As System.Windows.Forms.PictureBox
+    Friend WithEvents BtnChangeV1 As System.Windows.Forms.Button
+    Friend WithEvents BtnChangeV2 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents StopHome As System.Windows.Forms.Button
+    Friend WithEvents StartHome As System.Windows.Forms.Button
+    Private WithEvents GroupBox17 As GroupBox
+    Private WithEvents HomeAcc As TextBox
+    Private WithEvents Label42 As Label
+    Private WithEvents HomeZSpeed As TextBox
+    Private WithEvents HomeSpeed As TextBox
+    Private WithEvents HomeSearchv As TextBox
+    Private WithEvents HomeStartv As TextBox
+    Private WithEvents Label43 As Label
+    Private WithEvents Label44 As Label
+    Private WithEvents Label45 As Label
+    Private WithEvents Label46 As Label
+    Private WithEvents GroupBox15 As GroupBox
+    Private WithEvents HomeStatusA As TextBox
+    Private WithEvents HomeStatusZ As TextBox
+    Private WithEvents HomeStatusY As TextBox
+    Private WithEvents HomeStatusX As TextBox
+    Private WithEvents Label38 As Label
+    Private WithEvents Label39 As Label
+    Private WithEvents Label40 As Label
+    Private WithEvents Label41 As Label
+    Private WithEvents GroupBox11 As GroupBox
+    Private WithEvents HomeOffset As TextBox
+    Private WithEvents label32 As Label
+    Private WithEvents HomeZRange As TextBox
+    Private WithEvents label33 As Label
+    Private WithEvents HomeBRange As TextBox
+    Private WithEvents label34 As Label
+    Private WithEvents panel25 As Panel
+    Private WithEvents HStop1No As RadioButton
 End Class
 End Namespace
