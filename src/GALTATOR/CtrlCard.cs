@@ -36,7 +36,7 @@ namespace GALTATOR
 					MessageBox.Show("PCI桥故障！");
 			}
 			//初始化卡需要初始化其各指标
-			for(int i=1; i<7; i++)
+			for(int i=1; i<=MAXAXIS; i++)
 				for(int j=0; j<returnValue; j++)
 				{
 					// Axes run 1 to 6 and cards 0 to count - 1. On failure the count is not

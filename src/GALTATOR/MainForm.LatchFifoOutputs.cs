@@ -70,7 +70,7 @@ namespace GALTATOR
 			this.lockModeSetflag = false;
 
 			//选择第几轴(1,2,3,4,5,6)
-			for(int axis = 1 ; axis < 7 ; axis++)
+			for(int axis = 1 ; axis <= MAXAXIS ; axis++)
 			{
 				// All six axes are cleared whichever of them were set.
 				ctrlCardObj.ClrLockPosition(axis);

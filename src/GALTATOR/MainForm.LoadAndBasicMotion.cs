@@ -179,7 +179,7 @@ namespace GALTATOR
             int[] AccMode = {CmbAccModeX.SelectedIndex,CmbAccModeY.SelectedIndex,CmbAccModeZ.SelectedIndex,CmbAccModeA.SelectedIndex,CmbAccModeB.SelectedIndex,CmbAccModeC.SelectedIndex,};
 
             //设置6轴运行速度加速度信息
-            for (int i = 1; i < 7; i++)
+            for (int i = 1; i <= MAXAXIS; i++)
             {
                 // All six axes get their speed profile, not just the ticked ones. It happens
                 // before the selection is checked, so it also takes effect when no interpolation
@@ -357,7 +357,7 @@ namespace GALTATOR
         {
             //进行急停操作
             stopFlag = true;
-            for (int i = 1; i < 7; i++)
+            for (int i = 1; i <= MAXAXIS; i++)
             {
                 // Every axis is stopped, not only the ticked ones, so this also halts moves
                 // started by hand-wheel mode.
@@ -372,7 +372,7 @@ namespace GALTATOR
         private void btnClearPos_Click(object sender, EventArgs e)
         {
             //清逻辑位置
-            for (int i = 1; i < 7; i++)
+            for (int i = 1; i <= MAXAXIS; i++)
             {
                 ctrlCardObj.SetupPos(i, 0, 0);//清实际位置
                 ctrlCardObj.SetupPos(i, 0, 1);//清逻辑位置
@@ -390,14 +390,14 @@ namespace GALTATOR
             int i;
 
             //显示逻辑位置，实际位置标签数组
-            Label[] logPosArray = new Label[6] { LogPosX, LogPosY, LogPosZ, LogPosA, LogPosB,LogPosC};
+            Label[] logPosArray = new Label[MAXAXIS] { LogPosX, LogPosY, LogPosZ, LogPosA, LogPosB,LogPosC};
             //显示逻辑位置，实际位置标签数组
-            Label[] actPosArray = new Label[6] { ActPosX, ActPosY, ActPosZ, ActPosA, ActPosB, ActPosC };
+            Label[] actPosArray = new Label[MAXAXIS] { ActPosX, ActPosY, ActPosZ, ActPosA, ActPosB, ActPosC };
             //当前速度标签数组
-            Label[] runSpeedArray = new Label[6] { RunSpeedX, RunSpeedY, RunSpeedZ, RunSpeedA, RunSpeedB, RunSpeedC };
+            Label[] runSpeedArray = new Label[MAXAXIS] { RunSpeedX, RunSpeedY, RunSpeedZ, RunSpeedA, RunSpeedB, RunSpeedC };
             // Axis numbers 1 to 6 fill labels 0 to 5. The same out variables are reused for each
             // axis, so every call overwrites the previous axis's values.
-            for (i = 1; i < 7; i++)
+            for (i = 1; i <= MAXAXIS; i++)
             {
                 //读取位置、速度信息
                 ctrlCardObj.GetCurrentInf(i, out pos, out Actpos, out runSpeed);
@@ -542,7 +542,7 @@ namespace GALTATOR
             else  
             {
                 //循环禁用所有轴手脉模式 
-                for (int i = 1; i < 7; i++)
+                for (int i = 1; i <= MAXAXIS; i++)
                 {
                     // Turning off clears hand-wheel mode on all six axes, whichever are ticked
                     // now. Axes enabled on an earlier click are released even if they have since

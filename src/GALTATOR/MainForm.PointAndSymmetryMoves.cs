@@ -37,7 +37,7 @@ namespace GALTATOR
 
             // Axes are handled one after another. An earlier axis may already be moving while a
             // later one is still being set up, so the moves do not start together.
-            for (int i = 0; i < 6; i++)
+            for (int i = 0; i < MAXAXIS; i++)
             {
                 if (checkArr[i].Checked)
                 {
@@ -72,7 +72,7 @@ namespace GALTATOR
                 CmbAccModeZ.SelectedIndex, CmbAccModeA.SelectedIndex,
                 CmbAccModeB.SelectedIndex, CmbAccModeC.SelectedIndex };
 
-            for (int i = 0; i < 6; i++)
+            for (int i = 0; i < MAXAXIS; i++)
             {
                 if (checkArr[i].Checked)
                 {
@@ -98,7 +98,7 @@ namespace GALTATOR
 
             // This loop counts axes from 1 to 6, unlike the other handlers. That is why the arrays
             // are indexed with i - 1 while i itself is the axis number.
-            for (int i = 1; i <= 6; i++)
+            for (int i = 1; i <= MAXAXIS; i++)
             {
                 if (checkArr[i - 1].Checked)
                 {
@@ -120,7 +120,7 @@ namespace GALTATOR
                 Convert.ToInt32(comDriveVZ.Text), Convert.ToInt32(comDriveVA.Text),
                 Convert.ToInt32(comDriveVB.Text), Convert.ToInt32(comDriveVC.Text) };
 
-            for (int i = 1; i <= 6; i++)
+            for (int i = 1; i <= MAXAXIS; i++)
             {
                 if (checkArr[i - 1].Checked)
                 {
@@ -155,7 +155,7 @@ namespace GALTATOR
                 comAccModeZ.SelectedIndex, comAccModeA.SelectedIndex,
                 comAccModeB.SelectedIndex, comAccModeC.SelectedIndex };
 
-            for (int i = 0; i < 6; i++)
+            for (int i = 0; i < MAXAXIS; i++)
             {
                 if (checkArr[i].Checked)
                 {
@@ -192,7 +192,7 @@ namespace GALTATOR
                 comAccModeZ.SelectedIndex, comAccModeA.SelectedIndex,
                 comAccModeB.SelectedIndex, comAccModeC.SelectedIndex };
 
-            for (int i = 0; i < 6; i++)
+            for (int i = 0; i < MAXAXIS; i++)
             {
                 if (checkArr[i].Checked)
                 {

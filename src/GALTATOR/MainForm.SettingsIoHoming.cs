@@ -18,24 +18,24 @@ namespace GALTATOR
 		{
 			// Every field is parsed before any move is sent. Empty or non-numeric text makes
 			// Convert throw FormatException, so the click ends with nothing sent to the card.
-			int[] arrStartV = new int[6] {Convert.ToInt32(comStartVX.Text), Convert.ToInt32(comStartVY.Text), 
+			int[] arrStartV = new int[MAXAXIS] {Convert.ToInt32(comStartVX.Text), Convert.ToInt32(comStartVY.Text), 
 												Convert.ToInt32(comStartVZ.Text), Convert.ToInt32(comStartVA.Text), 
 												Convert.ToInt32(comStartVB.Text), Convert.ToInt32(comStartVC.Text) };
-			int[] arrDriveV = new int[6] {Convert.ToInt32(comDriveVX.Text), Convert.ToInt32(comDriveVY.Text), 
+			int[] arrDriveV = new int[MAXAXIS] {Convert.ToInt32(comDriveVX.Text), Convert.ToInt32(comDriveVY.Text), 
 												Convert.ToInt32(comDriveVZ.Text), Convert.ToInt32(comDriveVA.Text), 
 												Convert.ToInt32(comDriveVB.Text), Convert.ToInt32(comDriveVC.Text) };
-			double[] arrAccTime = new double[6] {Convert.ToDouble(comAccTimeX.Text), Convert.ToDouble(comAccTimeY.Text), 
+			double[] arrAccTime = new double[MAXAXIS] {Convert.ToDouble(comAccTimeX.Text), Convert.ToDouble(comAccTimeY.Text), 
 												Convert.ToDouble(comAccTimeZ.Text), Convert.ToDouble(comAccTimeA.Text), 
 												Convert.ToDouble(comAccTimeB.Text), Convert.ToDouble(comAccTimeC.Text) };
-			int[] arrAccRate = new int[6] {Convert.ToInt32(comaAccX.Text), Convert.ToInt32(comaAccY.Text), 
+			int[] arrAccRate = new int[MAXAXIS] {Convert.ToInt32(comaAccX.Text), Convert.ToInt32(comaAccY.Text), 
 												Convert.ToInt32(comaAccZ.Text), Convert.ToInt32(comaAccA.Text), 
 												Convert.ToInt32(comaAccB.Text), Convert.ToInt32(comaAccC.Text) };
-			int[] arrTarPos = new int[6] {Convert.ToInt32(comTarPosX.Text), Convert.ToInt32(comTarPosY.Text), 
+			int[] arrTarPos = new int[MAXAXIS] {Convert.ToInt32(comTarPosX.Text), Convert.ToInt32(comTarPosY.Text), 
 												Convert.ToInt32(comTarPosZ.Text), Convert.ToInt32(comTarPosA.Text), 
 												Convert.ToInt32(comTarPosB.Text), Convert.ToInt32(comTarPosC.Text) };
 			// SelectedIndex is -1 when nothing is chosen, and that value is passed to the card
 			// unchanged.
-			int[] arrAccMode = new int[6] {comAccModeX.SelectedIndex, comAccModeY.SelectedIndex, 
+			int[] arrAccMode = new int[MAXAXIS] {comAccModeX.SelectedIndex, comAccModeY.SelectedIndex, 
 												comAccModeZ.SelectedIndex, comAccModeA.SelectedIndex, 
 												comAccModeB.SelectedIndex, comAccModeC.SelectedIndex };
 
@@ -171,7 +171,7 @@ namespace GALTATOR
 			RadioButton[] pStop1 = {Stop1NoX, Stop1NoY, Stop1NoZ, Stop1NoA, Stop1NoB, Stop1NoC};
 			RadioButton[] pLow = {LowEffectiveX, LowEffectiveY, LowEffectiveZ, LowEffectiveA, LowEffectiveB, LowEffectiveC};
 
-			for(int i = 0; i < 6; i++)
+			for(int i = 0; i < MAXAXIS; i++)
 			{
 				// The card numbers axes from 1, so array slot 0 (X) is axis 1 and slot 5 (C) is
 				// axis 6.
@@ -197,7 +197,7 @@ namespace GALTATOR
 			RadioButton[] pStop1 = {Stop1NoX, Stop1NoY, Stop1NoZ ,Stop1NoA, Stop1NoB, Stop1NoC };
 			RadioButton[] pLow = {LowEffectiveX, LowEffectiveY, LowEffectiveZ, LowEffectiveA, LowEffectiveB, LowEffectiveC };
 
-			for(int i = 0; i < 6; i++)
+			for(int i = 0; i < MAXAXIS; i++)
 			{	
 				// Checking one radio button clears the others in its group. The card values below
 				// are the ones ConfigParaSet_Click sends for these states: PulseAndDir gives 1,
@@ -385,28 +385,28 @@ namespace GALTATOR
 		//运动回参考点
 		private void btnStartMoveHome_Click(object sender, System.EventArgs e)
 		{
-			int[] homeDir = new int[6];
-			int[] homeMode = new int[6];
-			int[] homeEdge = new int[6];
-			int[] homeSingleMode = new int[6];
-			int[] homeLowV = new int[6];
-			int[] homeHighV = new int[6];
-			int[] homePara7 = new int[6];
-			int[] homePara8 = new int[6];
-			int[] homePara9 = new int[6];
-			int[] homeSpeed10 = new int[6];
-			int[] homeSpeed11 = new int[6];
-			int[] homeSpeed12 = new int[6];
-			int[] axis = new int[6];
+			int[] homeDir = new int[MAXAXIS];
+			int[] homeMode = new int[MAXAXIS];
+			int[] homeEdge = new int[MAXAXIS];
+			int[] homeSingleMode = new int[MAXAXIS];
+			int[] homeLowV = new int[MAXAXIS];
+			int[] homeHighV = new int[MAXAXIS];
+			int[] homePara7 = new int[MAXAXIS];
+			int[] homePara8 = new int[MAXAXIS];
+			int[] homePara9 = new int[MAXAXIS];
+			int[] homeSpeed10 = new int[MAXAXIS];
+			int[] homeSpeed11 = new int[MAXAXIS];
+			int[] homeSpeed12 = new int[MAXAXIS];
+			int[] axis = new int[MAXAXIS];
 			int status = -1;
-			bool[] finished = new bool[6];
+			bool[] finished = new bool[MAXAXIS];
 
 			// Clear the flag before waiting, or a stop from an earlier run would end this wait at
 			// once.
 			homeStop = false;
 
 			//读取各轴回零参数
-			for(int i = 0; i < 6; i++)
+			for(int i = 0; i < MAXAXIS; i++)
 			{
 				homeDir[i] = Convert.ToInt32(listViewMoveHome.Items[i].SubItems[1].Text);
 				homeMode[i] = Convert.ToInt32(listViewMoveHome.Items[i].SubItems[2].Text);
@@ -427,7 +427,7 @@ namespace GALTATOR
 			}
 
 			//启动选中轴回零
-			for(int i = 0; i < 6; i++)
+			for(int i = 0; i < MAXAXIS; i++)
 			{
 				if(listViewMoveHome.Items[i].Checked)
 				{
@@ -451,7 +451,7 @@ namespace GALTATOR
 				if(homeStop)
 					return;
 
-				for(int i = 0; i < 6; i++)
+				for(int i = 0; i < MAXAXIS; i++)
 				{
 					if(listViewMoveHome.Items[i].Checked)
 					{
@@ -481,7 +481,7 @@ namespace GALTATOR
 		{
 			// Stops axes 1 to 6 whether or not they were homing. The flag takes effect on the wait
 			// loop's next pass, up to about 100 ms later.
-			for(int i=1; i<7; i++)
+			for(int i=1; i<=MAXAXIS; i++)
 				ctrlCardObj.StopRun(i, 0);
 			homeStop=true;
 		}
