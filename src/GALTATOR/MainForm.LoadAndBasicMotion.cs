@@ -419,7 +419,7 @@ namespace GALTATOR
                 int ret = ctrlCardObj.ReadInput(i);
                 // An input that reads 0 is shown as active (checked). Any other return value,
                 // including one that is not 1, leaves the box unchecked.
-                AxisArray[i].Checked = (ret == 0 ? true : false);
+                AxisArray[i].Checked = ret == 0;
             }
         }
         /// <summary>

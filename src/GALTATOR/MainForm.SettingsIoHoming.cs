@@ -247,7 +247,7 @@ namespace GALTATOR
 			for(index = 0; index < 60; index++)
 			{
 				readInput = ctrlCardObj.ReadInput(index);	
-				pCkInBox[index].Checked = readInput == 0 ? true : false;
+				pCkInBox[index].Checked = readInput == 0;
 			}
 		}
 
