@@ -42,9 +42,8 @@ Module CtrlCard
         Init_Card = Result
     End Function
 
-    Public Function Get_Version(ByVal libver As Double) As Single
-        libver = adt8960m.adt8960_get_hardware_ver(gCardIndex)
-        Get_Version = libver
+    Public Function Get_Version() As Single
+        Get_Version = adt8960m.adt8960_get_hardware_ver(gCardIndex)
     End Function
 
     '///设置速度 V1为输入起始速度 V2输入高速速度  V3输入加速度 伺服电机为375或2000  步进电机的为25000

@@ -470,7 +470,7 @@ Namespace Demo
         Private Sub CardIndex_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CardIndex.SelectedIndexChanged
             gCardIndex = CardIndex.SelectedIndex
             ToolStripStatusLabel3.Text = "库函数版本号：" & adt8960m.adt8960_get_lib_version(gCardIndex)
-            hardVerStr = CStr(Get_Version(0))
+            hardVerStr = CStr(Get_Version())
             ToolStripStatusLabel1.Text = "硬件版本：" & hardVerStr
         End Sub
 
