@@ -217,7 +217,7 @@ Partial Class MianForm
         Me.IN3 = New System.Windows.Forms.CheckBox()
         Me.IN2 = New System.Windows.Forms.CheckBox()
         Me.IN1 = New System.Windows.Forms.CheckBox()
-        Me.INO = New System.Windows.Forms.CheckBox()
+        Me.IN0 = New System.Windows.Forms.CheckBox()
         Me.TabPage4 = New System.Windows.Forms.TabPage()
         Me.GroupBox5 = New System.Windows.Forms.GroupBox()
         Me.DelatStatus = New System.Windows.Forms.CheckBox()
@@ -2010,7 +2010,7 @@ Partial Class MianForm
         Me.GroupBox13.Controls.Add(Me.IN3)
         Me.GroupBox13.Controls.Add(Me.IN2)
         Me.GroupBox13.Controls.Add(Me.IN1)
-        Me.GroupBox13.Controls.Add(Me.INO)
+        Me.GroupBox13.Controls.Add(Me.IN0)
         Me.GroupBox13.Location = New System.Drawing.Point(33, 15)
         Me.GroupBox13.Name = "GroupBox13"
         Me.GroupBox13.Size = New System.Drawing.Size(555, 275)
@@ -2877,16 +2877,16 @@ Partial Class MianForm
         Me.IN1.Text = "XLMT-/IN1"
         Me.IN1.UseVisualStyleBackColor = True
         '
-        'INO
+        'IN0
         '
-        Me.INO.AutoSize = True
-        Me.INO.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.INO.Location = New System.Drawing.Point(5, 19)
-        Me.INO.Name = "INO"
-        Me.INO.Size = New System.Drawing.Size(78, 16)
-        Me.INO.TabIndex = 0
-        Me.INO.Text = "XLMT+/IN0"
-        Me.INO.UseVisualStyleBackColor = True
+        Me.IN0.AutoSize = True
+        Me.IN0.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN0.Location = New System.Drawing.Point(5, 19)
+        Me.IN0.Name = "IN0"
+        Me.IN0.Size = New System.Drawing.Size(78, 16)
+        Me.IN0.TabIndex = 0
+        Me.IN0.Text = "XLMT+/IN0"
+        Me.IN0.UseVisualStyleBackColor = True
         '
         'TabPage4
         '

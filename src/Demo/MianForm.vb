@@ -151,7 +151,7 @@ Namespace Demo
         Friend WithEvents IN3 As System.Windows.Forms.CheckBox
         Friend WithEvents IN2 As System.Windows.Forms.CheckBox
         Friend WithEvents IN1 As System.Windows.Forms.CheckBox
-        Friend WithEvents INO As System.Windows.Forms.CheckBox
+        Friend WithEvents IN0 As System.Windows.Forms.CheckBox
         Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
         Friend WithEvents BtnLockPos As System.Windows.Forms.Button
         Friend WithEvents BtnLockMode As System.Windows.Forms.Button
@@ -437,7 +437,7 @@ Namespace Demo
             TStop0 = New ArrayList(New Object() {Stop0X, Stop0Y, Stop0Z, Stop0A, Stop0B, Stop0C})
             TStop1 = New ArrayList(New Object() {Stop1X, Stop1Y, Stop1Z, Stop1A, Stop1B, Stop1C})
             TStopData = New ArrayList(New Object() {HomeStatusX, HomeStatusY, HomeStatusZ, HomeStatusA})
-            TInput = New ArrayList(New Object() {INO})
+            TInput = New ArrayList(New Object() {IN0})
             For i = 1 To MaxIN - 1
                 TInput.Add(Me.Controls.Find("IN" & i, True)(0))
             Next
