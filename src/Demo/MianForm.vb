@@ -437,8 +437,8 @@ Namespace Demo
             TStop0 = New ArrayList(New Object() {Stop0X, Stop0Y, Stop0Z, Stop0A, Stop0B, Stop0C})
             TStop1 = New ArrayList(New Object() {Stop1X, Stop1Y, Stop1Z, Stop1A, Stop1B, Stop1C})
             TStopData = New ArrayList(New Object() {HomeStatusX, HomeStatusY, HomeStatusZ, HomeStatusA})
-            TInput = New ArrayList(New Object() {IN0})
-            For i = 1 To MaxIN - 1
+            TInput = New ArrayList()
+            For i = 0 To MaxIN - 1
                 TInput.Add(Me.Controls.Find("IN" & i, True)(0))
             Next
             TOutput = New ArrayList()
